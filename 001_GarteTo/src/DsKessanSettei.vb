@@ -1,0 +1,6 @@
+Partial Class DsKessanSettei
+    Partial Class tbl_KimatuDataTable
+
+    End Class
+
+End Class

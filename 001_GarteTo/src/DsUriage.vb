@@ -1,0 +1,7 @@
+Partial Class DsUriage
+
+    Partial Class tbl_UriageDataTable
+
+    End Class
+
+End Class

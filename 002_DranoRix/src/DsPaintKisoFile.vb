@@ -1,0 +1,2 @@
+Partial Class DsPaintKisoFile
+End Class

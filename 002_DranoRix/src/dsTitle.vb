@@ -1,0 +1,2 @@
+Partial Public Class DsTitle
+End Class

@@ -1,0 +1,2 @@
+Partial Class DsZip_main
+End Class
