@@ -1,0 +1,110 @@
+' stand-in: Crystal Reports viewer (CrystalDecisions.Windows.Forms.CrystalReportViewer). It does not
+' lay out a page: it shows, plainly, what it was handed - the report's name, its formula field texts,
+' the parameter values and the rows of the DataSet given to SetDataSource.
+Imports System.Drawing
+Imports System.Text
+Imports System.Windows.Forms
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+Namespace CrystalDecisions.Windows.Forms
+
+    Public Class CrystalReportViewer
+        Inherits UserControl
+
+        Private ReadOnly m_text As New TextBox()
+        Private m_source As Object
+        Private m_parameters As ParameterFields
+
+        Public Sub New()
+            m_text.Multiline = True
+            m_text.ReadOnly = True
+            m_text.WordWrap = False
+            m_text.ScrollBars = ScrollBars.Both
+            m_text.BackColor = Color.White
+            m_text.Dock = DockStyle.Fill
+            Controls.Add(m_text)
+        End Sub
+
+        Public Property ActiveViewIndex() As Integer
+        Public Property DisplayGroupTree() As Boolean
+        Public Property DisplayBackgroundEdge() As Boolean
+        Public Property EnableDrillDown() As Boolean
+        Public Property SelectionFormula() As String = ""
+        Public Property ViewTimeSelectionFormula() As String = ""
+        Public Property ShowCloseButton() As Boolean
+        Public Property ShowGotoPageButton() As Boolean
+        Public Property ShowGroupTreeButton() As Boolean
+        Public Property ShowRefreshButton() As Boolean
+        Public Property ShowTextSearchButton() As Boolean
+
+        Public Property ReportSource() As Object
+            Get
+                Return m_source
+            End Get
+            Set(ByVal value As Object)
+                m_source = value
+                ShowReport()
+            End Set
+        End Property
+
+        Public Property ParameterFieldInfo() As ParameterFields
+            Get
+                Return m_parameters
+            End Get
+            Set(ByVal value As ParameterFields)
+                m_parameters = value
+                ShowReport()
+            End Set
+        End Property
+
+        Public Sub Zoom(ByVal zoomLevel As Integer)
+            m_text.Font = New Font(Font.FontFamily, Math.Max(1.0F, Font.Size * zoomLevel / 100.0F))
+        End Sub
+
+        ' 渡された帳票の名前・式・パラメータ・データを行ごとに書き出す
+        Private Sub ShowReport()
+            Dim sb As New StringBuilder()
+            Dim rpt As ReportDocument = TryCast(m_source, ReportDocument)
+            If rpt IsNot Nothing Then
+                sb.AppendLine("帳票: " & rpt.GetType().Name)
+                sb.AppendLine()
+                sb.AppendLine("[式]")
+                For Each f As FormulaFieldDefinition In rpt.DataDefinition.FormulaFields
+                    sb.AppendLine(f.Name & " = " & f.Text)
+                Next
+            End If
+            If m_parameters IsNot Nothing AndAlso m_parameters.Count > 0 Then
+                sb.AppendLine()
+                sb.AppendLine("[パラメータ]")
+                For Each p As ParameterField In m_parameters
+                    For Each v As ParameterValue In p.CurrentValues
+                        Dim r As ParameterRangeValue = TryCast(v, ParameterRangeValue)
+                        If r IsNot Nothing Then sb.AppendLine(p.ParameterFieldName & " = " & CStr(r.StartValue) & " .. " & CStr(r.EndValue))
+                    Next
+                Next
+            End If
+            If rpt IsNot Nothing AndAlso rpt.DataSource IsNot Nothing Then
+                For Each t As DataTable In rpt.DataSource.Tables
+                    sb.AppendLine()
+                    sb.AppendLine("[データ] " & t.TableName & " (" & t.Rows.Count & " 行)")
+                    Dim names As New List(Of String)
+                    For Each c As DataColumn In t.Columns
+                        names.Add(c.ColumnName)
+                    Next
+                    sb.AppendLine(String.Join(vbTab, names))
+                    For Each row As DataRow In t.Rows
+                        If row.RowState = DataRowState.Deleted Then Continue For
+                        Dim cells As New List(Of String)
+                        For Each v As Object In row.ItemArray
+                            cells.Add(Convert.ToString(v))
+                        Next
+                        sb.AppendLine(String.Join(vbTab, cells))
+                    Next
+                Next
+            End If
+            m_text.Text = sb.ToString()
+        End Sub
+    End Class
+
+End Namespace
