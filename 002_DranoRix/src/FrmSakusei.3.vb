@@ -246,7 +246,7 @@ Partial Public Class frmSakusei
                         ' The labor charge uses the current slip's rate, digit and rounding
                         ' settings, so the same file can give different charges on different
                         ' slips.
-                        _BuhinTnka = _kei.get_koutin(isuNum, tnka, g_Denpyo.fKeta, rRnd)
+                        _BuhinTnka = _kei.koutin(isuNum, tnka, g_Denpyo.fKeta, rRnd)
 
                         ' A zero or negative charge is stored as null rather than 0.
                         If _BuhinTnka <= 0 Then

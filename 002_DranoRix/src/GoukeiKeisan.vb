@@ -1,3 +1,4 @@
+Namespace Global.classCalculation
 Public Class GoukeiKeisan
     '変数
     Dim m_Syoukei As Long = 0   '小計
@@ -137,3 +138,4 @@ Public Class GoukeiKeisan
         End Select
     End Function
 End Class
+End Namespace

@@ -376,7 +376,7 @@ Public Class dlgNaiban
             ' The charge comes from the index, the paint rate and the digit and rounding settings
             ' in g_Denpyo. "#,###" turns 12345 into "12,345", and a charge of 0 becomes an empty
             ' string.
-            Kotin = kei.get_koutin(sisu, g_Denpyo.PRate, g_Denpyo.fKeta, g_Denpyo.fRound)
+            Kotin = kei.koutin(sisu, g_Denpyo.PRate, g_Denpyo.fKeta, g_Denpyo.fRound)
             frmPM.MytxtPKotin = Kotin.ToString("#,###")
         End If
         kei = Nothing

@@ -783,7 +783,7 @@ Public Class frmMPrev
             Dim dbl1 As Double = CType(sisu, Double)
             Dim lng1 As Long = 0
 
-            lng1 = kcalGoukei.get_koutin(dbl1, g_Denpyo.PRate, g_Denpyo.fKeta, g_Denpyo.fRound)
+            lng1 = kcalGoukei.koutin(dbl1, g_Denpyo.PRate, g_Denpyo.fKeta, g_Denpyo.fRound)
 
             kcalGoukei = Nothing
 

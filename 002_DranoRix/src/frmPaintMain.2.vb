@@ -665,7 +665,7 @@ Partial Public Class frmPaintMain
             Dim iRound As Short = g_Denpyo.fRound
             Dim iKeta As Short = g_Denpyo.fKeta
             Dim genka As Long = 0
-            genka = cls.get_koutin(keisu, koutin, iKeta, iRound)
+            genka = cls.koutin(keisu, koutin, iKeta, iRound)
             cls = Nothing
             Return genka
         End If

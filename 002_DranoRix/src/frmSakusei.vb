@@ -433,7 +433,7 @@ Partial Public Class frmSakusei
             Rate = g_Denpyo.RRate
             dk = 0
             dFr = g_Denpyo.fRound
-            dk = kei.Get_koutin(d, Rate, g_Denpyo.fKeta, dFr)
+            dk = kei.koutin(d, Rate, g_Denpyo.fKeta, dFr)
             ' With "#,###;-#,###", 12345 shows as "12,345" and -500 as "-500", but zero shows as
             ' an empty string. An empty box is later stored as DBNull, so a zero labour charge is
             ' saved as null.
