@@ -9,7 +9,7 @@ Partial Public Class DsPrintM
         Implements Global.System.Collections.IEnumerable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function AddDP_aRow( _
+        Public Overloads Function AddDP_aRow( _
                     ByVal Dno As String,  _
                     ByVal Azukari As Integer,  _
                     ByVal Bssum As Integer,  _

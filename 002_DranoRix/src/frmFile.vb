@@ -63,11 +63,6 @@ Partial Public Class frmFile
     ''' </summary>
     Private frmM As frmMain = System.Windows.Forms.Form.ActiveForm
     ''' <summary>
-    ''' Evaluated once at construction, so a later change to m_strAppPath or g_cp_FN does not reach
-    ''' fn.
-    ''' </summary>
-    Dim fn As String = m_strAppPath + g_cp_FN
-    ''' <summary>
     ''' The trailing backslash lets a file name be appended directly. For example, m_strAppPath
     ''' "C:\App" gives "C:\App\MitsumoriDN\". A path that already ends in a backslash yields a
     ''' doubled separator.

@@ -233,7 +233,7 @@ Partial Public Class frmKokyaku
 
             ' Item(0) throws when no row matches, which lands in the Catch and leaves IroID empty;
             ' with several matches the first row's PID wins.
-            FindData = foundRows.Item(0).Item("PID")
+            FindData = foundRows(0).Item("PID")
 
             foundRows = Nothing
 

@@ -3,13 +3,9 @@ Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 
-    Const SC_CLOSE As Long = &HF060&
 
 #Region "コントロール宣言"
 
-    Private Declare Function GetSystemMenu Lib "user32.dll" (ByVal hwnd As IntPtr, ByVal bRevert As Long) As IntPtr
-    Private Declare Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal nPosition As Long, ByVal wFlags As Long) _
-As Long
 
 #End Region
 	Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

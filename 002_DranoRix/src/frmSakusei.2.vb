@@ -219,7 +219,7 @@ Partial Public Class frmSakusei
                                     MessageBoxIcon.Warning)
 
             Select Case rtnRes
-                Case Windows.Forms.DialogResult.Yes
+                Case System.Windows.Forms.DialogResult.Yes
 
                     ' The row is looked up again by BNo after the dialog. If no BNo matches, m_idx
                     ' keeps its earlier value.
@@ -245,7 +245,7 @@ Partial Public Class frmSakusei
                     ' The sort is applied again here so it holds even when the delete or update
                     ' threw inside the Try.
                     DtSort(g_Denpyo.BSort)
-                Case Windows.Forms.DialogResult.No
+                Case System.Windows.Forms.DialogResult.No
             End Select
             ctl(True)
         End If
