@@ -58,8 +58,9 @@ Namespace CrystalDecisions.Windows.Forms
             End Set
         End Property
 
+        ' 1 はページ幅、2 はページ全体に合わせる (文字の大きさはそのまま)。それ以外は倍率 (%)
         Public Sub Zoom(ByVal zoomLevel As Integer)
-            m_text.Font = New Font(Font.FontFamily, Math.Max(1.0F, Font.Size * zoomLevel / 100.0F))
+            If zoomLevel > 2 Then m_text.Font = New Font(Font.FontFamily, Font.Size * zoomLevel / 100.0F)
         End Sub
 
         ' 渡された帳票の名前・式・パラメータ・データを行ごとに書き出す
