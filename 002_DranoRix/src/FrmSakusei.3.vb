@@ -18,7 +18,7 @@ Partial Public Class frmSakusei
 
 #Region " Windows フォーム デザイナーで生成されたコード "
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
         Dim gcount, snum, bcount As Integer
         Dim Dname, Fname As String
         Dim openFD As New OpenFileDialog

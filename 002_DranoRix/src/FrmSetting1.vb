@@ -3,12 +3,12 @@ Partial Public Class frmSetting1
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
 
     End Sub
 
-    Private Sub frmSetting1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmSetting1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A zero timeout tests the named mutex without waiting; if another thread or process
         ' already holds "frmMitsumori", the form closes.
@@ -103,7 +103,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         Dim li As Integer = -1
         Me.Cursor = Cursors.WaitCursor
@@ -136,7 +136,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox1.SelectedIndexChanged
 
         TextBox1.Text = ListBox1.SelectedValue
 
@@ -144,7 +144,7 @@ Partial Public Class frmSetting1
     End Sub
 
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Dim myc As Integer = Dskeisyou1.M_TKesyo.Count
         Dim i As Integer
         Dim kensu As Double
@@ -191,7 +191,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim li As Integer = -1
         Dim myResult As DialogResult
 
@@ -228,11 +228,11 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub frmSetting1_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSetting1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         Me.Dispose()
     End Sub
 
-    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Dim li As Integer = -1
 
         Try
@@ -253,7 +253,7 @@ Partial Public Class frmSetting1
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Dim li As Integer = -1
         Me.Cursor = Cursors.WaitCursor
 
@@ -284,7 +284,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim myc As Integer = DsTitle1.M_TTitle.Count
         Dim i As Integer
         Dim kensu As Double
@@ -330,7 +330,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim li As Integer = -1
         Dim myResult As DialogResult
 
@@ -365,7 +365,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Dim str1 As String
 
         ' Spaces are removed from the tab caption, so each Case label must match the caption
@@ -505,7 +505,7 @@ Partial Public Class frmSetting1
         Next
     End Sub
 
-    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox3.SelectedIndexChanged
         Dim li As Integer = -1
 
         Try
@@ -532,7 +532,7 @@ Partial Public Class frmSetting1
         End Try
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim li As Integer = -1
         Me.Cursor = Cursors.WaitCursor
         Try
@@ -557,7 +557,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         Dim myc As Integer = DsHZei1.HikazeiDB.Count
         Dim i As Integer
         Dim kensu As Integer
@@ -605,7 +605,7 @@ Partial Public Class frmSetting1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub TextBox5_Validated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TextBox5_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox5.Validated
         Dim buffer As Long = 0
         Try
             ' Text that cannot convert to Long becomes 0.
@@ -618,7 +618,7 @@ Partial Public Class frmSetting1
         TextBox5.Text = buffer.ToString("#,###")
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         Dim li As Integer = -1
         Dim myResult As DialogResult
 

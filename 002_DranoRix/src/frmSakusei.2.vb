@@ -23,7 +23,7 @@ Partial Public Class frmSakusei
     Private dlgBS As dlgBankin    '板金指数枝番表示フォーム
 
 #End Region
-    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         Dim I As Integer
         Dim rTCnt As Integer = DsBankin1.Tbl_BKN_SS.Count      '行数取得
         Dim seldF As Boolean = False
@@ -195,7 +195,7 @@ Partial Public Class frmSakusei
     End Sub
 #End Region
 
-    Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         Dim I As Integer
         Dim rTCnt As Integer = DsBankin1.Tbl_BKN_SS.Count      '行数取得
         Dim rtnRes As System.Windows.Forms.DialogResult
@@ -253,7 +253,7 @@ Partial Public Class frmSakusei
     End Sub
 
 #Region "  データ格納ブロック"
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim bN As Integer           '伝票番号
         Dim rTCnt As Integer             '行数
         Dim cRNo As Integer = 0                '行番号
@@ -390,7 +390,7 @@ Partial Public Class frmSakusei
         Exit Sub
     End Sub
 
-    Private Sub btnCan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCan.Click
         ctl(True)
         clrCtl()
         DG2.UnSelect(DG2.CurrentRowIndex)
@@ -398,13 +398,13 @@ Partial Public Class frmSakusei
     End Sub
 #End Region
 
-    Private Sub lblBNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblBNo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblBNo.Click
         TextBox7.Show()
         TextBox7.Text = lblBNo.Text
         lblBNo.Hide()
     End Sub
 
-    Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub TextBox7_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox7.KeyPress
         ' Control characters pass, so Enter, Tab, BackSpace and the clipboard shortcuts still
         ' work. Pasted text is not checked.
         If (e.KeyChar < "0"c Or e.KeyChar > "9"c) And Not Char.IsControl(e.KeyChar) Then
@@ -423,14 +423,14 @@ Partial Public Class frmSakusei
         End If
     End Sub
 
-    Private Sub TextBox7_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBox7_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.Leave
         TextBox7.Hide()
         lblBNo.Text = TextBox7.Text
         TextBox7.Text = Nothing
         lblBNo.Show()
     End Sub
 
-    Private Sub Label105_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label105_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label105.DoubleClick
         ' The label shows the current order. Double-clicking flips it and saves the flag in
         ' g_Denpyo.BSort, so later DtSort calls keep the chosen order.
         If Label105.Text = "降" Then
@@ -462,7 +462,7 @@ Partial Public Class frmSakusei
         End Select
     End Sub
 
-    Private Sub mnuBankinsisu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnuBankinsisu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBankinsisu.Click
         ' The dialog is reused until it has been disposed. ShowDialog blocks, so the cursor is
         ' restored only after it closes.
         If dlgBS Is Nothing OrElse dlgBS.IsDisposed Then
@@ -495,7 +495,7 @@ Partial Public Class frmSakusei
         Exit Sub
     End Sub
 
-    Private Sub btnIns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnIns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIns.Click
         Dim l As Integer = -1
         Dim cRowC As Integer = CInt(m_RCount) - 1
         ' RejectChanges undoes every pending change in the table, not only the added row.
@@ -511,11 +511,11 @@ Partial Public Class frmSakusei
         Exit Sub
     End Sub
 
-    Private Sub btnKokkaku_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub btnKokkaku_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnKokkaku.Click
         pnlKokkaku.Visible = True
     End Sub
 
-    Private Sub btnKi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKi.Click
         lblBNo.Text = "999991"
         TextBox1.Text = "骨格修正　基本指数"
         ' The Double is turned into text with the current culture. FormatNumber in btnOK_Click
@@ -525,21 +525,21 @@ Partial Public Class frmSakusei
         pnlKokkaku.Visible = False
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TextBox2.Text = "骨格修正損傷ランクＡ"
         TextBox5.Text = 0.7
         TextBox5.Select()
         pnlKokkaku.Visible = False
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TextBox2.Text = "骨格修正損傷ランクＢ"
         TextBox5.Text = 1.5
         TextBox5.Select()
         pnlKokkaku.Visible = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox2.Text = "骨格修正損傷ランクＣ"
         TextBox5.Text = 2.5
         TextBox5.Select()

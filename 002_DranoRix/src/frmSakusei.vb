@@ -582,7 +582,7 @@ Partial Public Class frmSakusei
         Label14.Text = vbNullString
     End Sub
 
-    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Dim i As Integer
         ' flgIns True means the next click overwrites the selected grid row; False appends a new
         ' line.

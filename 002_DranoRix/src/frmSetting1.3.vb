@@ -1,7 +1,7 @@
 Partial Public Class frmSetting1
     Inherits System.Windows.Forms.Form
 
-    Dim frmM As frmMain
+    Dim frmM As frmMain = Form.ActiveForm
 
     Private Sub txtS_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtS.KeyPress
         ' Only digits, minus, period, Backspace and Enter pass; a minus or period is let through
