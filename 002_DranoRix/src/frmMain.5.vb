@@ -463,7 +463,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
-        Dim dlgSagyouF As New dlgSP
+        Dim dlgSagyouF As New frmPass
 
         ' g_flg is shared with shoOpenFile, which treats a True value as "do not open an
         ' estimate".

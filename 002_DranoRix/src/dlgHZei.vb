@@ -1,0 +1,3 @@
+Public Class dlgHZei
+
+End Class

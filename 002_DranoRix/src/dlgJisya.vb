@@ -1,0 +1,3 @@
+Public Class dlgJisya
+
+End Class

@@ -1,0 +1,3 @@
+Public Class dlgRate
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmHiyo
+
+End Class

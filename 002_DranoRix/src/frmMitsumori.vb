@@ -1,0 +1,3 @@
+Public Class frmMitsumori
+
+End Class
