@@ -276,9 +276,9 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
-        ListBox2.DataSource = DsTitle1
-        ListBox2.DisplayMember = "M_TTitle.表題"
-        ListBox2.ValueMember = "M_TTitle.TitleNo"
+        ListBox2.DataSource = DsTitle1.Tables("M_TTitle")
+        ListBox2.DisplayMember = "表題"
+        ListBox2.ValueMember = "TitleNo"
 
         ListBox2.Refresh()
         Me.Cursor = Cursors.Default

@@ -521,7 +521,7 @@
         '
         'txtBSisu
         '
-        Me.txtBSisu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsBampaBetu1, "BampaBetuchyousyoku.sisu2"))
+        Me.txtBSisu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsBampaBetu1.Tables("BampaBetuchyousyoku"), "sisu2"))
         Me.txtBSisu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtBSisu.Location = New System.Drawing.Point(63, 18)
         Me.txtBSisu.Name = "txtBSisu"
@@ -579,7 +579,7 @@
         '
         'txtASisu
         '
-        Me.txtASisu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsBampaBetu1, "BampaBetuchyousyoku.sisu1"))
+        Me.txtASisu.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsBampaBetu1.Tables("BampaBetuchyousyoku"), "sisu1"))
         Me.txtASisu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtASisu.Location = New System.Drawing.Point(63, 18)
         Me.txtASisu.Name = "txtASisu"
@@ -620,15 +620,15 @@
         '
         'ListBox3
         '
-        Me.ListBox3.DataSource = Me.DsBampaBetu1
-        Me.ListBox3.DisplayMember = "BampaBetuchyousyoku.Iro"
+        Me.ListBox3.DataSource = Me.DsBampaBetu1.Tables("BampaBetuchyousyoku")
+        Me.ListBox3.DisplayMember = "Iro"
         Me.ListBox3.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ListBox3.ItemHeight = 15
         Me.ListBox3.Location = New System.Drawing.Point(273, 27)
         Me.ListBox3.Name = "ListBox3"
         Me.ListBox3.Size = New System.Drawing.Size(105, 64)
         Me.ListBox3.TabIndex = 0
-        Me.ListBox3.ValueMember = "BampaBetuchyousyoku.Iro"
+        Me.ListBox3.ValueMember = "Iro"
         '
         'CheckBox2
         '

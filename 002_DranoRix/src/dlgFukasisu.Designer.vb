@@ -621,14 +621,14 @@ Partial Class dlgFukasisu
         '
         'cbo2tone
         '
-        Me.cbo2tone.DataSource = Me.DsDst2Tone1
-        Me.cbo2tone.DisplayMember = "M_2Tone.Tone"
+        Me.cbo2tone.DataSource = Me.DsDst2Tone1.Tables("M_2Tone")
+        Me.cbo2tone.DisplayMember = "Tone"
         Me.cbo2tone.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo2tone.Location = New System.Drawing.Point(87, 3)
         Me.cbo2tone.Name = "cbo2tone"
         Me.cbo2tone.Size = New System.Drawing.Size(84, 23)
         Me.cbo2tone.TabIndex = 0
-        Me.cbo2tone.ValueMember = "M_2Tone.Tone"
+        Me.cbo2tone.ValueMember = "Tone"
         '
         'DsDst2Tone1
         '

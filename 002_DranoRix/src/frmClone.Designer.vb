@@ -96,7 +96,7 @@ Partial Class frmClone
         '
         'Label33
         '
-        Me.Label33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileAdress", True))
+        Me.Label33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileAdress", True))
         Me.Label33.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label33.Location = New System.Drawing.Point(98, 8)
         Me.Label33.Name = "Label33"
@@ -125,15 +125,15 @@ Partial Class frmClone
         '
         Me.ListBox1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ListBox1.DataSource = Me.DsFileName1
-        Me.ListBox1.DisplayMember = "tbl_File.FileName"
+        Me.ListBox1.DataSource = Me.DsFileName1.Tables("tbl_File")
+        Me.ListBox1.DisplayMember = "FileName"
         Me.ListBox1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ListBox1.ItemHeight = 15
         Me.ListBox1.Location = New System.Drawing.Point(8, 152)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(402, 439)
         Me.ListBox1.TabIndex = 9
-        Me.ListBox1.ValueMember = "tbl_File.FileName"
+        Me.ListBox1.ValueMember = "FileName"
         '
         'GroupBox1
         '
@@ -165,7 +165,7 @@ Partial Class frmClone
         '
         'Label16
         '
-        Me.Label16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileGoukei", True))
+        Me.Label16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileGoukei", True))
         Me.Label16.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label16.Location = New System.Drawing.Point(108, 207)
         Me.Label16.Name = "Label16"
@@ -174,7 +174,7 @@ Partial Class frmClone
         '
         'Label15
         '
-        Me.Label15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileTosou", True))
+        Me.Label15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileTosou", True))
         Me.Label15.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label15.Location = New System.Drawing.Point(108, 177)
         Me.Label15.Name = "Label15"
@@ -183,7 +183,7 @@ Partial Class frmClone
         '
         'Label14
         '
-        Me.Label14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileBuhin", True))
+        Me.Label14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileBuhin", True))
         Me.Label14.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label14.Location = New System.Drawing.Point(108, 147)
         Me.Label14.Name = "Label14"
@@ -192,7 +192,7 @@ Partial Class frmClone
         '
         'Label13
         '
-        Me.Label13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileKoutin", True))
+        Me.Label13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileKoutin", True))
         Me.Label13.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label13.Location = New System.Drawing.Point(108, 117)
         Me.Label13.Name = "Label13"
@@ -201,7 +201,7 @@ Partial Class frmClone
         '
         'Label12
         '
-        Me.Label12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileCarName", True))
+        Me.Label12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileCarName", True))
         Me.Label12.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label12.Location = New System.Drawing.Point(108, 87)
         Me.Label12.Name = "Label12"
@@ -210,7 +210,7 @@ Partial Class frmClone
         '
         'Label11
         '
-        Me.Label11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileTourokuNo", True))
+        Me.Label11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileTourokuNo", True))
         Me.Label11.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label11.Location = New System.Drawing.Point(108, 57)
         Me.Label11.Name = "Label11"
@@ -219,7 +219,7 @@ Partial Class frmClone
         '
         'Label9
         '
-        Me.Label9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileDate", True))
+        Me.Label9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileDate", True))
         Me.Label9.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label9.Location = New System.Drawing.Point(108, 27)
         Me.Label9.Name = "Label9"
@@ -350,7 +350,7 @@ Partial Class frmClone
         '
         'Label19
         '
-        Me.Label19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileAdress", True))
+        Me.Label19.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileAdress", True))
         Me.Label19.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label19.Location = New System.Drawing.Point(94, 74)
         Me.Label19.Name = "Label19"

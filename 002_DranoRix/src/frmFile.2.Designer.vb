@@ -241,7 +241,7 @@ Partial Class frmFile
         '
         'Label33
         '
-        Me.Label33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileAdress", True))
+        Me.Label33.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileAdress", True))
         Me.Label33.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label33.Location = New System.Drawing.Point(6, 3)
         Me.Label33.Name = "Label33"
@@ -256,15 +256,15 @@ Partial Class frmFile
         '
         'ListBox1
         '
-        Me.ListBox1.DataSource = Me.DsFileName1
-        Me.ListBox1.DisplayMember = "tbl_File.FileName"
+        Me.ListBox1.DataSource = Me.DsFileName1.Tables("tbl_File")
+        Me.ListBox1.DisplayMember = "FileName"
         Me.ListBox1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ListBox1.ItemHeight = 15
         Me.ListBox1.Location = New System.Drawing.Point(6, 57)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(402, 364)
         Me.ListBox1.TabIndex = 2
-        Me.ListBox1.ValueMember = "tbl_File.FileAdress"
+        Me.ListBox1.ValueMember = "FileAdress"
         '
         'Button2
         '
@@ -305,7 +305,7 @@ Partial Class frmFile
         '
         'lblOutD
         '
-        Me.lblOutD.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileOutDay", True))
+        Me.lblOutD.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileOutDay", True))
         Me.lblOutD.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblOutD.Location = New System.Drawing.Point(108, 267)
         Me.lblOutD.Name = "lblOutD"
@@ -323,7 +323,7 @@ Partial Class frmFile
         '
         'lblInD
         '
-        Me.lblInD.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileInDay", True))
+        Me.lblInD.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileInDay", True))
         Me.lblInD.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblInD.Location = New System.Drawing.Point(108, 236)
         Me.lblInD.Name = "lblInD"
@@ -341,7 +341,7 @@ Partial Class frmFile
         '
         'Label16
         '
-        Me.Label16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileGoukei", True))
+        Me.Label16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileGoukei", True))
         Me.Label16.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label16.Location = New System.Drawing.Point(108, 207)
         Me.Label16.Name = "Label16"
@@ -350,7 +350,7 @@ Partial Class frmFile
         '
         'Label15
         '
-        Me.Label15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileTosou", True))
+        Me.Label15.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileTosou", True))
         Me.Label15.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label15.Location = New System.Drawing.Point(108, 177)
         Me.Label15.Name = "Label15"
@@ -359,7 +359,7 @@ Partial Class frmFile
         '
         'Label14
         '
-        Me.Label14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileBuhin", True))
+        Me.Label14.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileBuhin", True))
         Me.Label14.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label14.Location = New System.Drawing.Point(108, 147)
         Me.Label14.Name = "Label14"
@@ -368,7 +368,7 @@ Partial Class frmFile
         '
         'Label13
         '
-        Me.Label13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileKoutin", True))
+        Me.Label13.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileKoutin", True))
         Me.Label13.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label13.Location = New System.Drawing.Point(108, 117)
         Me.Label13.Name = "Label13"
@@ -377,7 +377,7 @@ Partial Class frmFile
         '
         'Label12
         '
-        Me.Label12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileCarName", True))
+        Me.Label12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileCarName", True))
         Me.Label12.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label12.Location = New System.Drawing.Point(108, 87)
         Me.Label12.Name = "Label12"
@@ -386,7 +386,7 @@ Partial Class frmFile
         '
         'Label11
         '
-        Me.Label11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1, "tbl_File.FileTourokuNo", True))
+        Me.Label11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsFileName1.Tables("tbl_File"), "FileTourokuNo", True))
         Me.Label11.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label11.Location = New System.Drawing.Point(108, 57)
         Me.Label11.Name = "Label11"
@@ -1091,8 +1091,8 @@ Partial Class frmFile
         '
         Me.ListBox2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.ListBox2.DataSource = Me.DsFileName1
-        Me.ListBox2.DisplayMember = "tbl_File.FileName"
+        Me.ListBox2.DataSource = Me.DsFileName1.Tables("tbl_File")
+        Me.ListBox2.DisplayMember = "FileName"
         Me.ListBox2.Enabled = False
         Me.ListBox2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ListBox2.ItemHeight = 15
@@ -1100,7 +1100,7 @@ Partial Class frmFile
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(402, 724)
         Me.ListBox2.TabIndex = 2
-        Me.ListBox2.ValueMember = "tbl_File.FileNo"
+        Me.ListBox2.ValueMember = "FileNo"
         '
         'GroupBox2
         '

@@ -2306,14 +2306,14 @@ Partial Public Class frmKokyaku
         '
         'cboSyasyu
         '
-        Me.cboSyasyu.DataSource = Me.DsSyasyu1
-        Me.cboSyasyu.DisplayMember = "M_Syasyu.Syasyu"
+        Me.cboSyasyu.DataSource = Me.DsSyasyu1.Tables("M_Syasyu")
+        Me.cboSyasyu.DisplayMember = "Syasyu"
         Me.cboSyasyu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboSyasyu.Location = New System.Drawing.Point(48, 21)
         Me.cboSyasyu.Name = "cboSyasyu"
         Me.cboSyasyu.Size = New System.Drawing.Size(102, 23)
         Me.cboSyasyu.TabIndex = 110
-        Me.cboSyasyu.ValueMember = "M_Syasyu.SID"
+        Me.cboSyasyu.ValueMember = "SID"
         '
         'DsSyasyu1
         '
@@ -2336,14 +2336,14 @@ Partial Public Class frmKokyaku
         '
         'cboDatMaka
         '
-        Me.cboDatMaka.DataSource = Me.DsCarTyp1
-        Me.cboDatMaka.DisplayMember = "M_TCarSec.Name"
+        Me.cboDatMaka.DataSource = Me.DsCarTyp1.Tables("M_TCarSec")
+        Me.cboDatMaka.DisplayMember = "Name"
         Me.cboDatMaka.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboDatMaka.Location = New System.Drawing.Point(225, 21)
         Me.cboDatMaka.Name = "cboDatMaka"
         Me.cboDatMaka.Size = New System.Drawing.Size(156, 23)
         Me.cboDatMaka.TabIndex = 108
-        Me.cboDatMaka.ValueMember = "M_TCarSec.DBName"
+        Me.cboDatMaka.ValueMember = "DBName"
         '
         'DsCarTyp1
         '
@@ -2353,14 +2353,14 @@ Partial Public Class frmKokyaku
         '
         'cboDatSyasyu
         '
-        Me.cboDatSyasyu.DataSource = Me.DsCarSyurui1
-        Me.cboDatSyasyu.DisplayMember = "M_TCarType.Type"
+        Me.cboDatSyasyu.DataSource = Me.DsCarSyurui1.Tables("M_TCarType")
+        Me.cboDatSyasyu.DisplayMember = "Type"
         Me.cboDatSyasyu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboDatSyasyu.Location = New System.Drawing.Point(426, 21)
         Me.cboDatSyasyu.Name = "cboDatSyasyu"
         Me.cboDatSyasyu.Size = New System.Drawing.Size(168, 23)
         Me.cboDatSyasyu.TabIndex = 107
-        Me.cboDatSyasyu.ValueMember = "M_TCarType.TName"
+        Me.cboDatSyasyu.ValueMember = "TName"
         '
         'DsCarSyurui1
         '

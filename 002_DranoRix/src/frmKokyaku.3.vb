@@ -750,18 +750,18 @@ Partial Public Class frmKokyaku
                 .oleDaCarSyurui.Fill(DsCarSyurui1)
                 .oleDaSyasyu.Fill(DsSyasyu1)
 
-                lstNengo.DataSource = DsNengo1
+                lstNengo.DataSource = DsNengo1.Tables("T_Nengo")
                 ' The DataSource is a whole DataSet, so members are named as "table.column".
-                lstNengo.DisplayMember = "T_Nengo.Nengo"
-                lstNengo.ValueMember = "T_Nengo.Nengo"
+                lstNengo.DisplayMember = "Nengo"
+                lstNengo.ValueMember = "Nengo"
 
-                cboKokino.DataSource = DsKokino1
-                cboKokino.DisplayMember = "M_TPKoukino.高機能塗装"
-                cboKokino.ValueMember = "M_TPKoukino.高機能塗装"
+                cboKokino.DataSource = DsKokino1.Tables("M_TPKoukino")
+                cboKokino.DisplayMember = "高機能塗装"
+                cboKokino.ValueMember = "高機能塗装"
 
-                cboSyokuyu.DataSource = DsPSyurui1
-                cboSyokuyu.DisplayMember = "M_TPSyurui.塗装種類"
-                cboSyokuyu.ValueMember = "M_TPSyurui.塗装種類"
+                cboSyokuyu.DataSource = DsPSyurui1.Tables("M_TPSyurui")
+                cboSyokuyu.DisplayMember = "塗装種類"
+                cboSyokuyu.ValueMember = "塗装種類"
             Catch Ers
             End Try
         End With

@@ -274,14 +274,14 @@ Partial Public Class frmPaintMain
         '
         'cboToryo
         '
-        Me.cboToryo.DataSource = Me.DsToryo1
-        Me.cboToryo.DisplayMember = "M_Toryo.Toryo"
+        Me.cboToryo.DataSource = Me.DsToryo1.Tables("M_Toryo")
+        Me.cboToryo.DisplayMember = "Toryo"
         Me.cboToryo.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboToryo.Location = New System.Drawing.Point(651, 6)
         Me.cboToryo.Name = "cboToryo"
         Me.cboToryo.Size = New System.Drawing.Size(81, 23)
         Me.cboToryo.TabIndex = 9
-        Me.cboToryo.ValueMember = "M_Toryo.Toryo"
+        Me.cboToryo.ValueMember = "Toryo"
         '
         'DsToryo1
         '
@@ -954,14 +954,14 @@ Partial Public Class frmPaintMain
         '
         'cboSyasyu
         '
-        Me.cboSyasyu.DataSource = Me.DsSyasyu1
-        Me.cboSyasyu.DisplayMember = "M_Syasyu.Syasyu"
+        Me.cboSyasyu.DataSource = Me.DsSyasyu1.Tables("M_Syasyu")
+        Me.cboSyasyu.DisplayMember = "Syasyu"
         Me.cboSyasyu.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboSyasyu.Location = New System.Drawing.Point(168, 3)
         Me.cboSyasyu.Name = "cboSyasyu"
         Me.cboSyasyu.Size = New System.Drawing.Size(102, 23)
         Me.cboSyasyu.TabIndex = 38
-        Me.cboSyasyu.ValueMember = "M_Syasyu.SID"
+        Me.cboSyasyu.ValueMember = "SID"
         '
         'cboMaisu
         '
@@ -1230,14 +1230,14 @@ Partial Public Class frmPaintMain
         '
         'cboHani
         '
-        Me.cboHani.DataSource = Me.DsPPanelHani1
-        Me.cboHani.DisplayMember = "PPSiz.PSize"
+        Me.cboHani.DataSource = Me.DsPPanelHani1.Tables("PPSiz")
+        Me.cboHani.DisplayMember = "PSize"
         Me.cboHani.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboHani.Location = New System.Drawing.Point(207, 87)
         Me.cboHani.Name = "cboHani"
         Me.cboHani.Size = New System.Drawing.Size(87, 24)
         Me.cboHani.TabIndex = 22
-        Me.cboHani.ValueMember = "PPSiz.PSize"
+        Me.cboHani.ValueMember = "PSize"
         '
         'DsPPanelHani1
         '
@@ -1247,14 +1247,14 @@ Partial Public Class frmPaintMain
         '
         'cboKubun
         '
-        Me.cboKubun.DataSource = Me.DsPPanelKubun1
-        Me.cboKubun.DisplayMember = "PPKubun.PPanel"
+        Me.cboKubun.DataSource = Me.DsPPanelKubun1.Tables("PPKubun")
+        Me.cboKubun.DisplayMember = "PPanel"
         Me.cboKubun.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboKubun.Location = New System.Drawing.Point(108, 87)
         Me.cboKubun.Name = "cboKubun"
         Me.cboKubun.Size = New System.Drawing.Size(87, 24)
         Me.cboKubun.TabIndex = 21
-        Me.cboKubun.ValueMember = "PPKubun.PPanel"
+        Me.cboKubun.ValueMember = "PPanel"
         '
         'DsPPanelKubun1
         '
@@ -1264,14 +1264,14 @@ Partial Public Class frmPaintMain
         '
         'cboBI
         '
-        Me.cboBI.DataSource = Me.DsBI1
-        Me.cboBI.DisplayMember = "M_BI.bui"
+        Me.cboBI.DataSource = Me.DsBI1.Tables("M_BI")
+        Me.cboBI.DisplayMember = "bui"
         Me.cboBI.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cboBI.Location = New System.Drawing.Point(12, 87)
         Me.cboBI.Name = "cboBI"
         Me.cboBI.Size = New System.Drawing.Size(87, 24)
         Me.cboBI.TabIndex = 20
-        Me.cboBI.ValueMember = "M_BI.bui"
+        Me.cboBI.ValueMember = "bui"
         '
         'DsBI1
         '
@@ -1354,15 +1354,15 @@ Partial Public Class frmPaintMain
         '
         'lstSK
         '
-        Me.lstSK.DataSource = Me.DsPKubun1
-        Me.lstSK.DisplayMember = "TKubunDB.Kubunmei"
+        Me.lstSK.DataSource = Me.DsPKubun1.Tables("TKubunDB")
+        Me.lstSK.DisplayMember = "Kubunmei"
         Me.lstSK.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lstSK.ItemHeight = 16
         Me.lstSK.Location = New System.Drawing.Point(9, 27)
         Me.lstSK.Name = "lstSK"
         Me.lstSK.Size = New System.Drawing.Size(177, 212)
         Me.lstSK.TabIndex = 0
-        Me.lstSK.ValueMember = "TKubunDB.KCode"
+        Me.lstSK.ValueMember = "KCode"
         '
         'DsPKubun1
         '

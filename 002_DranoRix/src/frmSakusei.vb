@@ -125,10 +125,9 @@ Partial Public Class frmSakusei
             'Bunrui分類データを取得
             DsBunrui.Clear()
             oDaBunrui.Fill(DsBunrui, "Bunrui")
-            lstBunrui.DataSource = DsBunrui
-            ' The source is the whole DataSet, so member paths are prefixed with the table name.
-            lstBunrui.DisplayMember = ("Bunrui.分類")
-            lstBunrui.ValueMember = ("Bunrui.分類")
+            lstBunrui.DataSource = DsBunrui.Tables("Bunrui")
+            lstBunrui.DisplayMember = ("分類")
+            lstBunrui.ValueMember = ("分類")
 
             DsBI1.Clear()
             DsSgy1.Clear()
@@ -255,9 +254,9 @@ Partial Public Class frmSakusei
             'Kubun区分データを取得
             DsKubun.Clear()
             oDaKubn.Fill(DsKubun, "Kubun")
-            lstKubn.DataSource = DsKubun
-            lstKubn.DisplayMember = "Kubun.区分"
-            lstKubn.ValueMember = "Kubun.区分"
+            lstKubn.DataSource = DsKubun.Tables("Kubun")
+            lstKubn.DisplayMember = "区分"
+            lstKubn.ValueMember = "区分"
         Catch err1
             MsgBox(err1.Message)
         End Try
@@ -287,11 +286,11 @@ Partial Public Class frmSakusei
             'buhin　部品データを取得
             DsBuhin.Clear()
             oDaBuhin.Fill(DsBuhin, "Buhin")
-            lstBuhin.DataSource = DsBuhin
-            lstBuhin.DisplayMember = "Buhin.部品名"
-            lstBuhin.ValueMember = "Buhin.Num"
-            lstBuhin.ValueMember = "Buhin.Num"
-            lstBuhin.DisplayMember = "Buhin.部品名"
+            lstBuhin.DataSource = DsBuhin.Tables("Buhin")
+            lstBuhin.DisplayMember = "部品名"
+            lstBuhin.ValueMember = "Num"
+            lstBuhin.ValueMember = "Num"
+            lstBuhin.DisplayMember = "部品名"
         Catch err1
             MsgBox(err1.Message)
         End Try

@@ -271,15 +271,15 @@ Partial Public Class frmSetting1
         '
         'ListBox1
         '
-        Me.ListBox1.DataSource = Me.Dskeisyou1
-        Me.ListBox1.DisplayMember = "M_TKesyo.Kesyo"
+        Me.ListBox1.DataSource = Me.Dskeisyou1.Tables("M_TKesyo")
+        Me.ListBox1.DisplayMember = "Kesyo"
         Me.ListBox1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.ListBox1.ItemHeight = 19
         Me.ListBox1.Location = New System.Drawing.Point(63, 24)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(120, 270)
         Me.ListBox1.TabIndex = 0
-        Me.ListBox1.ValueMember = "M_TKesyo.Kesyo"
+        Me.ListBox1.ValueMember = "Kesyo"
         '
         'Dskeisyou1
         '
@@ -357,14 +357,14 @@ Partial Public Class frmSetting1
         '
         'lstKen
         '
-        Me.lstKen.DataSource = Me.DsZipKen1
-        Me.lstKen.DisplayMember = "県TBL.県名"
+        Me.lstKen.DataSource = Me.DsZipKen1.Tables("県TBL")
+        Me.lstKen.DisplayMember = "県名"
         Me.lstKen.ItemHeight = 16
         Me.lstKen.Location = New System.Drawing.Point(75, 45)
         Me.lstKen.Name = "lstKen"
         Me.lstKen.Size = New System.Drawing.Size(309, 260)
         Me.lstKen.TabIndex = 0
-        Me.lstKen.ValueMember = "県TBL.県名"
+        Me.lstKen.ValueMember = "県名"
         '
         'DsZipKen1
         '
@@ -454,14 +454,14 @@ Partial Public Class frmSetting1
         '
         'ListBox2
         '
-        Me.ListBox2.DataSource = Me.DsTitle1
-        Me.ListBox2.DisplayMember = "M_TTitle.表題"
+        Me.ListBox2.DataSource = Me.DsTitle1.Tables("M_TTitle")
+        Me.ListBox2.DisplayMember = "表題"
         Me.ListBox2.ItemHeight = 16
         Me.ListBox2.Location = New System.Drawing.Point(3, 66)
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(294, 244)
         Me.ListBox2.TabIndex = 0
-        Me.ListBox2.ValueMember = "M_TTitle.TitleNo"
+        Me.ListBox2.ValueMember = "TitleNo"
         '
         'DsTitle1
         '
@@ -615,14 +615,14 @@ Partial Public Class frmSetting1
         '
         'ListBox4
         '
-        Me.ListBox4.DataSource = Me.DsMaker1
-        Me.ListBox4.DisplayMember = "M_TMaker.メーカー"
+        Me.ListBox4.DataSource = Me.DsMaker1.Tables("M_TMaker")
+        Me.ListBox4.DisplayMember = "メーカー"
         Me.ListBox4.ItemHeight = 16
         Me.ListBox4.Location = New System.Drawing.Point(6, 42)
         Me.ListBox4.Name = "ListBox4"
         Me.ListBox4.Size = New System.Drawing.Size(234, 260)
         Me.ListBox4.TabIndex = 0
-        Me.ListBox4.ValueMember = "M_TMaker.メーカー"
+        Me.ListBox4.ValueMember = "メーカー"
         '
         'DsMaker1
         '
@@ -691,14 +691,14 @@ Partial Public Class frmSetting1
         '
         'ListBox5
         '
-        Me.ListBox5.DataSource = Me.DsSgy1
-        Me.ListBox5.DisplayMember = "M_Sagyo.Sagyo"
+        Me.ListBox5.DataSource = Me.DsSgy1.Tables("M_Sagyo")
+        Me.ListBox5.DisplayMember = "Sagyo"
         Me.ListBox5.ItemHeight = 16
         Me.ListBox5.Location = New System.Drawing.Point(6, 12)
         Me.ListBox5.Name = "ListBox5"
         Me.ListBox5.Size = New System.Drawing.Size(252, 276)
         Me.ListBox5.TabIndex = 0
-        Me.ListBox5.ValueMember = "M_Sagyo.Sagyo"
+        Me.ListBox5.ValueMember = "Sagyo"
         '
         'DsSgy1
         '
@@ -767,14 +767,14 @@ Partial Public Class frmSetting1
         '
         'ListBox6
         '
-        Me.ListBox6.DataSource = Me.DsTouroku1
-        Me.ListBox6.DisplayMember = "M_TRegistPlace .Touroku"
+        Me.ListBox6.DataSource = Me.DsTouroku1.Tables("M_TRegistPlace ")
+        Me.ListBox6.DisplayMember = "Touroku"
         Me.ListBox6.ItemHeight = 16
         Me.ListBox6.Location = New System.Drawing.Point(6, 12)
         Me.ListBox6.Name = "ListBox6"
         Me.ListBox6.Size = New System.Drawing.Size(225, 292)
         Me.ListBox6.TabIndex = 0
-        Me.ListBox6.ValueMember = "M_TRegistPlace .Touroku"
+        Me.ListBox6.ValueMember = "Touroku"
         '
         'DsTouroku1
         '
@@ -843,14 +843,14 @@ Partial Public Class frmSetting1
         '
         'ListBox7
         '
-        Me.ListBox7.DataSource = Me.DsBI1
-        Me.ListBox7.DisplayMember = "M_BI.bui"
+        Me.ListBox7.DataSource = Me.DsBI1.Tables("M_BI")
+        Me.ListBox7.DisplayMember = "bui"
         Me.ListBox7.ItemHeight = 16
         Me.ListBox7.Location = New System.Drawing.Point(9, 12)
         Me.ListBox7.Name = "ListBox7"
         Me.ListBox7.Size = New System.Drawing.Size(225, 292)
         Me.ListBox7.TabIndex = 20
-        Me.ListBox7.ValueMember = "M_BI.bui"
+        Me.ListBox7.ValueMember = "bui"
         '
         'DsBI1
         '
