@@ -8,15 +8,15 @@ Namespace My
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
             Dim cRg As New classRegist.clsRegist
             Dim blnLicense As Boolean
+            Dim sKey As String
             Dim nKido As Integer
 
             Try
                 blnLicense = cRg.readReg
             Catch ex As Exception
-                ' 初回起動：レジストリに導入日と試用回数を書く
-                If cRg.SetKey1 <> "" And cRg.SetKey4 <> "" Then
-                    cRg.writeReg.ToString()
-                End If
+                ' 初回起動：端末のキーを読んでから、導入日と試用回数をレジストリに書く
+                sKey = cRg.SetKey1 & cRg.SetKey4
+                nKido = cRg.writeReg
                 blnLicense = False
             End Try
 
