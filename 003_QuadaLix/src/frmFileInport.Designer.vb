@@ -32,7 +32,7 @@ Partial Class frmFileInport
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents OleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents oleCnFile As System.Data.OleDb.OleDbConnection
-    Friend WithEvents DsFileName1 As QuadaLix.DsFileName
+    Friend WithEvents DsFileName1 As DranoRix.DsFileName
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmFileInport))
         Me.Button1 = New System.Windows.Forms.Button()
@@ -47,7 +47,7 @@ Partial Class frmFileInport
         Me.OleDbInsertCommand1 = New System.Data.OleDb.OleDbCommand()
         Me.OleDbSelectCommand1 = New System.Data.OleDb.OleDbCommand()
         Me.OleDbUpdateCommand1 = New System.Data.OleDb.OleDbCommand()
-        Me.DsFileName1 = New QuadaLix.DsFileName()
+        Me.DsFileName1 = New DranoRix.DsFileName()
         CType(Me.DsFileName1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
