@@ -17,6 +17,8 @@ Public Module Ui
     Private Sub EnsureThread()
         SyncLock m_lock
             If m_thread IsNot Nothing Then Return
+            ' 画面は起動コマンド (README) と同じく、Mono の旧式の自動拡大なしで作る
+            Environment.SetEnvironmentVariable("MONO_MWF_SCALING", "disable")
             m_thread = New Thread(AddressOf Loops)
             m_thread.IsBackground = True
             m_thread.SetApartmentState(ApartmentState.STA)

@@ -13,7 +13,7 @@ Public Class frmGrp
         frmM = Form.ActiveForm
         Me.Cursor = Cursors.WaitCursor
         Try
-            DsUriage1.Clone()
+            DsUriage1.Clear()
             frmM.oleDaUriage.Fill(DsUriage1) 'アダプタに定義されて
 
             pv1()
@@ -26,7 +26,9 @@ Public Class frmGrp
     End Sub
 
     Private Sub pv1()
-
+        Dim rptG As New rptUriageGrp
+        rptG.SetDataSource(DsUriage1)
+        crVwGrp.ReportSource = rptG
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -10,6 +10,8 @@ Public Class rptUriage1
         Me.DataDefinition.ParameterFields.Add(New ParameterFieldDefinition("prmYer"))
         Me.DataDefinition.ParameterFields.Add(New ParameterFieldDefinition("prmMonth"))
         Me.DataDefinition.ParameterFields.Add(New ParameterFieldDefinition("prmKubun"))
+        Me.RecordSelectionFormula = "UriageY >= {?prmYer.Start} AND UriageY <= {?prmYer.End} AND UriageM >= {?prmMonth.Start} AND UriageM <= {?prmMonth.End}" & _
+            " AND ({?prmKubun.Start} = '' OR classified = {?prmKubun.Start})"
     End Sub
 End Class
 
@@ -22,6 +24,7 @@ Public Class rptUriage2
         Me.DataDefinition.FormulaFields.Add(New FormulaFieldDefinition("fldJisya"))
         Me.DataDefinition.ParameterFields.Add(New ParameterFieldDefinition("prmYer"))
         Me.DataDefinition.ParameterFields.Add(New ParameterFieldDefinition("prmMonth"))
+        Me.RecordSelectionFormula = "UriageY >= {?prmYer.Start} AND UriageY <= {?prmYer.End} AND UriageM >= {?prmMonth.Start} AND UriageM <= {?prmMonth.End}"
     End Sub
 End Class
 

@@ -69,8 +69,10 @@ Namespace CrystalDecisions.Windows.Forms
             Dim rpt As ReportDocument = TryCast(m_source, ReportDocument)
             If rpt IsNot Nothing Then
                 sb.AppendLine("帳票: " & rpt.GetType().Name)
-                sb.AppendLine()
-                sb.AppendLine("[式]")
+                If rpt.DataDefinition.FormulaFields.Count > 0 Then
+                    sb.AppendLine()
+                    sb.AppendLine("[式]")
+                End If
                 For Each f As FormulaFieldDefinition In rpt.DataDefinition.FormulaFields
                     sb.AppendLine(f.Name & " = " & f.Text)
                 Next
@@ -86,16 +88,25 @@ Namespace CrystalDecisions.Windows.Forms
                 Next
             End If
             If rpt IsNot Nothing AndAlso rpt.DataSource IsNot Nothing Then
+                Dim filter As String = SelectionFilter(rpt)
                 For Each t As DataTable In rpt.DataSource.Tables
+                    Dim rows As DataRow() = t.Select()
+                    If filter <> "" AndAlso t Is rpt.DataSource.Tables(0) Then
+                        Try
+                            rows = t.Select(filter)
+                        Catch ex As InvalidExpressionException
+                            sb.AppendLine()
+                            sb.AppendLine("選択式を評価できません: " & filter)
+                        End Try
+                    End If
                     sb.AppendLine()
-                    sb.AppendLine("[データ] " & t.TableName & " (" & t.Rows.Count & " 行)")
+                    sb.AppendLine("[データ] " & t.TableName & " (" & rows.Length & " 行)")
                     Dim names As New List(Of String)
                     For Each c As DataColumn In t.Columns
                         names.Add(c.ColumnName)
                     Next
                     sb.AppendLine(String.Join(vbTab, names))
-                    For Each row As DataRow In t.Rows
-                        If row.RowState = DataRowState.Deleted Then Continue For
+                    For Each row As DataRow In rows
                         Dim cells As New List(Of String)
                         For Each v As Object In row.ItemArray
                             cells.Add(Convert.ToString(v))
@@ -105,7 +116,30 @@ Namespace CrystalDecisions.Windows.Forms
                 Next
             End If
             m_text.Text = sb.ToString()
+            m_text.Select(0, 0)
         End Sub
+
+        ' 帳票の選択式に、渡されたパラメータの値 (数字はそのまま、他は文字列) を入れる
+        Private Function SelectionFilter(ByVal rpt As ReportDocument) As String
+            Dim f As String = rpt.RecordSelectionFormula
+            If f = "" OrElse m_parameters Is Nothing Then Return f
+            For Each p As ParameterField In m_parameters
+                For Each v As ParameterValue In p.CurrentValues
+                    Dim r As ParameterRangeValue = TryCast(v, ParameterRangeValue)
+                    If r Is Nothing Then Continue For
+                    f = f.Replace("{?" & p.ParameterFieldName & ".Start}", Literal(r.StartValue))
+                    f = f.Replace("{?" & p.ParameterFieldName & ".End}", Literal(r.EndValue))
+                Next
+            Next
+            Return f
+        End Function
+
+        Private Shared Function Literal(ByVal value As Object) As String
+            Dim s As String = Convert.ToString(value)
+            Dim d As Double
+            If Double.TryParse(s, Globalization.NumberStyles.Number, Globalization.CultureInfo.InvariantCulture, d) Then Return s
+            Return "'" & s.Replace("'", "''") & "'"
+        End Function
     End Class
 
 End Namespace

@@ -31,6 +31,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
                 Return m_source
             End Get
         End Property
+
+        ' 行の選択式: DataView.RowFilter の式。{?パラメータ名.Start} / {?パラメータ名.End} は渡された値に置き換わる
+        Public Property RecordSelectionFormula() As String = ""
     End Class
 
     Public Class ReportClass
@@ -141,12 +144,35 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class DataDefinition
         Private ReadOnly m_formulas As New FormulaFieldDefinitions()
+        Private ReadOnly m_parameters As New ParameterFieldDefinitions()
 
         Public ReadOnly Property FormulaFields() As FormulaFieldDefinitions
             Get
                 Return m_formulas
             End Get
         End Property
+
+        Public ReadOnly Property ParameterFields() As ParameterFieldDefinitions
+            Get
+                Return m_parameters
+            End Get
+        End Property
+    End Class
+
+    Public Class ParameterFieldDefinitions
+        Inherits Collections.ObjectModel.KeyedCollection(Of String, ParameterFieldDefinition)
+
+        Protected Overrides Function GetKeyForItem(ByVal item As ParameterFieldDefinition) As String
+            Return item.Name
+        End Function
+    End Class
+
+    Public Class ParameterFieldDefinition
+        Public Sub New(ByVal name As String)
+            Me.Name = name
+        End Sub
+
+        Public Property Name() As String
     End Class
 
     Public Class FormulaFieldDefinitions
