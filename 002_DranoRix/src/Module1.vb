@@ -31,7 +31,7 @@ Module Module1
         Dim Syamei As String        '車名
         Dim Touroku As String       '登録番号
         Dim Eg As String            'エンジン型式
-        Dim Kg As String            '車両重量
+        Dim Kg As Double            '車両重量
         Dim KataSitei As String     '型式指定番号
         Dim Ruibetu As String       '類別区分番号
         Dim YukoDay As Date         '有効期限
@@ -39,7 +39,7 @@ Module Module1
         Dim IroSyurui As String     '塗装種類
         Dim IroID As String         '塗装種類ID
         Dim Koukinou As String      '高機能塗装
-        Dim Km As String            '走行距離
+        Dim Km As Double            '走行距離
         Dim Bikou As String         '備考
         Dim NyuDay As Date          '入庫日
         Dim dat_Maka As String      '部品データ（メーカーファイル名）

@@ -357,7 +357,7 @@ Partial Public Class frmFile
                 DsFile_Name1.Clear()
                 'ScheOutDayが OutDayより大きくて、 ScheInDayがInDayより小さい
                 frmM.Ta_tblFileName.FillByScheInOutIn(DsFile_Name1.tbl_File, dtDay, thisLast)
-                iCnt = DsFileName1.tbl_File.Rows.Count
+                iCnt = DsFile_Name1.tbl_File.Rows.Count
 
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -373,7 +373,7 @@ Partial Public Class frmFile
                 DsFile_Name1.Clear()
                 'OutDayが ScheOutDayより大きい
                 frmM.Ta_tblFileName.FillByScheInOutOut(DsFile_Name1.tbl_File, dtDay, thisLast)
-                iCnt = DsFileName1.tbl_File.Rows.Count
+                iCnt = DsFile_Name1.tbl_File.Rows.Count
 
             Catch ex As Exception
                 MsgBox(ex.Message)

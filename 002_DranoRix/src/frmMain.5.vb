@@ -169,8 +169,7 @@ Partial Public Class frmMain
 		'*** 構造体の初期化 ***
 		g_Kokyaku = Nothing
 		g_Denpyo = Nothing
-		' Only element 7 of g_Hkazei is reset here.
-		g_Hkazei(7) = Nothing
+		ReDim g_Hkazei(7)
 		g_Nebiki = Nothing
 		g_PaintKs = Nothing
 		g_BampaPaint = Nothing
