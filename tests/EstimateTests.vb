@@ -1,0 +1,166 @@
+Imports System.IO
+Imports DranoRix
+Imports Xunit
+
+' 002 の見積: 新規作成・保存・名前を付けて保存・開く・スケジュール・ファイルの整理
+Public Class EstimateTests
+
+    Private ReadOnly m_dir As String = TestData.Folder002()
+    Private m As frmMain
+
+    ' 主画面から新規見積を作り、お客様と作業 1 行 (工賃 10,000・部品 5,000) を入れる
+    Private Function NewEstimate() As frmMitsumori
+        Dim mi As frmMitsumori = Nothing
+        Ui.Run(Sub()
+                   m = New frmMain
+                   m.Show()
+                   Ui.Activate(m)
+                   m.mnuNew.PerformClick()
+                   Ui.Pump()
+                   mi = CType(m.ActiveMdiChild, frmMitsumori)
+                   g_Kokyaku.Name = "山田太郎"
+                   g_Kokyaku.Touroku = "品川 500 あ 12-34"
+               End Sub)
+        TestData.Sqlite(Path.Combine(m_dir, "FilDN", "CP_NewFile.mdb"),
+                        "INSERT INTO Tbl_BKN_SS (Bno, BDPNo, BSBui, Bktin, Buhin) VALUES (1, '" & g_Denpyo.DNo & "', 'フロントバンパー', 10000, 5000);")
+        Ui.Run(Sub() mi.stGoukei())
+        Return mi
+    End Function
+
+    ' 見積のファイル メニューから保存する (名前を付けて保存のときは name)
+    Private Sub Save(ByVal mi As frmMitsumori, Optional ByVal name As String = Nothing, Optional ByVal messages As List(Of String) = Nothing)
+        Ui.Run(Sub()
+                   Ui.WhenShown(Of frmFile)(Sub(f)
+                                                ' 保存は確認してから (名前を付けて保存は確認なし)
+                                                If name Is Nothing Then
+                                                    Ui.AnswerMessage(If(messages, New List(Of String)), DialogResult.Yes)
+                                                Else
+                                                    f.TextBox1.Text = name
+                                                End If
+                                                f.Button4.PerformClick()
+                                            End Sub)
+                   If name Is Nothing Then mi.mnuMSave.PerformClick() Else mi.mnuMNameSave.PerformClick()
+               End Sub)
+    End Sub
+
+    Private Function Files() As String
+        Return TestData.Sqlite(Path.Combine(m_dir, "FilDN", "FileName.mdb"), "SELECT FileName || '|' || FileGoukei FROM tbl_File ORDER BY FileNo;")
+    End Function
+
+    <Fact>
+    Public Sub NewEstimateGetsItsNumberRatesAndTotals()
+        Dim mi As frmMitsumori = NewEstimate()
+        Assert.Matches("^[0-9]{10}$", g_Denpyo.DNo)
+        Assert.Equal(8000, g_Denpyo.RRate)
+        Assert.Equal(8000, g_Denpyo.PRate)
+        Assert.Equal(15000, g_Denpyo.SSum)
+        Assert.Equal(1500, g_Denpyo.SZeiGaku)
+        Assert.Equal(16500, g_Denpyo.GSum)
+        Assert.Equal("16,500", Ui.Get(Function() mi.lblGSum.Text))
+
+        ' 値引き (工賃 10%) と預り金で計算し直す
+        Ui.Run(Sub()
+                   mi.txtKotinRitu.Text = "10"
+                   mi.txtAzukari.Text = "6000"
+               End Sub)
+        Assert.Equal(1000, g_Denpyo.KNebiki)
+        Assert.Equal(14000, g_Denpyo.NebikiGSum)
+        Assert.Equal(15400, g_Denpyo.ZKomiSum)
+        Assert.Equal(9400, g_Denpyo.GSum)
+        Ui.Run(Sub() m.Dispose())
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheFileAndItsRow()
+        Dim mi As frmMitsumori = NewEstimate()
+        Dim messages As New List(Of String)
+        Save(mi, messages:=messages)
+        Assert.Equal({"新規作成ファイルを保存しますか？"}, messages)
+        Dim saved As String = Path.Combine(m_dir, "MitsumoriDN", "山田太郎_" & g_Denpyo.DNo & ".mdb")
+        Assert.True(File.Exists(saved))
+        Assert.Equal("山田太郎_" & g_Denpyo.DNo & ".mdb|16,500", Files())
+        Assert.Equal("16500|山田太郎", TestData.Sqlite(saved, "SELECT Gsum FROM DP; SELECT Namae FROM tbl_KJ;").Replace(vbLf, "|"))
+        Assert.False(m_blnNew)
+        Ui.Run(Sub() m.Dispose())
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsAddsAFileUnderTheNewNameAndRefusesAnExistingOne()
+        Dim mi As frmMitsumori = NewEstimate()
+        Save(mi)
+        Save(mi, "別見積")
+        Assert.True(File.Exists(Path.Combine(m_dir, "MitsumoriDN", "別見積.mdb")))
+        Assert.Equal("山田太郎_" & g_Denpyo.DNo & ".mdb|16,500" & vbLf & "別見積.mdb|16,500", Files())
+
+        ' 同じ名前がある: 保存せず、ダイアログに名前を入れ直させる
+        Dim messages As New List(Of String)
+        Ui.Run(Sub()
+                   Ui.WhenShown(Of frmFile)(Sub(f)
+                                                f.TextBox1.Text = "別見積"
+                                                Ui.AnswerMessage(messages)
+                                                f.Button4.PerformClick()
+                                                Assert.True(f.Visible)
+                                                f.Button3.PerformClick()
+                                            End Sub)
+                   mi.mnuMNameSave.PerformClick()
+               End Sub)
+        Assert.Equal({"同じ名前のファイルが有ります。" & vbCrLf & "もう一度ファイル名を入力してください。"}, messages)
+        Assert.Equal(2, Files().Split(CChar(vbLf)).Length)
+        Ui.Run(Sub() m.Dispose())
+    End Sub
+
+    <Fact>
+    Public Sub OpenFromTheListBringsTheSameFiguresBack()
+        Dim mi As frmMitsumori = NewEstimate()
+        Dim dno As String = g_Denpyo.DNo
+        Save(mi)
+        Ui.Run(Sub()
+                   mi.mnuMClose.PerformClick()
+                   g_Denpyo = Nothing
+                   g_Kokyaku = Nothing
+                   Ui.WhenShown(Of frmFile)(Sub(f)
+                                                f.ListBox1.SelectedIndex = 0
+                                                f.Button1.PerformClick()
+                                            End Sub)
+                   m.mnuFileOpen.PerformClick()
+                   Ui.Pump()
+                   mi = CType(m.ActiveMdiChild, frmMitsumori)
+                   Assert.Equal(dno, mi.lblDNo.Text)
+                   Assert.Equal("山田太郎", mi.lblKName.Text)
+                   Assert.Equal("16,500", mi.lblGSum.Text)
+                   m.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ScheduleTabListsTheEstimateInItsMonth()
+        Save(NewEstimate())
+        Ui.Run(Sub()
+                   Dim f As New frmFile
+                   f.Show()
+                   f.TB1.SelectedIndex = 1
+                   Ui.Pump()
+                   Assert.Equal("山田太郎", f.dgv1.Item(0, 1).Value)
+                   f.Close()
+                   m.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileCleanupDeletesTheFileAndItsRow()
+        Save(NewEstimate())
+        Dim saved As String = Path.Combine(m_dir, "MitsumoriDN", "山田太郎_" & g_Denpyo.DNo & ".mdb")
+        Ui.Run(Sub()
+                   Ui.WhenShown(Of frmFileDel)(Sub(f)
+                                                   f.lstFileName.SelectedIndex = 0
+                                                   f.Button1.PerformClick()
+                                                   f.Close()
+                                               End Sub)
+                   m.mnuFileDel.PerformClick()
+                   m.Dispose()
+               End Sub)
+        Assert.False(File.Exists(saved))
+        Assert.Equal("", Files())
+    End Sub
+
+End Class
