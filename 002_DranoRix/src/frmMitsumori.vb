@@ -408,7 +408,6 @@ Public Class frmMitsumori
         End With
         Dim frmMPrev As New frmMPrev
         frmMPrev.MdiParent = frmM
-        frmMPrev.WindowState = FormWindowState.Maximized
         frmMPrev.Show()
     End Sub
 
