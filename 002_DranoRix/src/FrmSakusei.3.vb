@@ -75,6 +75,7 @@ Partial Public Class frmSakusei
             conString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + _Dname + ";" + "Extended Properties=" + """text;HDR=No;FMT=Delimited""" + ""
             ' The Jet text driver treats the folder as the database and the file as a table.
             ' HDR=No means the first line is read as data, not as headers.
+            con = New OleDb.OleDbConnection
             con.ConnectionString = conString
 
             'データベースに接続する命令文
@@ -84,6 +85,7 @@ Partial Public Class frmSakusei
             da = New OleDb.OleDbDataAdapter(commText, con)
 
             '【3】データテーブルへの取り込み
+            dt = New DataTable
             da.Fill(dt)
 
             '   *** First, Check the csv file's number of rows
@@ -104,6 +106,7 @@ Partial Public Class frmSakusei
 
                 Case Else
                     MsgBox("インポート　エラー　-frmSAKSEI_2636-")
+                    Exit Sub
             End Select
 
             For k As Integer = 0 To totalRcount - 1
@@ -136,7 +139,7 @@ Partial Public Class frmSakusei
 
                             Try
                                 imbZm = CStr(dt.Rows(k).Item(Knns))
-                                imbZm = Regex.Replace(imbZm, ".*[＼uff61-＼uff9f].*", AddressOf ReplaceCC)
+                                imbZm = Regex.Replace(imbZm, ".*[\uff61-\uff9f].*", AddressOf ReplaceCC)
                                 pDSRow.Item("BSBui") = imbZm
 
                             Catch ex As Exception
@@ -163,7 +166,7 @@ Partial Public Class frmSakusei
                         Case "部品"
                             Try
                                 imbZm = CStr(dt.Rows(k).Item(Knns))
-                                imbZm = Regex.Replace(imbZm, ".*[＼uff61-＼uff9f].*", AddressOf ReplaceCC)
+                                imbZm = Regex.Replace(imbZm, ".*[\uff61-\uff9f].*", AddressOf ReplaceCC)
                                 pDSRow.Item("BSBui") = imbZm
 
                             Catch ex As Exception
@@ -272,6 +275,7 @@ Partial Public Class frmSakusei
 
             Next
 
+            DtSort(g_Denpyo.BSort)
             clk()
 
             'Close objects

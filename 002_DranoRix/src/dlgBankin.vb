@@ -164,7 +164,7 @@ Public Class dlgBankin
 
         If IsNumeric(mBankinsisu) Then
             Dim gk As New classCalculation.GoukeiKeisan
-            Dim c As Integer = g_Denpyo.PRate
+            Dim c As Integer = g_Denpyo.RRate
             Dim d As Short = g_Denpyo.fRound
             mBankinKoutin = gk.koutin(mBankinsisu, c, g_Denpyo.fKeta, d)
             gk = Nothing

@@ -452,6 +452,8 @@ Partial Public Class frmSakusei
     ''' </summary>
     Private Sub DtSort(ByVal flg As Boolean)
         Const s As Boolean = True
+        '一度外してから結び直し、空の表に足した最初の行もグリッドに出す（Mono の DataGrid）
+        DG2.SetDataBinding(Nothing, "")
         Select Case flg
             Case False
                 DsBankin1.Tbl_BKN_SS.DefaultView.Sort = "BBNo_A,BBNo_B"

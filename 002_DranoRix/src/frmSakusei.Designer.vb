@@ -235,7 +235,6 @@ Partial Class frmSakusei
         'lstBunrui
         '
         Me.lstBunrui.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lstBunrui.ItemHeight = 16
         Me.lstBunrui.Location = New System.Drawing.Point(6, 57)
         Me.lstBunrui.Name = "lstBunrui"
         Me.lstBunrui.Size = New System.Drawing.Size(180, 148)
@@ -253,7 +252,6 @@ Partial Class frmSakusei
         'lstKubn
         '
         Me.lstKubn.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lstKubn.ItemHeight = 16
         Me.lstKubn.Location = New System.Drawing.Point(6, 231)
         Me.lstKubn.Name = "lstKubn"
         Me.lstKubn.Size = New System.Drawing.Size(180, 148)
@@ -273,7 +271,6 @@ Partial Class frmSakusei
         Me.lstBuhin.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.lstBuhin.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lstBuhin.ItemHeight = 16
         Me.lstBuhin.Location = New System.Drawing.Point(6, 405)
         Me.lstBuhin.Name = "lstBuhin"
         Me.lstBuhin.Size = New System.Drawing.Size(180, 324)
@@ -358,7 +355,6 @@ Partial Class frmSakusei
         Me.ListBox1.DataSource = Me.DsBI1.M_BI
         Me.ListBox1.DisplayMember = "bui"
         Me.ListBox1.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ListBox1.ItemHeight = 16
         Me.ListBox1.Location = New System.Drawing.Point(195, 105)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(120, 68)
@@ -379,7 +375,6 @@ Partial Class frmSakusei
         Me.ListBox2.DataSource = Me.DsSgy1.M_Sagyo
         Me.ListBox2.DisplayMember = "Sagyo"
         Me.ListBox2.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.ListBox2.ItemHeight = 16
         Me.ListBox2.Location = New System.Drawing.Point(321, 105)
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(120, 68)

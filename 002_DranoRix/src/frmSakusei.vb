@@ -14,8 +14,8 @@ Partial Public Class frmSakusei
     Private oDaKubn As OleDbDataAdapter
     Private oDaBuhin As OleDbDataAdapter
     Private DsBunrui As DataSet
-    Private DsKubun As DataSet
-    Private DsBuhin As DataSet
+    Private DsKubun As New DataSet   '未選択のまま閉じても Closed で使える
+    Private DsBuhin As New DataSet
     Private sTBL As String
     Private cmd1 As OleDbCommand
     Private cmd2 As OleDbCommand
@@ -98,8 +98,14 @@ Partial Public Class frmSakusei
             Me.Close()
         End If
         Me.Cursor = Cursors.WaitCursor
+        frmM = Me.MdiParent
         frmM.mnuSakusei.Visible = False
         i = 0
+        '部品データ：メーカーファイルのフォルダーと車種テーブル名
+        m_sDBF = m_strAppPath & "\DataDN"
+        sTBL = g_Kokyaku.dat_Syasyu
+        'CSV取込行の部品番号（西暦年＋連番）
+        iX = Today.Year * 100
         Dim MDBS As String
         ' The database is a file named after g_Kokyaku.dat_Maka in folder m_sDBF, e.g. folder
         ' "D:\db" and value "A" give "D:\db\A.mdb".
