@@ -169,7 +169,6 @@ Partial Class frmSakusei
         '
         'mnuBankinsisu
         '
-        Me.mnuBankinsisu.Enabled = False
         Me.mnuBankinsisu.Index = 0
         Me.mnuBankinsisu.Text = "板金指数"
         '
@@ -268,8 +267,6 @@ Partial Class frmSakusei
         '
         'lstBuhin
         '
-        Me.lstBuhin.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-                    Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.lstBuhin.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lstBuhin.Location = New System.Drawing.Point(6, 405)
         Me.lstBuhin.Name = "lstBuhin"
@@ -623,9 +620,6 @@ Partial Class frmSakusei
         '
         'pnlB
         '
-        Me.pnlB.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
-                    Or System.Windows.Forms.AnchorStyles.Left) _
-                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.pnlB.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlB.Controls.Add(Me.DG2)
         Me.pnlB.Controls.Add(Me.Label105)
