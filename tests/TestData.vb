@@ -38,8 +38,10 @@ Public Module TestData
         psi.RedirectStandardInput = True
         psi.RedirectStandardOutput = True
         psi.RedirectStandardError = True
+        psi.StandardOutputEncoding = Text.Encoding.UTF8
         Using p As Process = Process.Start(psi)
-            p.StandardInput.Write(sql)
+            Dim bytes As Byte() = Text.Encoding.UTF8.GetBytes(sql)
+            p.StandardInput.BaseStream.Write(bytes, 0, bytes.Length)
             p.StandardInput.Close()
             Dim out As String = p.StandardOutput.ReadToEnd()
             Dim err As String = p.StandardError.ReadToEnd()

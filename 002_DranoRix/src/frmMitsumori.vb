@@ -55,6 +55,11 @@ Public Class frmMitsumori
 
     '*** 作業画面から戻ったときも合計を計算し直す ***
     Private Sub frmMitsumori_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        If frmM Is Nothing Then
+            Exit Sub
+        End If
+        '見積を開いている間は作成メニューを出す（顧客データ・作業画面が閉じるときに隠す）
+        frmM.mnuSakusei.Visible = True
         dspKokyaku()
         stGoukei()
     End Sub
