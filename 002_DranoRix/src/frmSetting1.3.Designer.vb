@@ -1581,12 +1581,11 @@ Partial Public Class frmSetting1
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 12)
         Me.BackColor = System.Drawing.SystemColors.Control
         Me.ClientSize = New System.Drawing.Size(660, 420)
-        Me.ControlBox = False
+        Me.ControlBox = True
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.Button1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
-        Me.MaximumSize = New System.Drawing.Size(756, 447)
         Me.MinimizeBox = False
         Me.Name = "frmSetting1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
