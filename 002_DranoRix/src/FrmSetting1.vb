@@ -171,9 +171,11 @@ Partial Public Class frmSetting1
         Next i
 
         If flg1 = False Then
-            ' Needs at least one row: the new number is the last row's KesyoNo plus one, e.g. 12
-            ' becomes 13, so the last row must hold the highest number.
-            kensu = Dskeisyou1.M_TKesyo.Rows(myc - 1).Item("KesyoNo")
+            ' The new number is the last row's KesyoNo plus one, e.g. 12 becomes 13, so the last row
+            ' must hold the highest number; an empty list starts at 1.
+            If myc > 0 Then
+                kensu = Dskeisyou1.M_TKesyo.Rows(myc - 1).Item("KesyoNo")
+            End If
             NewDr = Dskeisyou1.M_TKesyo.NewRow()
             NewDr.Item("KesyoNo") = kensu + 1
             NewDr.Item("Kesyo") = TextBox1.Text.Trim()
@@ -308,9 +310,10 @@ Partial Public Class frmSetting1
         Next i
 
         If flg1 = False Then
-            ' Same numbering as the honorific list: last row's TitleNo plus one, at least one row
-            ' required.
-            kensu = DsTitle1.M_TTitle.Rows(myc - 1).Item("TitleNo")
+            ' Same numbering as the honorific list: last row's TitleNo plus one, 1 for an empty list.
+            If myc > 0 Then
+                kensu = DsTitle1.M_TTitle.Rows(myc - 1).Item("TitleNo")
+            End If
             NewDr = DsTitle1.M_TTitle.NewRow()
             NewDr.Item("TitleNo") = kensu + 1
             NewDr.Item("表題") = TextBox2.Text.Trim()
@@ -368,9 +371,9 @@ Partial Public Class frmSetting1
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         Dim str1 As String
 
-        ' Spaces are removed from the tab caption, so each Case label must match the caption
-        ' without them.
-        str1 = TabControl1.SelectedTab.Text.Replace(" ", "")
+        ' Spaces, full-width ones too, are removed from the tab caption, so each Case label must
+        ' match the caption without them.
+        str1 = TabControl1.SelectedTab.Text.Replace(" ", "").Replace("　", "")
         Me.Cursor = Cursors.WaitCursor
 
         Select Case str1.Trim
@@ -433,11 +436,11 @@ Partial Public Class frmSetting1
 
             Case "郵便番号"
                 Try
-                    ' Values other than 0 or 1 leave the checkbox as it was.
+                    ' The flag is saved as CShort(True) = -1; other values leave the checkbox as it was.
                     Select Case g_flgTDFKen
                         Case 0
                             chkTDFKen.Checked = False
-                        Case 1
+                        Case -1
                             chkTDFKen.Checked = True
                     End Select
                 Catch ex As Exception
@@ -546,7 +549,7 @@ Partial Public Class frmSetting1
         Catch ex As Exception
         End Try
         Try
-            DsHZei1.HikazeiDB.Rows(li).Item("kingaku") = TextBox5.Text
+            DsHZei1.HikazeiDB.Rows(li).Item("kingaku") = CLng(TextBox5.Text)
         Catch ex As Exception
         End Try
         frmM.oleDaHZei.Update(DsHZei1)
@@ -581,13 +584,14 @@ Partial Public Class frmSetting1
         Next i
 
         If flg1 = False Then
-            ' New HZNo is the last row's number plus one, e.g. 7 becomes 8; at least one row is
-            ' required.
-            kensu = DsHZei1.HikazeiDB.Rows(myc - 1).Item("HZNo")
+            ' New HZNo is the last row's number plus one, e.g. 7 becomes 8; an empty list starts at 1.
+            If myc > 0 Then
+                kensu = DsHZei1.HikazeiDB.Rows(myc - 1).Item("HZNo")
+            End If
             NewDr = DsHZei1.HikazeiDB.NewRow()
             NewDr.Item("HZNo") = kensu + 1
             NewDr.Item("Koumoku") = TextBox4.Text.Trim()
-            NewDr.Item("kingaku") = TextBox5.Text.Trim()
+            NewDr.Item("kingaku") = Val(TextBox5.Text.Replace(",", ""))
 
             DsHZei1.HikazeiDB.Rows.Add(NewDr)
 

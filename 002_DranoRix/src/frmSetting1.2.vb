@@ -42,7 +42,7 @@ Partial Public Class frmSetting1
         End If
         Me.Cursor = Cursors.WaitCursor
         Dim i As Integer      'ループカウンタ
-        For i = 1 To maxLNo - 1
+        For i = 0 To maxLNo - 1
             Try
                 If Me.TextBox6.Text = CStr(DsMaker1.M_TMaker.Rows(i).Item("メーカー")) Then
                     OverlapLabel = True 'かぶった
@@ -524,7 +524,9 @@ Partial Public Class frmSetting1
                 nn = Me.DsHiyou1.tblHiyou.Count - 1
             Catch ex As Exception
             End Try
-            nnNum = CLng(Me.DsHiyou1.tblHiyou.Rows(nn).Item("Num"))
+            If nn >= 0 Then
+                nnNum = CLng(Me.DsHiyou1.tblHiyou.Rows(nn).Item("Num"))
+            End If
 
             addrow = Me.DsHiyou1.tblHiyou.NewRow
             addrow.Item("Knum") = kubun
@@ -566,6 +568,10 @@ Partial Public Class frmSetting1
     End Sub
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        If Me.TextBox10.Text = Nothing Then
+            Beep()
+            Exit Sub
+        End If
         Me.Label11.Text = newHiyou().ToString
         Call Me.loadHiyou()
         TextBox10.Text = Nothing
@@ -613,6 +619,10 @@ Partial Public Class frmSetting1
                 End If
             Next
 
+            If i < 0 Then
+                Beep()
+                Exit Sub
+            End If
             Me.DsHiyou1.tblHiyou.Rows(i).Delete()
 
             Dim c As Integer = frmM.oleDaHiyou.Update(Me.DsHiyou1)
@@ -659,6 +669,10 @@ Partial Public Class frmSetting1
                 End If
             Next
 
+            If i < 0 Then
+                Beep()
+                Exit Sub
+            End If
             DsHiyou1.tblHiyou.Rows(i).Item("部品名") = TextBox10.Text.Trim
             DsHiyou1.tblHiyou.Rows(i).EndEdit()
             Dim c As Integer = frmM.oleDaHiyou.Update(Me.DsHiyou1)
