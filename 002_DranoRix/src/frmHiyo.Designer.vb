@@ -50,7 +50,6 @@ Partial Class frmHiyo
         'lstHiyoDP
         '
         Me.lstHiyoDP.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lstHiyoDP.ItemHeight = 15
         Me.lstHiyoDP.Location = New System.Drawing.Point(15, 35)
         Me.lstHiyoDP.Name = "lstHiyoDP"
         Me.lstHiyoDP.Size = New System.Drawing.Size(330, 244)
@@ -108,7 +107,6 @@ Partial Class frmHiyo
         'lstHiyou
         '
         Me.lstHiyou.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lstHiyou.ItemHeight = 15
         Me.lstHiyou.Location = New System.Drawing.Point(360, 70)
         Me.lstHiyou.Name = "lstHiyou"
         Me.lstHiyou.Size = New System.Drawing.Size(245, 154)
