@@ -39,12 +39,8 @@ Public Class SettingsTests
         m.mnuKeisyo.PerformClick()
     End Sub
 
-    ' 新規見積 (見積番号は見積画面が決めるまでここで決める)
+    ' 新規見積 (見積番号は決まった値にする)
     Private Sub NewEstimate(ByVal m As frmMain)
-        ' MONO_IOMAP なしでは shoNewFile の File.Copy (\ のパス) が何もしないので、雛形はここで写す
-        If Not File.Exists(m_dir & "\FilDN\NewFile.mdb") Then
-            File.Copy(Path.Combine(m_dir, "FilDN/NewFile.mdb"), Path.Combine(m_dir, "FilDN/CP_NewFile.mdb"))
-        End If
         m.mnuNew.PerformClick()
         g_Denpyo.DNo = "2501011200"
         Ui.Activate(m)
