@@ -234,7 +234,7 @@ Public Class dlgKDInp
                                 Dim intPos As Integer
                                 intPos = InStrRev(strNyuDeta, "/")
                                 strNyuDeta = strNyuDeta.Substring(0, intPos)
-                                strNyuDeta = String.Format("yyyy/MM/01")
+                                strNyuDeta = String.Format("{0}01", strNyuDeta)
                                 Sy = g_DFormat(strNyuDeta)
                         End Select
                         ' The last three characters are dropped, so a value formatted as

@@ -762,6 +762,11 @@ Partial Public Class frmKokyaku
                 cboSyokuyu.DataSource = DsPSyurui1.Tables("M_TPSyurui")
                 cboSyokuyu.DisplayMember = "塗装種類"
                 cboSyokuyu.ValueMember = "塗装種類"
+
+                ' 読み直した一覧の先頭を選ぶ (Mono の ComboBox は読み直すと未選択のまま)
+                cboDatMaka.SelectedIndex = 0
+                cboDatSyasyu.SelectedIndex = 0
+                cboSyasyu.SelectedIndex = 0
             Catch Ers
             End Try
         End With
@@ -811,7 +816,7 @@ Partial Public Class frmKokyaku
     ''' Adds a customer with the next free KNo and writes it to the database straight away through
     ''' frmM's adapter.
     ''' </summary>
-    Private Sub newKokyakuData()
+    Private Function newKokyakuData() As Boolean
 
         Dim str As String = Nothing
 
@@ -826,7 +831,7 @@ Partial Public Class frmKokyaku
         If txtName.Text = Nothing And txtKName.Text = Nothing Then
             str = "個人名と会社名が入力されておりません。"
             MsgBox(str, MsgBoxStyle.OkOnly, "入力エラー")
-            Exit Sub
+            Exit Function
         End If
 
         Dim rw As DataRow
@@ -885,11 +890,12 @@ Partial Public Class frmKokyaku
             DsKokyaku1.Kokyaku_Jyouhou.Rows.Add(rw)
             frmM.oleDaKokyaku.Update(DsKokyaku1, "Kokyaku_Jyouhou")
             vis_Kokyaku(1)
+            newKokyakuData = True
         Catch Ers
             MsgBox(Ers.Message)
         End Try
 
-    End Sub
+    End Function
 
 
 #End Region

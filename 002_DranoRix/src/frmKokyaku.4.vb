@@ -65,7 +65,7 @@ Partial Public Class frmKokyaku
                 newRw("KNo") = CInt(lblKNo.Text.Trim())
             End If
 
-            newRw("Syonendo") = g_Kokyaku.Syonendo
+            If txtSyonen.Text <> Nothing Then newRw("Syonendo") = g_Kokyaku.Syonendo
             newRw("Katasiki") = txtBodyKNo.Text.Trim
             newRw("SyataiNo") = txtBodyNo.Text.Trim
             newRw("Meka") = txtMakar.Text.Trim
@@ -87,7 +87,7 @@ Partial Public Class frmKokyaku
 
             newRw("IroNo") = txtIro.Text.Trim
             newRw("IroSyurui") = cboSyokuyu.Text
-            newRw("Koukinou") = cboKokino.SelectedText
+            newRw("Koukinou") = cboKokino.Text
             newRw("Bikou") = txtSMemo.Text.Trim
             newRw("NyuDay") = Now()
             If txtKm.Text = Nothing Then
@@ -220,6 +220,8 @@ Partial Public Class frmKokyaku
             ' EndEdit commits the pending edit before the adapter reads the row states.
             DsKokyaku1.Kokyaku_Jyouhou(m_KIdx).EndEdit()
             frmM.oleDaKokyaku.Update(DsKokyaku1, "Kokyaku_Jyouhou")
+            ' 追加した行を編集したときも表示ラベルを更新する
+            CType(BindingContext(DsKokyaku1, "Kokyaku_Jyouhou"), CurrencyManager).Refresh()
 
             vis_Kokyaku(1)
             Panel3.Enabled = False
@@ -300,7 +302,7 @@ Partial Public Class frmKokyaku
 
             End If
             If txtKataSitei.Text <> Nothing Then
-                g_Kokyaku.Katasiki = txtKataSitei.Text
+                g_Kokyaku.KataSitei = txtKataSitei.Text
                 DsSyaryou1.Kokyaku_Syaryou.Rows(m_SIdx).Item("KataSitei") = txtKataSitei.Text
             Else
                 DsSyaryou1.Kokyaku_Syaryou.Rows(m_SIdx).Item("KataSitei") = System.DBNull.Value
@@ -369,6 +371,7 @@ Partial Public Class frmKokyaku
 
             DsSyaryou1.Kokyaku_Syaryou.Rows(m_SIdx).EndEdit()
             frmM.oleDaSyaryou.Update(DsSyaryou1, "Kokyaku_Syaryou")
+            CType(BindingContext(DsSyaryou1, "Kokyaku_Syaryou"), CurrencyManager).Refresh()
 
 
 
@@ -468,8 +471,7 @@ Partial Public Class frmKokyaku
                     Case DialogResult.Yes
                         ' This runs before newCarData, which in mode 1 takes the customer number
                         ' from m_KNo.
-                        newKokyakuData()
-                        newCarData()
+                        If newKokyakuData() Then newCarData()
 
                         If m_KubunFlg = True Then
                             rdoKaisyaN.Checked = True

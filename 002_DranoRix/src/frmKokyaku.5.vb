@@ -402,13 +402,13 @@ Partial Public Class frmKokyaku
         End If
         '入庫車種
         If DsSyaryou1.Kokyaku_Syaryou.Rows(j).Item("dat_Syasyu") Is System.DBNull.Value Then
-            cboDatSyasyu.SelectedItem = 0
+            cboDatSyasyu.SelectedIndex = 0
         Else
             Dim s As String
             Dim i1, i2 As Integer
 
             g_Kokyaku.dat_Syasyu = DsSyaryou1.Kokyaku_Syaryou.Rows(j).Item("dat_Syasyu")
-            i1 = DsSyasyu1.M_Syasyu.Count
+            i1 = DsCarSyurui1.M_TCarType.Count
             s = vbNullString
             ' Each step changes SelectedIndex and so raises the combo's selection events. With no
             ' match, the loop ends with the last item selected.

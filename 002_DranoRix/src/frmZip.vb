@@ -76,9 +76,9 @@ Public Class frmZip
       Dim cnt As Integer = 0
       Cursor = Cursors.WaitCursor
       clr()
-      If txtP1.Text IsNot Nothing Then
+      If txtP1.Text <> Nothing Then
          Zip1 = txtP1.Text.Trim
-         If txtP2.Text IsNot Nothing Then
+         If txtP2.Text <> Nothing Then
             Zip1 = Zip1 & txtP2.Text.Trim
             lblP.Text = Zip1
          Else
@@ -89,6 +89,7 @@ Public Class frmZip
       End If
       If chkKana = True Then
          Beep()
+         Cursor = Cursors.Default
          Exit Sub
       End If
       DsZipMain1.Clear()
