@@ -220,7 +220,7 @@ Partial Public Class frmKokyaku
             ' EndEdit commits the pending edit before the adapter reads the row states.
             DsKokyaku1.Kokyaku_Jyouhou(m_KIdx).EndEdit()
             frmM.oleDaKokyaku.Update(DsKokyaku1, "Kokyaku_Jyouhou")
-            ' 追加した行を編集したときも表示ラベルを更新する
+            ' 表示ラベルを編集後の値にする (Mono では、追加した行を編集すると古い値のまま)
             CType(BindingContext(DsKokyaku1, "Kokyaku_Jyouhou"), CurrencyManager).Refresh()
 
             vis_Kokyaku(1)
