@@ -220,8 +220,6 @@ Public Class CustomerTests
                    Ui.Activate(m)
                    Assert.True(m.mnuKDInp.Enabled)
                    Ui.WhenShown(Of dlgKDInp)(Sub(d)
-                                                 ' 作業用のコピーの置き場所 (コードの \ 区切りのパスがファイル操作で通るのは MONO_IOMAP=all で起動したときだけ)
-                                                 GetType(dlgKDInp).GetField("m_sTmp", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(d, Path.GetFullPath("Tmp/KokyakuDB_C.mdb"))
                                                  d.txt1.Text = old
                                                  d.btnExc.PerformClick()
                                              End Sub)
