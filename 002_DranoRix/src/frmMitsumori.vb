@@ -50,16 +50,22 @@ Public Class frmMitsumori
 
         dspDenpyo()
         blnSet = False
+        AddHandler frmM.MdiChildActivate, AddressOf frmM_MdiChildActivate
         Me.Cursor = Cursors.Default
     End Sub
 
-    '*** 作業画面から戻ったときも合計を計算し直す ***
-    Private Sub frmMitsumori_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        If frmM Is Nothing Then
+    '*** 作業画面・顧客データから戻ったときも合計を計算し直す（この画面が前面になったとき） ***
+    Private Sub frmM_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs)
+        If frmM.ActiveMdiChild IsNot Me Then
             Exit Sub
         End If
         '見積を開いている間は作成メニューを出す（顧客データ・作業画面が閉じるときに隠す）
-        frmM.mnuSakusei.Visible = True
+        If frmM.mnuSakusei.Visible = False Then
+            frmM.mnuSakusei.Visible = True
+            ' Mono はメニューを組み合わせ直さないので、この画面のメニューを付け直す
+            Me.Menu = Nothing
+            Me.Menu = mnuMitsumori
+        End If
         dspKokyaku()
         stGoukei()
     End Sub
@@ -424,6 +430,7 @@ Public Class frmMitsumori
     Private Sub frmMitsumori_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         'メニューを元に戻す
         If frmM IsNot Nothing Then
+            RemoveHandler frmM.MdiChildActivate, AddressOf frmM_MdiChildActivate
             frmM.mnuF.Visible = True
             frmM.mnuSet.Visible = True
             frmM.mnuSakusei.Visible = False
