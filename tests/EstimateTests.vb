@@ -71,6 +71,26 @@ Public Class EstimateTests
     End Sub
 
     <Fact>
+    Public Sub TotalsFollowWhenAWorkScreenCloses()
+        Dim mi As frmMitsumori = NewEstimate()
+        Ui.Run(Sub()
+                   m.mnuHiyouKoumoku.PerformClick()
+                   Ui.Pump()
+                   Dim w As Form = m.ActiveMdiChild
+                   Assert.IsType(Of frmHiyo)(w)
+                   ' 作業画面が見積に行を書いてから閉じる
+                   TestData.Sqlite(Path.Combine(m_dir, "FilDN", "CP_NewFile.mdb"), "INSERT INTO tbl_Hiyou (HiNo, HiDPNo, HiyoKomoku, HiyoKingaku) VALUES ('1', '" & g_Denpyo.DNo & "', '検査手数料', 2000);")
+                   w.Close()
+                   Ui.Pump()
+                   Assert.Same(mi, m.ActiveMdiChild)
+                   Assert.Equal("2,000", mi.lblHiyouSum.Text)
+                   Assert.Equal("18,700", mi.lblGSum.Text)
+                   Assert.True(m.mnuSakusei.Visible)
+                   m.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTheFileAndItsRow()
         Dim mi As frmMitsumori = NewEstimate()
         Dim messages As New List(Of String)
