@@ -12,6 +12,7 @@ Namespace CrystalDecisions.Windows.Forms
     Public Class CrystalReportViewer
         Inherits UserControl
 
+        Private Const WIDE As Integer = 40
         Private ReadOnly m_text As New TextBox()
         Private m_source As Object
         Private m_parameters As ParameterFields
@@ -101,6 +102,17 @@ Namespace CrystalDecisions.Windows.Forms
                     End If
                     sb.AppendLine()
                     sb.AppendLine("[データ] " & t.TableName & " (" & rows.Length & " 行)")
+                    If t.Columns.Count > WIDE Then
+                        ' 列の多い表は 1 行ずつ「列名 = 値」で（空の値は省く）
+                        For i As Integer = 0 To rows.Length - 1
+                            sb.AppendLine("--- " & (i + 1) & " ---")
+                            For Each c As DataColumn In t.Columns
+                                Dim v As String = Convert.ToString(rows(i)(c))
+                                If v <> "" Then sb.AppendLine(c.ColumnName & " = " & v)
+                            Next
+                        Next
+                        Continue For
+                    End If
                     Dim names As New List(Of String)
                     For Each c As DataColumn In t.Columns
                         names.Add(c.ColumnName)
