@@ -109,8 +109,13 @@ Partial Public Class frmPaintMain
             Me.DsZairyoWarimasi1.Clear()
             .oleDaZairyoWarimasi.Fill(Me.DsZairyoWarimasi1)
         End With
+        '材料費係数を先に求め、基礎加算金額の材料費に使う
+        Call srcPZairyo(g_Kokyaku.IroSyurui)
         ' Set Kubun
         cboToryo.SelectedIndex = 0
+        cboBI.SelectedIndex = 0
+        cboKubun.SelectedIndex = 0
+        cboHani.SelectedIndex = 0
         Dim Syasyu As String
         With g_Kokyaku
             If .sD_Syasyu = Nothing Then
@@ -141,7 +146,6 @@ Partial Public Class frmPaintMain
         Call CtlTeiinpei(2, False)
         Call Ctl2S(2, False)
 
-        Call srcPZairyo(g_Kokyaku.IroSyurui)
         Me.DsPaint1.Clear()
         frmM.oleDaPaint.Fill(Me.DsPaint1)
         ' The default view shows the grid rows in ascending PID order.

@@ -77,6 +77,8 @@ Partial Public Class frmPaintMain
                     ' grid column 8.
                     .Sort = "PID ASC"
                 End With
+                '一旦外してからつなぎ直し、グリッドの行を作り直す
+                DG2.SetDataBinding(Nothing, "")
                 DG2.SetDataBinding(DsPaint1.tbl_PaintSS.DefaultView, "")
 
             Catch ex As System.Exception
@@ -104,7 +106,7 @@ Partial Public Class frmPaintMain
         Dim lngPKin As Long
         Dim cnt As Integer
         lngPKin = 0
-        cnt = DG2.VisibleRowCount
+        cnt = DsPaint1.tbl_PaintSS.DefaultView.Count
         If cnt <= 0 Then
             lngPKin = 0
         Else
@@ -205,7 +207,7 @@ Partial Public Class frmPaintMain
         lngGoukei = 0
         lngPK = 0
         lngKaidan = 0
-        GCnt = DG2.VisibleRowCount
+        GCnt = DsPaint1.tbl_PaintSS.DefaultView.Count
         'データグリッドの部分(梯子[7])の計
         If GCnt <= 0 Then
             ans = 0
@@ -258,7 +260,7 @@ Partial Public Class frmPaintMain
         'ダブルクリックの時だけ修正できるようにする
         Dim intCnt As Integer
         intCnt = 0
-        intCnt = DG2.VisibleRowCount
+        intCnt = DsPaint1.tbl_PaintSS.DefaultView.Count
         Dim flgS As Boolean = False
         Dim intRow As Integer = -1
         Dim intPno As Integer
@@ -498,7 +500,7 @@ Partial Public Class frmPaintMain
         '選択行のオブジェクトを取得し行削除する
         Dim GCnt As Integer
         Dim Idx As Integer
-        GCnt = DG2.VisibleRowCount
+        GCnt = DsPaint1.tbl_PaintSS.DefaultView.Count
         Dim flgS As Boolean = False
         Dim IdxS As Integer = -1
         Dim intPno As Integer = 0

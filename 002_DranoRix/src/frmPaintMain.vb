@@ -14,6 +14,9 @@ Partial Public Class frmPaintMain
         MyBase.New()
 
         InitializeComponent()
+
+        '一覧・コンボは MDI 親ではなくフォーム自身の BindingContext につなぐ
+        Me.BindingContext = New BindingContext
     End Sub
 
     ''' <summary>

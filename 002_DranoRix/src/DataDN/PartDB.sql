@@ -20,7 +20,7 @@ INSERT INTO TKubunDB VALUES (1, 'フロント廻り'), (2, 'サイド廻り'), (
 CREATE TABLE PaintDB (
     Pno DOUBLE PRIMARY KEY,
     PPNo DOUBLE,
-    SagyouNaiyou VARCHAR(255),
+    作業内容 VARCHAR(255),
     Expr1 DOUBLE,
     Kcode DOUBLE
 );
