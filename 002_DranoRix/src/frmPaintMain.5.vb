@@ -144,7 +144,7 @@ Partial Public Class frmPaintMain
             DsBampaFile1.tbl_Bampa.Rows(0).Item("RrBampaKoutin") = g_BampaPaint.RrBampaKoutin
             DsBampaFile1.tbl_Bampa.Rows(0).Item("BampaBetuChyousyoku") = g_BampaPaint.BampaBetuChyousyoku
             DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChyousyoku_SinsyaHappyo") = g_BampaPaint.BetuChyousyoku_SinsyaHappyo
-            DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChyousyoku_SinsyaHappyo") = g_BampaPaint.BetuChyousyoku_SinsyaHappyo
+            DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChosyoku_Color") = g_BampaPaint.BetuChosyoku_Color
             DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChosyoku_ColorIdx") = g_BampaPaint.BetuChosyoku_ColorIdx
             DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChyousyoku_Sisu") = g_BampaPaint.BetuChyousyoku_Sisu
             DsBampaFile1.tbl_Bampa.Rows(0).Item("BetuChyousyoku_Koutin") = g_BampaPaint.BetuChyousyoku_Koutin
@@ -173,7 +173,7 @@ Partial Public Class frmPaintMain
                 drBampaFile.Item("RrBampaKoutin") = g_BampaPaint.RrBampaKoutin
                 drBampaFile.Item("BampaBetuChyousyoku") = g_BampaPaint.BampaBetuChyousyoku
                 drBampaFile.Item("BetuChyousyoku_SinsyaHappyo") = g_BampaPaint.BetuChyousyoku_SinsyaHappyo
-                drBampaFile.Item("BetuChyousyoku_SinsyaHappyo") = g_BampaPaint.BetuChyousyoku_SinsyaHappyo
+                drBampaFile.Item("BetuChosyoku_Color") = g_BampaPaint.BetuChosyoku_Color
                 drBampaFile.Item("BetuChosyoku_ColorIdx") = g_BampaPaint.BetuChosyoku_ColorIdx
                 drBampaFile.Item("BetuChyousyoku_Sisu") = g_BampaPaint.BetuChyousyoku_Sisu
                 drBampaFile.Item("BetuChyousyoku_Koutin") = g_BampaPaint.BetuChyousyoku_Koutin
@@ -275,9 +275,9 @@ Partial Public Class frmPaintMain
                 g_BampaPaint.BetuChyousyoku_SinsyaHappyo = False
             End Try
             Try
-                g_BampaPaint.BetuChyousyoku_SinsyaHappyo = DsBampaFile1.tbl_Bampa(0).Item("BetuChyousyoku_SinsyaHappyo")
+                g_BampaPaint.BetuChosyoku_Color = DsBampaFile1.tbl_Bampa(0).Item("BetuChosyoku_Color")
             Catch ex As Exception
-                g_BampaPaint.BetuChyousyoku_SinsyaHappyo = False
+                g_BampaPaint.BetuChosyoku_Color = Nothing
             End Try
             Try
                 g_BampaPaint.BetuChosyoku_ColorIdx = DsBampaFile1.tbl_Bampa(0).Item("BetuChosyoku_ColorIdx")
