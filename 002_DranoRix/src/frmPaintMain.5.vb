@@ -400,6 +400,8 @@ Partial Public Class frmPaintMain
         For ipaint = 0 To rowCount - 1
             ' Every row needs a numeric PSisu. Material is derived from the new labour and the
             ' total read from Label15.
+            '指数のない行（工賃の直接入力）はそのまま
+            If DsPaint1.tbl_PaintSS.Rows(ipaint).Item("PSisu") Is DBNull.Value Then Continue For
             sSisu = DsPaint1.tbl_PaintSS.Rows(ipaint).Item("PSisu")
             sKK = KoutinKeisan(sSisu)
             sZairyo = stZairyouKeisan(sKK, PInt_Kotin_Sum)
