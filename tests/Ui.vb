@@ -101,7 +101,14 @@ Public Module Ui
                                     If f.Visible AndAlso match(f) Then
                                         tm.Stop()
                                         tm.Dispose()
-                                        action(f)
+                                        ' 表示直後のイベントを済ませてから操作する。失敗したら画面を閉じて、テストの失敗にする
+                                        Pump(200)
+                                        Try
+                                            action(f)
+                                        Catch ex As Exception
+                                            m_uncaught = ex
+                                            f.Close()
+                                        End Try
                                         Return
                                     End If
                                 Next
