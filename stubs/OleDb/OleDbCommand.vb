@@ -8,7 +8,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbCommand
         Inherits DbCommand
-        Implements ICloneable
 
         Private m_text As String = ""
         Private m_connection As OleDbConnection
@@ -18,10 +17,6 @@ Namespace Global.System.Data.OleDb
         Private m_rowSource As UpdateRowSource = UpdateRowSource.None
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal cmdText As String)
-            m_text = cmdText
         End Sub
 
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
@@ -225,14 +220,6 @@ Namespace Global.System.Data.OleDb
             End While
             fields.Add(sb.ToString())
             Return fields
-        End Function
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Dim c As New OleDbCommand(m_text, m_connection)
-            For Each p As OleDbParameter In m_parameters
-                c.Parameters.Add(CType(p.Clone(), OleDbParameter))
-            Next
-            Return c
         End Function
     End Class
 

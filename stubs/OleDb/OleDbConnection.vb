@@ -8,7 +8,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Inherits DbConnection
-        Implements ICloneable
 
         Private m_connectionString As String = ""
         Private m_state As ConnectionState = ConnectionState.Closed
@@ -16,10 +15,6 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly m_readers As New List(Of DbDataReader)
 
         Public Sub New()
-        End Sub
-
-        Public Sub New(ByVal connectionString As String)
-            m_connectionString = connectionString
         End Sub
 
         Public Overrides Property ConnectionString() As String
@@ -136,16 +131,8 @@ Namespace Global.System.Data.OleDb
             Throw New NotSupportedException()
         End Function
 
-        Public Shadows Function CreateCommand() As OleDbCommand
-            Return New OleDbCommand("", Me)
-        End Function
-
         Protected Overrides Function CreateDbCommand() As DbCommand
-            Return CreateCommand()
-        End Function
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return New OleDbConnection(m_connectionString)
+            Return New OleDbCommand("", Me)
         End Function
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
@@ -159,10 +146,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal message As String)
             MyBase.New(message)
-        End Sub
-
-        Public Sub New(ByVal message As String, ByVal inner As Exception)
-            MyBase.New(message, inner)
         End Sub
     End Class
 

@@ -12,17 +12,10 @@ Namespace Global.System.Data.OleDb
         Public Sub New(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
             MyBase.New(dataRow, command, statementType, tableMapping)
         End Sub
-
-        Public Shadows ReadOnly Property Command() As OleDbCommand
-            Get
-                Return CType(MyBase.Command, OleDbCommand)
-            End Get
-        End Property
     End Class
 
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
-        Implements ICloneable
 
         Public Event RowUpdated As OleDbRowUpdatedEventHandler
 
@@ -31,10 +24,6 @@ Namespace Global.System.Data.OleDb
 
         Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
             SelectCommand = New OleDbCommand(selectCommandText, selectConnection)
-        End Sub
-
-        Public Sub New(ByVal selectCommand As OleDbCommand)
-            Me.SelectCommand = selectCommand
         End Sub
 
         Public Shadows Property SelectCommand() As OleDbCommand
@@ -80,10 +69,6 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
             RaiseEvent RowUpdated(Me, CType(value, OleDbRowUpdatedEventArgs))
         End Sub
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return MemberwiseClone()
-        End Function
     End Class
 
 End Namespace

@@ -5,7 +5,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbParameter
         Inherits DbParameter
-        Implements ICloneable
 
         Private m_name As String = ""
         Private m_type As OleDbType = OleDbType.VarWChar
@@ -173,10 +172,6 @@ Namespace Global.System.Data.OleDb
                 Return d.ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
             End If
             Return v
-        End Function
-
-        Public Function Clone() As Object Implements ICloneable.Clone
-            Return New OleDbParameter(m_name, m_type, m_size, m_direction, m_nullable, Precision, Scale, m_sourceColumn, m_version, m_value)
         End Function
     End Class
 
