@@ -130,14 +130,25 @@ Public Class EstimateTests
     End Sub
 
     <Fact>
-    Public Sub OpenFromTheListBringsTheSameFiguresBack()
+    Public Sub OpenFromTheListBringsTheChosenEstimateBack()
         Dim mi As frmMitsumori = NewEstimate()
         Dim dno As String = g_Denpyo.DNo
+        Ui.Run(Sub() mi.cboHDai.SelectedIndex = 0)
         Save(mi)
+        ' 作業中のファイルは保存のあとで変わり、開く見積とは別のものになる
+        TestData.Sqlite(Path.Combine(m_dir, "FilDN", "CP_NewFile.mdb"),
+                        "INSERT INTO Tbl_BKN_SS (Bno, BDPNo, BSBui, Bktin, Buhin) VALUES (2, '" & dno & "', 'リアバンパー', 5000, 0);")
         Ui.Run(Sub()
                    mi.mnuMClose.PerformClick()
+                   ' 閉じたあとのファイル メニューにも、隠してある複製は出ない
+                   GetType(MenuItem).GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.mnuF, {EventArgs.Empty})
+                   Assert.False(m.MenuItem9.Visible)
                    g_Denpyo = Nothing
                    g_Kokyaku = Nothing
+                   ' バージョンを見たあとでも開ける
+                   Ui.WhenShown(Of frmPass)(Sub(f) f.Close())
+                   m.MenuItem11.PerformClick()
+                   Ui.Activate(m)
                    Ui.WhenShown(Of frmFile)(Sub(f)
                                                 f.ListBox1.SelectedIndex = 0
                                                 f.Button1.PerformClick()
@@ -148,6 +159,7 @@ Public Class EstimateTests
                    Assert.Equal(dno, mi.lblDNo.Text)
                    Assert.Equal("山田太郎", mi.lblKName.Text)
                    Assert.Equal("16,500", mi.lblGSum.Text)
+                   Assert.Equal("下記の通り御見積申し上げます。", g_Denpyo.HDaiBun)
                    m.Dispose()
                End Sub)
     End Sub
@@ -161,6 +173,9 @@ Public Class EstimateTests
                    f.TB1.SelectedIndex = 1
                    Ui.Pump()
                    Assert.Equal("山田太郎", f.dgv1.Item(0, 1).Value)
+                   f.dgv1.CurrentCell = f.dgv1.Item(0, 1)
+                   GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgv1, {New DataGridViewCellEventArgs(0, 1)})
+                   Assert.Equal("16,500円", f.lblFileGoukei.Text)
                    f.Close()
                    m.Dispose()
                End Sub)

@@ -73,14 +73,17 @@ Public Class GarteToTests
     End Sub
 
     <Fact>
-    Public Sub EmptySalesTableShowsTheReportWithNoRows()
-        Dim m As GarteTo.frmMain = ShowMain("")
+    Public Sub AYearWithoutSalesShowsTheReportWithNoRows()
+        ' 今年の売上がないと年は選ばれず、選択式は評価できない: 帳票は行を選ばない
+        GarteTo.Module1.g_Qre = {"2030", "1", "1"}
+        Dim m As GarteTo.frmMain = ShowMain(SALES)
         Ui.Run(Sub()
                    m.btnPrvw.PerformClick()
                    Ui.Pump()
                    Dim p = CType(m.ActiveMdiChild, GarteTo.frmPrvw1)
-                   Assert.Equal({"ALL"}, p.cboNen.Items.Cast(Of String)())
+                   Assert.Equal(-1, p.cboNen.SelectedIndex)
                    Assert.IsType(Of GarteTo.rptUriage1)(p.crPrv.ReportSource)
+                   Assert.Contains("選択式を評価できません", p.crPrv.Controls(0).Text)
                    Assert.Contains("tbl_Uriage (0 行)", p.crPrv.Controls(0).Text)
                    m.Dispose()
                End Sub)

@@ -8,7 +8,7 @@ Public Class PrintTests
     Private ReadOnly m_dir As String = TestData.Folder002()
     Private m As frmMain
 
-    ' 作業・費用・塗装の行のある見積を作って保存し、印刷メニュー (menu) でプレビューを開く
+    ' 作業・費用・塗装の行のある見積を作り、保存せずに印刷メニュー (menu) でプレビューを開く
     Private Function Preview(ByVal menu As Func(Of frmMitsumori, MenuItem)) As CrystalDecisions.CrystalReports.Engine.ReportClass
         Dim mi As frmMitsumori = Nothing
         Ui.Run(Sub()
@@ -25,14 +25,10 @@ Public Class PrintTests
         TestData.Sqlite(Path.Combine(m_dir, "FilDN", "CP_NewFile.mdb"),
             "INSERT INTO Tbl_BKN_SS (Bno, BDPNo, BBNo_A, BBNo_B, BSBui, Bktin, Buhin) VALUES (1, '" & dno & "', 2026, 1, 'フロントバンパー', 10000, 5000);" &
             "INSERT INTO tbl_Hiyou (HiNo, HiDPNo, HiyoKomoku, HiyoKingaku) VALUES ('1', '" & dno & "', '検査手数料', 2000);" &
+            "INSERT INTO tbl_HKZ (HDPNo, HKNo, HKZKomoku, Kingaku) VALUES ('" & dno & "', 1, '自賠責保険', 17650);" &
             "INSERT INTO tbl_PaintKK (PKKNo, Kiso_KS, Pint_Kotin_Ssum, Pint_Zairyo_Sum, Paint_Sum) VALUES ('" & dno & "', 1.5, 12000, 3000, 15000);")
         Dim rpt As CrystalDecisions.CrystalReports.Engine.ReportClass = Nothing
         Ui.Run(Sub()
-                   Ui.WhenShown(Of frmFile)(Sub(f)
-                                                Ui.AnswerMessage(New List(Of String), DialogResult.Yes)
-                                                f.Button4.PerformClick()
-                                            End Sub)
-                   mi.mnuMSave.PerformClick()
                    menu(mi).PerformClick()
                    Ui.Pump()
                    rpt = CType(CType(m.ActiveMdiChild, frmMPrev).crpMitsumoriVew.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportClass)
@@ -64,6 +60,7 @@ Public Class PrintTests
         Assert.Equal("フロントバンパー", dp.Rows(0)("BSBui"))
         ' 10,000 + 5,000 + 塗装 15,000 + 費用 2,000 = 32,000、税 3,200、非課税 17,650
         Assert.Equal(52850, dp.Rows(0)("Gsum"))
+        Assert.Empty(Directory.GetFiles(Path.Combine(m_dir, "MitsumoriDN")))
         Ui.Run(Sub() m.Dispose())
     End Sub
 

@@ -308,8 +308,8 @@ Partial Public Class frmFile
 
         Try
             lblFileGoukei.Text = Nothing
-            ' With the "#,###" format, 1234567 shows as "1,234,567円", and zero shows as "円" alone.
-            kei = Format(DsFile_Name1.tbl_File.Rows(num).Item("FileGoukei"), "#,###") & "円"
+            ' The stored text already holds its separators, so 1,234,567 shows as "1,234,567円".
+            kei = DsFile_Name1.tbl_File.Rows(num).Item("FileGoukei") & "円"
             lblFileGoukei.Text = kei
         Catch ex As Exception
             lblFileGoukei.Text = Nothing
@@ -751,6 +751,18 @@ Partial Public Class frmFile
             stHKZ(2)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' 印刷の前に、画面の見積（伝票と顧客）を保存と同じように作業中のファイルへ書く。見積ファイルは作らない。
+    ''' </summary>
+    Friend Sub savPrintData()
+        DsDP1.Clear()
+        frmM.oleDaDP.Fill(DsDP1)
+        stDenp_Data(If(DsDP1.DP.Count = 0, 1, 2))
+        DsKJ1.Clear()
+        frmM.oleDaKJ.Fill(DsKJ1)
+        stKKK_Data(If(DsKJ1.tbl_KJ.Count = 0, 1, 2))
     End Sub
 
 End Class

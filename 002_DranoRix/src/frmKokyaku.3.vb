@@ -751,7 +751,6 @@ Partial Public Class frmKokyaku
                 .oleDaSyasyu.Fill(DsSyasyu1)
 
                 lstNengo.DataSource = DsNengo1.Tables("T_Nengo")
-                ' The DataSource is a whole DataSet, so members are named as "table.column".
                 lstNengo.DisplayMember = "Nengo"
                 lstNengo.ValueMember = "Nengo"
 

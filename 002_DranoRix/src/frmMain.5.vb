@@ -465,9 +465,16 @@ Partial Public Class frmMain
         Dim dlgSagyouF As New frmPass
 
         ' g_flg is shared with shoOpenFile, which treats a True value as "do not open an
-        ' estimate".
+        ' estimate", so it is set back when the dialog closes.
         g_flg = True
         dlgSagyouF.ShowDialog(Me)
+        g_flg = False
+    End Sub
+
+    ' Under Mono, mnuF.Visible = True also shows each item of the menu, the hidden copy item
+    ' too, so that item is hidden again whenever the File menu opens.
+    Private Sub mnuF_Popup(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuF.Popup
+        MenuItem9.Visible = False
     End Sub
 
     Private Sub MenuItem9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click

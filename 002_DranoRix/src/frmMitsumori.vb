@@ -184,6 +184,9 @@ Public Class frmMitsumori
         If cboHDai.SelectedIndex < 0 Then
             g_Denpyo.HDai = Nothing
             g_Denpyo.HDaiBun = Nothing
+        Else
+            '選ばれていた表題なら変更イベントが起きないので、表題文もここで読む
+            cboHDai_SelectedIndexChanged(cboHDai, EventArgs.Empty)
         End If
         txtDMemo.Text = g_Denpyo.DMemo
         txtKotinRitu.Text = g_Nebiki.Kotin_NebikiRitu
@@ -417,6 +420,10 @@ Public Class frmMitsumori
                 g_Print.PrintKaisyaNull = Not .Item("SelectPaintHikae")
             End If
         End With
+        'プレビューは作業中のファイルを読むので、画面の見積を書いておく
+        Dim frmFile As New frmFile(Me)
+        frmFile.savPrintData()
+        frmFile.Dispose()
         Dim frmMPrev As New frmMPrev
         frmMPrev.MdiParent = frmM
         frmMPrev.Show()

@@ -96,6 +96,8 @@ Namespace CrystalDecisions.Windows.Forms
                         Try
                             rows = t.Select(filter)
                         Catch ex As InvalidExpressionException
+                            ' 評価できない選択式では、帳票は行を選ばない
+                            rows = New DataRow() {}
                             sb.AppendLine()
                             sb.AppendLine("選択式を評価できません: " & filter)
                         End Try
