@@ -143,9 +143,13 @@ Public Class EstimateTests
                    ' 閉じたあとのファイル メニューにも、隠してある複製は出ない
                    GetType(MenuItem).GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(m.mnuF, {EventArgs.Empty})
                    Assert.False(m.MenuItem9.Visible)
+                   ' 起動し直して開く (バージョンを見たあとでも開ける)
+                   m.Dispose()
                    g_Denpyo = Nothing
                    g_Kokyaku = Nothing
-                   ' バージョンを見たあとでも開ける
+                   m = New frmMain
+                   m.Show()
+                   Ui.Activate(m)
                    Ui.WhenShown(Of frmPass)(Sub(f) f.Close())
                    m.MenuItem11.PerformClick()
                    Ui.Activate(m)
