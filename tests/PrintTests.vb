@@ -71,6 +71,8 @@ Public Class PrintTests
         Assert.Equal(Company(), F(rpt, "fldJisyaN"))
         ' 基礎指数 1.5 × 塗装レート 8,000
         Assert.Equal("'12,000'", F(rpt, "formulaKKS"))
+        ' 保存していない画面の塗装工賃が DP にある
+        Assert.Equal(12000, CInt(rpt.DataSource.Tables("DP").Rows(0)("PaintSum")))
         Ui.Run(Sub() m.Dispose())
     End Sub
 
