@@ -1,13 +1,17 @@
 Public Class frmGrp
     Dim frmM As frmMain = Form.ActiveForm
+    Dim m As System.Threading.Mutex
 
 
     Private Sub frmGrp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Zero timeout: WaitOne returns False at once if another copy holds this named mutex.
-        Dim m As New System.Threading.Mutex(False, "frmMitsumori")
+        m = New System.Threading.Mutex(False, "frmMitsumori")
         Dim ret As Boolean = m.WaitOne(0, False)
         If ret = False Then
+            m.Close()
+            m = Nothing
             Me.Close()
+            Exit Sub
         End If
         ' The main form must be active at load; its adapter fills DsUriage1.
         frmM = Form.ActiveForm
@@ -18,11 +22,20 @@ Public Class frmGrp
 
             pv1()
         Catch ex As Exception
-            Exit Try
+            MsgBox(ex.Message)
         End Try
         Me.Cursor = Cursors.Default
 
 
+    End Sub
+
+    Private Sub frmGrp_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not m Is Nothing Then
+            m.ReleaseMutex()
+            m.Close()
+            m = Nothing
+        End If
+        If TypeOf crVwGrp.ReportSource Is rptUriageGrp Then CType(crVwGrp.ReportSource, rptUriageGrp).Dispose()
     End Sub
 
     Private Sub pv1()
