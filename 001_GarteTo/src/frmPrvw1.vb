@@ -8,13 +8,18 @@ Public Class frmPrvw1
     ''' adapters and the main panel.
     ''' </summary>
     Private frmM As frmMain = CType(Form.ActiveForm, frmMain)
+    Private m_Mutex As Threading.Mutex = Nothing
+    Private m_MutexOwned As Boolean = False
     Private Sub frmPrvw1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' WaitOne(0) returns at once. If another holder owns this named mutex, the form closes.
         Dim MutexProcess As Threading.Mutex = New Threading.Mutex(False, "frmMitsumori")  '一つだけ起動
+        m_Mutex = MutexProcess
 
         If MutexProcess.WaitOne(0, False) = False Then
             Me.Close()
+            Exit Sub
         End If
+        m_MutexOwned = True
 
         Me.Cursor = Cursors.WaitCursor
         Me.ControlBox = Not ControlBox
@@ -71,6 +76,7 @@ Public Class frmPrvw1
                 Next c
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -204,13 +210,13 @@ Public Class frmPrvw1
                     Dim fld As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition = rptS.DataDefinition.FormulaFields("fldJisya")
                     ' Single quotes make the company name a string literal in the formula. Row 0
                     ' of Jisya_Jyouhou must exist.
-                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim & "'"
+                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim.Replace("'", "''") & "'"
                     rptS.SetDataSource(DsUriage1)
                     crPrv.ReportSource = rptS
                 Else
                     Dim rptS As rptUriage2 = New rptUriage2
                     Dim fld As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition = rptS.DataDefinition.FormulaFields("fldJisya")
-                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim & "'"
+                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim.Replace("'", "''") & "'"
                     rptS.SetDataSource(DsUriage1)
                     crPrv.ReportSource = rptS
                 End If
@@ -219,7 +225,7 @@ Public Class frmPrvw1
                 Else
                     Dim rptS As rptUriage2 = New rptUriage2
                     Dim fld As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition = rptS.DataDefinition.FormulaFields("fldJisya")
-                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim & "'"
+                    fld.Text = "'" & CType(DsJisya1.Jisya_Jyouhou.Rows(0).Item("Jisyamei"), String).Trim.Replace("'", "''") & "'"
                     rptS.SetDataSource(DsUriage1)
                     crPrv.ReportSource = rptS
                 End If
@@ -234,6 +240,13 @@ Public Class frmPrvw1
     End Sub
 
     Private Sub frmPrvw1_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        If Not m_Mutex Is Nothing Then
+            If m_MutexOwned Then m_Mutex.ReleaseMutex()
+            m_MutexOwned = False
+            m_Mutex.Close()
+            m_Mutex = Nothing
+        End If
+        If TypeOf crPrv.ReportSource Is ReportDocument Then CType(crPrv.ReportSource, ReportDocument).Dispose()
         DsJisya1 = Nothing
         DsUriage1 = Nothing
         dv1 = Nothing
