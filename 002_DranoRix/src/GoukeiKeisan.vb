@@ -28,10 +28,9 @@ Public Class GoukeiKeisan
             End Select
 
             '計算式
-            m_kotin = CLng(Sisu * rate)
             ' kk is a negative power of ten. For example, 1.5 × 4350 = 6525, and flgKeta 1 with
             ' half-up rounding gives 6530. Any other flgKeta leaves kk at 0.
-            m_kotin = CLng(dRound(m_kotin, kk, flgRound))
+            m_kotin = CLng(dRound(CDec(Sisu) * rate, kk, flgRound))
 
             Return m_kotin
         End Get
@@ -52,7 +51,7 @@ Public Class GoukeiKeisan
             ' Reads m_NebikiGo, which only the Nebikigo getter sets, so read Nebikigo first.
             ' Likewise, Zeikomi needs Syouhizei read first, and Sougoukei needs Zeikomi read
             ' first.
-            m_xx = (m_NebikiGo * m_Zeiritu)     ' 値引き後小計 * 消費税率
+            m_xx = m_NebikiGo * CDec(m_Zeiritu)     ' 値引き後小計 * 消費税率
             ' Here flgKeta goes straight in as the power of ten (0 ones, -1 tens), not the 0/1/2
             ' code that koutin converts.
             m_SyouhiZ = CLng(dRound(m_xx, flgKeta, flgRound))   ' 消費税額
