@@ -394,10 +394,10 @@ Public Class dlgBampa
         Dim sisu As Double = 0
 
         'Sisu計算・表示
-        If Me.txtFrSisu.Text = Nothing Then
+        If Not IsNumeric(Me.txtFrSisu.Text) Then
             sisu = 0
         Else
-            ' Text that is not a number throws here. The key filter below narrows what can be
+            ' Text that is not a number counts as 0 here. The key filter below narrows what can be
             ' typed, but it does not stop pasted text.
             sisu = CType(Me.txtFrSisu.Text, Double)
         End If
@@ -410,7 +410,7 @@ Public Class dlgBampa
     Private Sub txtRrSisu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRrSisu.TextChanged
         Dim sisu As Double = 0
         'Sisu計算・表示
-        If Me.txtRrSisu.Text = Nothing Then
+        If Not IsNumeric(Me.txtRrSisu.Text) Then
             sisu = 0
         Else
             sisu = CType(Me.txtRrSisu.Text, Double)
@@ -422,7 +422,7 @@ Public Class dlgBampa
     Private Sub txtBSisu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBSisu.TextChanged
         Dim sisu As Double = 0
         'Sisu計算・表示
-        If Me.txtBSisu.Text = Nothing Then
+        If Not IsNumeric(Me.txtBSisu.Text) Then
             sisu = 0
         Else
             sisu = CType(Me.txtBSisu.Text, Double)
@@ -475,21 +475,21 @@ Public Class dlgBampa
         Dim wkBKoutin As Long = 0
         Dim rtnKoutin As Long = 0
 
-        If txtFrKoutin.Text <> Nothing Then
+        If IsNumeric(txtFrKoutin.Text) Then
             wkFrKoutin = CType(txtFrKoutin.Text, Long)
         End If
-        If txtRrKoutin.Text <> Nothing Then
+        If IsNumeric(txtRrKoutin.Text) Then
             wkRrKoutin = CType(txtRrKoutin.Text, Long)
         End If
         ' Separate colour matching counts only when enabled. The pre-2000/09 checkbox picks the A
         ' fields; otherwise the B fields are used.
         If CheckBox1.Checked = True Then  '別調色選択・非表示
             If CheckBox2.Checked = False Then
-                If txtBKoutin.Text <> Nothing Then
+                If IsNumeric(txtBKoutin.Text) Then
                     wkBKoutin = CType(txtBKoutin.Text, Long)
                 End If
             Else
-                If txtAKoutin.Text <> Nothing Then
+                If IsNumeric(txtAKoutin.Text) Then
                     wkBKoutin = CType(txtAKoutin.Text, Long)
                 End If
             End If
@@ -507,21 +507,21 @@ Public Class dlgBampa
         Dim wkBSisu As Double = 0
         Dim rtnSisu As Double = 0
 
-        If txtFrSisu.Text <> Nothing Then
+        If IsNumeric(txtFrSisu.Text) Then
             wkFrSisu = CType(txtFrSisu.Text, Double)
         End If
-        If txtRrSisu.Text <> Nothing Then
+        If IsNumeric(txtRrSisu.Text) Then
             wkRrSisu = CType(txtRrSisu.Text, Double)
         End If
         ' This uses the same A/B choice as KoutinSum, so the index and labour subtotals always
         ' cover the same boxes.
         If CheckBox1.Checked = True Then  '別調色選択・非表示
             If CheckBox2.Checked = False Then
-                If txtBSisu.Text <> Nothing Then
+                If IsNumeric(txtBSisu.Text) Then
                     wkBSisu = CType(txtBSisu.Text, Double)
                 End If
             Else
-                If txtASisu.Text <> Nothing Then
+                If IsNumeric(txtASisu.Text) Then
                     wkBSisu = CType(txtASisu.Text, Double)
                 End If
             End If
@@ -535,7 +535,7 @@ Public Class dlgBampa
     Private Sub txtASisu_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtASisu.TextChanged
         Dim sisu As Double = 0
         'Sisu計算・表示
-        If Me.txtASisu.Text = Nothing Then
+        If Not IsNumeric(Me.txtASisu.Text) Then
             sisu = 0
         Else
             sisu = CType(Me.txtASisu.Text, Double)
@@ -586,12 +586,12 @@ Public Class dlgBampa
             g_BampaPaint.FrBampaSibori = 0
         End If
 
-        If txtFrSisu.Text <> Nothing Then
+        If IsNumeric(txtFrSisu.Text) Then
             g_BampaPaint.FrBampaSisu = CType(txtFrSisu.Text, Double)            '指数
         Else
             g_BampaPaint.FrBampaSisu = 0
         End If
-        If txtFrKoutin.Text <> Nothing Then
+        If IsNumeric(txtFrKoutin.Text) Then
             g_BampaPaint.FrBampaKoutin = CType(txtFrKoutin.Text, Long)          '工賃
         Else
             g_BampaPaint.FrBampaKoutin = 0
@@ -623,12 +623,12 @@ Public Class dlgBampa
             g_BampaPaint.RrBampaSibori = 0
         End If
 
-        If txtRrSisu.Text <> Nothing Then
+        If IsNumeric(txtRrSisu.Text) Then
             g_BampaPaint.RrBampaSisu = CType(txtRrSisu.Text, Double)            '指数
         Else
             g_BampaPaint.RrBampaSisu = 0
         End If
-        If txtRrKoutin.Text <> Nothing Then
+        If IsNumeric(txtRrKoutin.Text) Then
             g_BampaPaint.RrBampaKoutin = CType(txtRrKoutin.Text, Long)          '工賃
         Else
             g_BampaPaint.RrBampaKoutin = 0
@@ -647,12 +647,12 @@ Public Class dlgBampa
             g_BampaPaint.BetuChosyoku_ColorIdx = CType(ListBox3.SelectedIndex, Short)
         End If
 
-        If txtBSisu.Text = Nothing Then
+        If Not IsNumeric(txtBSisu.Text) Then
             g_BampaPaint.BetuChyousyoku_Sisu = 0                                                    '指数
         Else
             g_BampaPaint.BetuChyousyoku_Sisu = CType(txtBSisu.Text, Double)                    '指数
         End If
-        If txtBKoutin.Text = Nothing Then
+        If Not IsNumeric(txtBKoutin.Text) Then
             g_BampaPaint.BetuChyousyoku_Koutin = 0
         Else
             g_BampaPaint.BetuChyousyoku_Koutin = CType(txtBKoutin.Text, Long)                '工賃
