@@ -22,21 +22,35 @@ Public Class frmClone
     Dim cloneDir As String = Nothing 'クローン元のディレクトリ〜複製先のディレクトリ
     Dim cloneNewFile As String = Nothing '複製先＆ファイル名
 
+    Dim clsMutex As System.Threading.Mutex = Nothing
+    Dim mutexOwned As Boolean = False
+
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
 
     End Sub
 
+    Private Sub frmClone_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If clsMutex IsNot Nothing Then
+            If mutexOwned Then clsMutex.ReleaseMutex()
+            mutexOwned = False
+            clsMutex.Close()
+            clsMutex = Nothing
+        End If
+    End Sub
+
     Private Sub frmClone_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'MUTEXを宣言
-        Dim clsMutex As New System.Threading.Mutex(False, "frmMitsumori")
+        clsMutex = New System.Threading.Mutex(False, "frmMitsumori")
         Dim B As Integer = 0
 
         'MUTEXを取得できなかった場合
-        If clsMutex.WaitOne(0, False) = False Then
+        mutexOwned = clsMutex.WaitOne(0, False)
+        If mutexOwned = False Then
             '二重起動を許さないのならば、ここでAppplcation.Exit する
             Me.Close()
+            Exit Sub
         End If
 
         Me.Cursor = Cursors.WaitCursor
@@ -119,6 +133,11 @@ Public Class frmClone
                 ' The old target is deleted only after OK, since File.Copy without an overwrite
                 ' flag throws when the target exists.
                 If File.Exists(cloneNewFile) = True Then
+
+                    If String.Compare(Path.GetFullPath(cloneFileAdress), Path.GetFullPath(cloneNewFile), True) = 0 Then
+                        MsgBox("コピー元とコピー先が同じです。")
+                        Return
+                    End If
 
                     Select Case MessageBox.Show("コピー先に　" & cloneNewFile & _
                     "ファイルが有ります。" & vbCrLf & "上書きしますか？", "ファイルの重複", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation)
@@ -222,7 +241,8 @@ Public Class frmClone
         Try
             frmM.oleDaFileName.Update(DsFileName1)
         Catch ex As Exception
-            MsgBox(ex.Message)
+            DsFileName1.tbl_File.Rows.Remove(drFile)
+            Throw
         End Try
 
     End Sub
