@@ -165,7 +165,7 @@ Partial Public Class frmFile
         Try
             frmM.oleDaNebiki.Update(DsNebiki1)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -437,18 +437,25 @@ Partial Public Class frmFile
         FAdless = g_OPEN_FileAdress
 
         If File.Exists(FAdless) Then
-            'ファイルが存在しているときに削除する
-            If File.Exists(fn) Then
-                ' File.Copy below has no overwrite flag and throws if fn exists, so the old
-                ' working copy is removed first.
-                File.Delete(fn)
-            End If
-            'ファイルをコピーする
+            Try
+                'ファイルが存在しているときに削除する
+                If File.Exists(fn) Then
+                    ' File.Copy below has no overwrite flag and throws if fn exists, so the old
+                    ' working copy is removed first.
+                    File.Delete(fn)
+                End If
+                'ファイルをコピーする
 
-            File.Copy(FAdless, fn)
-            ' The edit flag is set only after a successful copy. An exception from Delete or Copy
-            ' leaves before the cursor reset and Close.
-            g_glnFileEdit = True
+                File.Copy(FAdless, fn)
+                ' The edit flag is set only after a successful copy. An exception from Delete or
+                ' Copy is reported, the menus are shown again, and the form still closes.
+                g_glnFileEdit = True
+            Catch ex As Exception
+                MsgBox(ex.Message)
+                frmM.mnuF.Visible = True
+                frmM.mnuSet.Visible = True
+                g_flg = True
+            End Try
         Else
             ' When the file is missing, the menus are shown again and g_flg is set. The form still
             ' closes below.
@@ -523,8 +530,8 @@ Partial Public Class frmFile
             DsFileName1.tbl_File.Rows(num).Delete()
             frmM.oleDaFileName.Update(DsFileName1)
 
-            If File.Exists(g_OPEN_FileAdress) Then
-                File.Delete(g_OPEN_FileAdress)
+            If File.Exists(filenames) Then
+                File.Delete(filenames)
             Else
                 MsgBox("Err_2")
 
