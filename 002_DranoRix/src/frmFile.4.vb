@@ -252,7 +252,7 @@ Partial Public Class frmFile
             End If
 
             '日曜日の着色
-            If dgv1.Item(lnCol, 0).Value Is "日" Then
+            If CStr(dgv1.Item(lnCol, 0).Value) = "日" Then
                 For j As Integer = 0 To iRw - 1
                     dgv1.Item(lnCol, j).Style.BackColor = Color.LightPink
                 Next
@@ -327,7 +327,8 @@ Partial Public Class frmFile
         For i As Integer = iiRow To iEnd '行数ループ
             Try
                 ' A null field fails the String conversion. Its Try skips only that cell, and the
-                ' variable keeps the previous row's value.
+                ' variable keeps the previous row's value, except the two dates, which are
+                ' cleared so that row gets no bar.
                 sKokyaku = DsFile_Name1.tbl_File.Rows(m).Item("FileKokyakuName")
                 dgv1.Item(0, i).Value = sKokyaku
                 dgv1.Item(0, i).Style.BackColor = dgv1.ColumnHeadersDefaultCellStyle.BackColor
@@ -349,13 +350,13 @@ Partial Public Class frmFile
                 sIn_Day = DsFile_Name1.tbl_File.Rows(m).Item("FileInDay")
                 dgv1.Item(2, i).Value = sIn_Day
             Catch ex As Exception
-
+                sIn_Day = Nothing
             End Try
             Try
                 sOut_Day = DsFile_Name1.tbl_File.Rows(m).Item("FileOutDay")
                 dgv1.Item(3, i).Value = sOut_Day
             Catch ex As Exception
-
+                sOut_Day = Nothing
             End Try
 
             Try
@@ -367,6 +368,10 @@ Partial Public Class frmFile
 
             End Try
 
+            If sIn_Day Is Nothing OrElse sOut_Day Is Nothing Then
+                m = m + 1
+                Continue For
+            End If
             '納期設定位置 納車開始月
             If (CDate(sIn_Day).Year = nEd) = True Then
                 '前月以前の場合
@@ -465,13 +470,13 @@ Partial Public Class frmFile
     Private Sub Button8_Click_1(sender As System.Object, e As System.EventArgs) Handles Button8.Click
         ' Same open-and-copy as a list double-click, but only from the calendar tab.
         If TB1.SelectedIndex = 1 Then
-            Me.Cursor = Cursors.WaitCursor
             If g_OPEN_FileAdress = Nothing Then
                 Exit Sub
             End If
             If Label60.Text = Nothing Then
                 Exit Sub
             End If
+            Me.Cursor = Cursors.WaitCursor
             FAdless = Nothing
             FAdless = g_OPEN_FileAdress
 
