@@ -13,12 +13,15 @@ Public Class frmFileDel
     Dim fn As String = m_strAppPath & g_cp_FN
     Dim mitsuFN As String = m_strAppPath & "\MitsumoriDN\"
     Dim FName As String = Nothing
+    Dim mutex As System.Threading.Mutex
     Private Sub frmFileDel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A named mutex is shared across processes. WaitOne(0) returns at once, and the form
         ' closes if another holder has the mutex.
-        Dim mutex As New System.Threading.Mutex(False, "frmMitsumori")
+        mutex = New System.Threading.Mutex(False, "frmMitsumori")
         If mutex.WaitOne(0, False) = False Then
+            mutex = Nothing
             Me.Close()
+            Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
         setFileName()
@@ -45,14 +48,18 @@ Public Class frmFileDel
         frmM.oleDaFileName.Fill(DsFileName1)
         ii = DsFileName1.tbl_File.Count     '行の数を取得
 
+        lstFileName.Items.Clear()
         If ii > 0 Then
             Me.Button1.Enabled = True
-            lstFileName.Items.Clear()
             ' List index equals table row index, and Button1_Click relies on this. Each item reads
             ' like "name / reg no / car / yyyy/MM/dd".
             For i As Integer = 0 To ii - 1 Step 1
-                ' A failed read keeps the previous item's value for that part, since these
-                ' variables live across iterations.
+                ' A failed read leaves that part empty, since these variables are reset for
+                ' each row.
+                fName = Nothing
+                fTrkNo = Nothing
+                fCarName = Nothing
+                fDate = Nothing
                 Try
                     fName = DsFileName1.tbl_File.Rows(i).Item("FileName")
                 Catch ex As Exception
@@ -89,6 +96,10 @@ Public Class frmFileDel
         frmM.mnuF.Visible = True
         frmM.mnuSakusei.Visible = False
         frmM.mnuSet.Visible = True
+        If Not mutex Is Nothing Then
+            mutex.ReleaseMutex()
+            mutex.Close()
+        End If
         Me.Dispose()
     End Sub
 
