@@ -641,7 +641,7 @@ Partial Public Class frmKokyaku
         '
         Me.lblKCell.BackColor = System.Drawing.SystemColors.Info
         Me.lblKCell.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.lblKCell.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsKokyaku1, "Kokyaku_Jyouhou.KaisyaFAX", True))
+        Me.lblKCell.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DsKokyaku1, "Kokyaku_Jyouhou.KaisyaCell", True))
         Me.lblKCell.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblKCell.Location = New System.Drawing.Point(468, 99)
         Me.lblKCell.Name = "lblKCell"
