@@ -18,7 +18,7 @@ Partial Public Class frmKokyaku
         Dim t As Integer
 
         ' Empty or partial input is ignored here. Only a complete number is range-checked.
-        If TextBox1.Text = vbNullString Then
+        If TextBox1.Text = vbNullString Or TextBox1.Text = "0" Then
             Exit Sub
         End If
         If IsNumeric(TextBox1.Text) = False Then
