@@ -286,11 +286,11 @@ Partial Public Class frmKokyaku
             g_Kokyaku.sD_Syaryou = vbNullString
         End Try
 
-        ' Unlike the other fields, a failure here leaves sD_Syasyu unchanged rather than blanking
-        ' it.
+        ' As with the other fields, a failure here blanks sD_Syasyu.
         Try
             g_Kokyaku.sD_Syasyu = DsSyaryou1.Kokyaku_Syaryou.Rows(m_SIdx).Item("sD_Syasyu")
         Catch ex As Exception
+            g_Kokyaku.sD_Syasyu = vbNullString
         End Try
 
         Try
