@@ -12,6 +12,7 @@ Public Class frmMPrev
 	''' below fails inside its Try.
 	''' </summary>
 	Dim frmM As frmMain = CType(System.Windows.Forms.Form.ActiveForm, DranoRix.frmMain)
+	Private m_Mutex As Mutex
 
     Private Sub frmPrev_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -21,8 +22,11 @@ Public Class frmMPrev
         ' check non-blocking, so a second preview closes instead of waiting for the first.
         Mutex = New Mutex(False, "frmMitsumori")
         If Mutex.WaitOne(0, False) = False Then
+            Mutex.Close()
             Me.Close()
+            Exit Sub
         End If
+        m_Mutex = Mutex
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -98,7 +102,6 @@ Public Class frmMPrev
         Dim flgBool As Boolean = True
 
         Dim rptDoc As New rptPrintM1
-        Dim CrRc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim rcFm As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition
         Dim lnObj1 As CrystalDecisions.CrystalReports.Engine.LineObject
         Dim lgfield As CrystalDecisions.CrystalReports.Engine.FieldObject
@@ -247,7 +250,7 @@ Public Class frmMPrev
 
 
         ' Each formula below is set to a Crystal string literal in single quotes, so the report
-        ' shows the inserted text as it is. That text cannot itself contain a single quote.
+        ' shows the inserted text as it is. A single quote inside company text is doubled.
         rptDoc.SetDataSource(DsPrintM1)
 
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldToryoM")
@@ -256,16 +259,16 @@ Public Class frmMPrev
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaComm")
         ' Jisya_Jyouhou must hold at least one row, and these columns must not be DBNull. These
         ' reads have no Try, so a failure here leaves setPrintMitsumori and Load.
-        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Coment"), String) + "'"
+        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Coment"), String).Replace("'", "''") + "'"
 
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaN")
-        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Jisyamei"), String) + "'"
+        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Jisyamei"), String).Replace("'", "''") + "'"
 
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaPost")
         rcFm.Text = "'〒" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("JPost"), String) + "'"
 
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaJ")
-        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("JJyusyo"), String) + "'"
+        rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("JJyusyo"), String).Replace("'", "''") + "'"
 
         rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaTel")
         rcFm.Text = "'TEL " + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("JTEL"), String) + "'"
@@ -501,7 +504,6 @@ Public Class frmMPrev
 
         Dim flgBool As Boolean = True
         Dim rptDoc As New rptPrintP1
-        Dim CrRc As New CrystalDecisions.CrystalReports.Engine.ReportDocument
         Dim rcFm As CrystalDecisions.CrystalReports.Engine.FormulaFieldDefinition
         Dim lnObj1 As CrystalDecisions.CrystalReports.Engine.LineObject
         Dim dblKS As Double = 0.0
@@ -513,7 +515,7 @@ Public Class frmMPrev
         Try
             '自社名'======================================================================
             rcFm = rptDoc.DataDefinition.FormulaFields.Item("fldJisyaN")
-            rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Jisyamei"), String) + "'"
+            rcFm.Text = "'" + CType(DsJJyohou1.Jisya_Jyouhou.Rows.Item(0).Item("Jisyamei"), String).Replace("'", "''") + "'"
         Catch oExcept As Exception
             '
         End Try
@@ -800,6 +802,17 @@ Public Class frmMPrev
 
     Private Sub frmMPrev_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         ' Releases the viewer, the report and the datasets as soon as the window has closed.
+        If TypeOf Me.crpMitsumoriVew.ReportSource Is ReportDocument Then
+            Dim rpt As ReportDocument = CType(Me.crpMitsumoriVew.ReportSource, ReportDocument)
+            Me.crpMitsumoriVew.ReportSource = Nothing
+            rpt.Close()
+            rpt.Dispose()
+        End If
+        If Not m_Mutex Is Nothing Then
+            m_Mutex.ReleaseMutex()
+            m_Mutex.Close()
+            m_Mutex = Nothing
+        End If
         Me.Dispose()
     End Sub
 End Class

@@ -6,6 +6,7 @@ Imports System.Drawing
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
+        Implements IDisposable
         Private ReadOnly m_definition As New ReportDefinition()
         Private ReadOnly m_data As New DataDefinition()
         Private m_source As DataSet
@@ -34,6 +35,15 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         ' 行の選択式: DataView.RowFilter の式。{?パラメータ名.Start} / {?パラメータ名.End} は渡された値に置き換わる
         Public Property RecordSelectionFormula() As String = ""
+
+        ' 閉じる・破棄: 渡された DataSet を手放す
+        Public Sub Close()
+            m_source = Nothing
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
     End Class
 
     Public Class ReportClass
