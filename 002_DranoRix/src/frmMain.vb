@@ -140,12 +140,12 @@ Partial Public Class frmMain
     ''' entry of the window menu by its command id, wherever that entry sits. When that entry is
     ''' gone, Windows also greys out the title-bar close button.
     ''' </summary>
-    Private Const SC_CLOSE As Long = 61536
+    Private Const SC_CLOSE As Integer = 61536
     ''' <summary>
     ''' Zero is MF_BYCOMMAND, so RemoveMenu reads nPosition as a command id. Giving a zero-based
     ''' position instead would need MF_BYPOSITION, hex 400.
     ''' </summary>
-    Private Const MF_BYCOMMAND As Long = 0
+    Private Const MF_BYCOMMAND As Integer = 0
     Private infEndflg As Boolean
 
     ''' <summary>
@@ -153,12 +153,12 @@ Partial Public Class frmMain
     ''' which can be edited. Any nonzero value resets the menu to its default items and returns no
     ''' usable handle, so such a call would bring back any entry removed earlier.
     ''' </summary>
-    Private Declare Function GetSystemMenu Lib "user32.dll" (ByVal hwnd As IntPtr, ByVal bRevert As Long) As IntPtr
+    Private Declare Function GetSystemMenu Lib "user32.dll" (ByVal hwnd As IntPtr, ByVal bRevert As Integer) As IntPtr
     ''' <summary>
     ''' Win32 RemoveMenu takes the item out of the menu without destroying any submenu it holds. It
     ''' returns nonzero on success and zero on failure. The change belongs to the current window
     ''' handle, so it has to be made again whenever the form's handle is recreated.
     ''' </summary>
-    Private Declare Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal nPosition As Long, ByVal wFlags As Long) As Long
+    Private Declare Function RemoveMenu Lib "user32.dll" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As Integer
 
 End Class

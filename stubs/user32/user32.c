@@ -3,14 +3,14 @@
  * both calls change nothing and return 0, as Windows does when there is no menu. */
 #include <stdint.h>
 
-void *GetSystemMenu(void *hWnd, int64_t bRevert)
+void *GetSystemMenu(void *hWnd, int32_t bRevert)
 {
     (void)hWnd;
     (void)bRevert;
     return 0;
 }
 
-int64_t RemoveMenu(void *hMenu, int64_t uPosition, int64_t uFlags)
+int32_t RemoveMenu(void *hMenu, int32_t uPosition, int32_t uFlags)
 {
     (void)hMenu;
     (void)uPosition;
