@@ -7,6 +7,8 @@ Imports classCalculation
 Partial Public Class frmPaintMain
     Inherits System.Windows.Forms.Form
 
+    Private mtxPaintMain As System.Threading.Mutex
+
     Public Property MylblFukasisuSum() As String
         Set(ByVal Value As String)
             Me.lblFukasisuSum.Text = Value
@@ -69,9 +71,11 @@ Partial Public Class frmPaintMain
         '二重起動チェック
         Dim mt As New System.Threading.Mutex(False, "frmMitsumori")
         If mt.WaitOne(0, False) = False Then
+            mt.Close()
             Me.Close()
             Exit Sub
         End If
+        mtxPaintMain = mt
 
         Me.Cursor = Cursors.WaitCursor
         'DataSet1 を以降の処理の為、クリアーする
@@ -120,6 +124,7 @@ Partial Public Class frmPaintMain
         With g_Kokyaku
             If .sD_Syasyu = Nothing Then
                 Me.cboSyasyu.SelectedIndex = 0
+                Syasyu = Me.cboSyasyu.Text
             Else
                 Syasyu = .sD_Syasyu
             End If
@@ -299,6 +304,7 @@ Partial Public Class frmPaintMain
                         End With
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Exit Sub
                     End Try
                 Case DialogResult.No
                     ' Only tbl_PaintSS is rolled back on No.
@@ -345,6 +351,9 @@ Partial Public Class frmPaintMain
 
         str = CStr(Me.lstSB.SelectedItem)
         i = Me.lstSB.SelectedIndex
+        If i < 0 Then
+            Exit Sub
+        End If
         ' This relies on srch_Parts having filled lstSB and aParts in the same order.
         k = aParts(i)
         With txtBuhinName
@@ -490,7 +499,7 @@ Partial Public Class frmPaintMain
         Dim bno As Integer
         Dim dblSisu As Double
         bi = CStr(Me.cboKubun.SelectedValue)
-        bno = CInt(Me.lblPBNo.Text)
+        bno = (CInt(Me.lblPBNo.Text) \ 100) * 100
         Me.txtBuhinName.Text += " << 低隠蔽塗料加算（" & iBuiy & ") >>"
         ' The low-hiding index depends on both the cboKubun group and the roof part. The two-coat
         ' index below depends only on the part.
@@ -522,7 +531,7 @@ Partial Public Class frmPaintMain
         Dim bno As Integer
         Dim dblSisu As Double
         bi = CStr(Me.cboKubun.SelectedValue)
-        bno = CInt(Me.lblPBNo.Text)
+        bno = (CInt(Me.lblPBNo.Text) \ 100) * 100
         Me.txtBuhinName.Text += " << 低隠蔽塗料加算（" & iBuiy & ") >>"
         Me.txtPSisu.Text = (stTeiInpei(bi, iBuiy)).ToString("F")
         If g_TeiinpeiIdx > 48 Then
@@ -600,7 +609,7 @@ Partial Public Class frmPaintMain
         Dim iBuiy As String = "ﾙｰﾌ"
         Dim bno As Integer
         Dim dblSisu As Double
-        bno = CInt(Me.lblPBNo.Text)
+        bno = (CInt(Me.lblPBNo.Text) \ 100) * 100
         Me.txtBuhinName.Text += " << 2ｺｰﾄｿﾘｯﾄﾞ加算（" & iBuiy & ") >>"
         Me.txtPSisu.Text = (st2Sorid(iBuiy)).ToString("F")
         ' Above 98 the two-coat counter restarts at 50. After it wraps it adds 51 to 99, which
@@ -628,7 +637,7 @@ Partial Public Class frmPaintMain
         Dim iBuiy As String = "ﾙｰﾌ以外"
         Dim bno As Integer
         Dim dblSisu As Double
-        bno = CInt(Me.lblPBNo.Text)
+        bno = (CInt(Me.lblPBNo.Text) \ 100) * 100
         Me.txtBuhinName.Text += " << 2ｺｰﾄｿﾘｯﾄﾞ加算（" & iBuiy & ") >>"
         Me.txtPSisu.Text = (st2Sorid(iBuiy)).ToString("F")
         If g_2SoridIdx > 98 Then
@@ -725,6 +734,11 @@ Partial Public Class frmPaintMain
         End If
     End Sub
     Private Sub frmPaintMain_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+        If Not mtxPaintMain Is Nothing Then
+            mtxPaintMain.ReleaseMutex()
+            mtxPaintMain.Close()
+            mtxPaintMain = Nothing
+        End If
         Me.DsPPanelKubun1 = Nothing
         Me.DsPPanelHani1 = Nothing
         Me.DsBI1.Clear()
