@@ -6,9 +6,10 @@ Partial Public Class frmPaintMain
         ' Only the first row of tbl_PaintKK is used. An existing row is overwritten in place, and
         ' a new row is added only when the table is empty.
         If Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Count > 0 Then
-            ' A failing assignment is swallowed here. Columns set before it keep their new values,
-            ' the rest keep their old ones, and EndEdit is not reached.
+            ' A failing assignment is reported and the edit is cancelled, so every column keeps
+            ' its old value.
             Try
+                Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).BeginEdit()
                 Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).Item("Kiso_KS") = g_PaintKs.Kiso_KS
                 Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).Item("Kiso_Maisu") = g_PaintKs.Kiso_Maisu
                 Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).Item("Teiinpei_KS") = g_PaintKs.Teiinpei_KS
@@ -37,6 +38,8 @@ Partial Public Class frmPaintMain
                 Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).Item("Syasyu") = g_PaintKs.Syasyu
                 Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).EndEdit()
             Catch ex As Exception
+                Me.DsPaintKisoFile1.tbl_PaintKK.Rows.Item(0).CancelEdit()
+                MsgBox(ex.Message)
             End Try
         Else
             Dim pr As DataRow
