@@ -340,7 +340,7 @@ Partial Public Class frmPaintMain
     End Sub
 
     Private Sub txtPRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPRate.KeyPress
-        If e.KeyChar < "0" Or e.KeyChar > "9" Then e.Handled = True
+        If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> Chr(Keys.Back) Then e.Handled = True
         ' Keys.Enter and Keys.Return have the same value, 13.
         If e.KeyChar = Chr(Keys.Enter) Then e.Handled = True
         ' Enter moves focus on with a Tab, which makes txtPRate_Validated commit the rate.
