@@ -240,7 +240,7 @@ Partial Public Class frmSakusei
                         clrCtl()
                         clk()
                     Catch ex As Exception
-
+                        MessageBox.Show(ex.Message, "データの削除", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                     ' The sort is applied again here so it holds even when the delete or update
                     ' threw inside the Try.
@@ -285,9 +285,12 @@ Partial Public Class frmSakusei
         ' Takes the first four digits of iX, e.g. 12345678 gives 1234. iX needs at least four
         ' digits or Substring throws here, outside any Try.
         bh = CInt(CStr(iX).Substring(0, 4))
-        ' lblAN must hold an integer here. An empty label makes CInt throw, and nothing catches
-        ' it.
-        aN = CInt(lblAN.Text)
+        ' An empty lblAN, left blank by the edit handler for a zero or empty cell, is read as 0.
+        Try
+            aN = CInt(lblAN.Text)
+        Catch ex As Exception
+            aN = 0
+        End Try
 
         ' 西暦年と連番を数字に分解 --更新する追加行のもの－－--
         If aN <> bh Then
@@ -413,8 +416,8 @@ Partial Public Class frmSakusei
         End If
         'Enterが押された時
         If e.KeyChar = Chr(13) Then
-            TextBox7.Hide()
             lblBNo.Text = TextBox7.Text
+            TextBox7.Hide()
             TextBox7.Text = Nothing
             lblBNo.Show()
             e.Handled = False
@@ -478,7 +481,9 @@ Partial Public Class frmSakusei
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
         Dim s As String = CType(ListBox2.SelectedValue, String)
         ' The first three values only enable the menu and the two correction values only show
-        ' btnKokkaku. Neither case resets the other control. Only Case Else clears both.
+        ' btnKokkaku. Both are cleared first, so only the control for the current value stays on.
+        mnuBankinsisu.Enabled = False
+        btnKokkaku.Visible = False
         Select Case s
             Case "修理"
                 mnuBankinsisu.Enabled = True
@@ -500,8 +505,10 @@ Partial Public Class frmSakusei
     Private Sub btnIns_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIns.Click
         Dim l As Integer = -1
         Dim cRowC As Integer = CInt(m_RCount) - 1
-        ' RejectChanges undoes every pending change in the table, not only the added row.
-        DsBankin1.Tbl_BKN_SS.RejectChanges() 'テーブル追加要素削除
+        ' Only rows still in the Added state are rejected; other pending changes stay.
+        For r As Integer = DsBankin1.Tbl_BKN_SS.Rows.Count - 1 To 0 Step -1
+            If DsBankin1.Tbl_BKN_SS.Rows(r).RowState = System.Data.DataRowState.Added Then DsBankin1.Tbl_BKN_SS.Rows(r).RejectChanges() 'テーブル追加要素削除
+        Next
         frmM.oleDaBankin.Update(DsBankin1)
         ' The count drops by one, matching the single pending added row being discarded.
         m_RCount = cRowC
