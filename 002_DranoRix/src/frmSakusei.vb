@@ -24,6 +24,7 @@ Partial Public Class frmSakusei
 #End Region
 
     Dim flgIns As Boolean
+    Private mu As System.Threading.Mutex
 
     Friend WithEvents lstBunrui As System.Windows.Forms.ListBox
     Friend WithEvents lstKubn As System.Windows.Forms.ListBox
@@ -91,11 +92,14 @@ Partial Public Class frmSakusei
     Private Sub frmSakusei_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '多重起動状態か？
         Dim i As Integer
-        Dim mu As New System.Threading.Mutex(False, "frmMitsumori")
+        mu = New System.Threading.Mutex(False, "frmMitsumori")
         Dim in_val As Int32 = 0
         ' A zero timeout makes this check return at once instead of waiting for another holder.
         If mu.WaitOne(in_val, False) = False Then
+            mu.Close()
+            mu = Nothing
             Me.Close()
+            Exit Sub
         End If
         Me.Cursor = Cursors.WaitCursor
         frmM = Me.MdiParent
@@ -220,9 +224,15 @@ Partial Public Class frmSakusei
     End Sub
 
     Private Sub frmSakusei_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Closed
+        If mu IsNot Nothing Then
+            mu.ReleaseMutex()
+            mu.Close()
+            mu = Nothing
+        End If
+        If DsBunrui Is Nothing Then Exit Sub
         DsBunrui.Clear()
-        DsKubun.Clear()
-        DsBuhin.Clear()
+        If DsKubun IsNot Nothing Then DsKubun.Clear()
+        If DsBuhin IsNot Nothing Then DsBuhin.Clear()
         If oCon.State = ConnectionState.Open Then
             oCon.Close()
         End If
@@ -230,8 +240,8 @@ Partial Public Class frmSakusei
         lstKubn.DataSource = Nothing
         lstBuhin.DataSource = Nothing
         DsBunrui.Dispose()
-        DsKubun.Dispose()
-        DsBuhin.Dispose()
+        If DsKubun IsNot Nothing Then DsKubun.Dispose()
+        If DsBuhin IsNot Nothing Then DsBuhin.Dispose()
         cmd1.Dispose()
         oDaBunrui.Dispose()
         oCon.Dispose()
@@ -453,14 +463,18 @@ Partial Public Class frmSakusei
         Dim iKo As Integer
 
         If TextBox6.Text = vbNullString Then Exit Sub
+        If Not IsNumeric(TextBox6.Text) Then
+            TextBox6.Select() : TextBox6.SelectAll()
+            Exit Sub
+        End If
 
         iKo = CInt(TextBox6.Text)
         ' A charge that differs from the computed one counts as typed by hand, so the index and
         ' the computed copy are cleared to stop them disagreeing with the saved charge.
         If TextBox6.Text <> Label22.Text Then
+            TextBox5.Text = vbNullString
             TextBox6.Text = iKo.ToString("#,###;-#,###")
 
-            TextBox5.Text = vbNullString
             Label22.Text = vbNullString
 
 
@@ -519,6 +533,7 @@ Partial Public Class frmSakusei
         If TextBox3.Text = vbNullString Or TextBox4.Text = vbNullString Then Label14.Text = vbNullString : Exit Sub
         ' Text that slips past the key filter, such as pasted text, is wiped so the part cost is
         ' only computed from numbers.
+        If TextBox3.Text = "-" Then Label14.Text = vbNullString : Exit Sub
         If Not IsNumeric(TextBox3.Text) Then
             TextBox3.Text = vbNullString
             TextBox3.Select()
