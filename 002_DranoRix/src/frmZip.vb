@@ -40,13 +40,16 @@ Public Class frmZip
    ''' </summary>
    Private frmK As New frmKokyaku
    Private m_tbIndex As Short = 0
+   Private mutex As System.Threading.Mutex
+   Private m_mutexOwned As Boolean = False
 
    Private Sub frmZip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-      ' WaitOne(0) does not block. If another holder owns the named mutex, Close is only
-      ' requested, and the rest of this handler still runs.
-      Dim mutex As New System.Threading.Mutex(False, "frmMitsumori")
-      If Not mutex.WaitOne(0, False) Then
+      ' WaitOne(0) does not block. If another holder owns the named mutex, the form closes.
+      mutex = New System.Threading.Mutex(False, "frmMitsumori")
+      m_mutexOwned = mutex.WaitOne(0, False)
+      If Not m_mutexOwned Then
          Me.Close()
+         Exit Sub
       End If
 
 
@@ -222,6 +225,14 @@ Public Class frmZip
    End Sub
 
    Private Sub frmZip_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+      If mutex IsNot Nothing Then
+         If m_mutexOwned Then
+            mutex.ReleaseMutex()
+            m_mutexOwned = False
+         End If
+         mutex.Close()
+         mutex = Nothing
+      End If
       cn.Dispose()
       Me.Dispose()
    End Sub
@@ -477,7 +488,7 @@ Public Class frmZip
       Dim choson As String = Nothing
       ' Clearing the city list during a prefecture change can raise this event with nothing
       ' selected. This check turns that into a no-op.
-      If lstChoson.SelectedItem IsNot Nothing Then
+      If lstChoson.SelectedItem IsNot Nothing AndAlso lstKenmei.SelectedItem IsNot Nothing Then
          ken = CStr(lstKenmei.SelectedItem)
          choson = CStr(lstChoson.SelectedItem)
          stJyusyo1(ken.Trim(), choson.Trim(), "", 2)
@@ -489,7 +500,7 @@ Public Class frmZip
       Dim choson As String = Nothing
       Dim iki As String = Nothing
 
-      If lstChoson.SelectedItem IsNot Nothing Then
+      If lstChoson.SelectedItem IsNot Nothing AndAlso lstIkimei.SelectedItem IsNot Nothing Then
          ken = CStr(lstKenmei.SelectedItem)
          choson = CStr(lstChoson.SelectedItem)
          iki = CStr(lstIkimei.SelectedItem)
