@@ -7,6 +7,8 @@ Imports System.Threading
 
 Public Class frmFileInport
     Dim dr As String = Application.StartupPath
+    Dim m As Mutex = Nothing
+    Dim mOwned As Boolean = False
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
 
     End Sub
@@ -54,10 +56,11 @@ Public Class frmFileInport
         ' ***** 同じプログラムが起動していないかのチェック *****
         ' Newキーワードを忘れないで下さい。
         ' (Trueだと初期所有権を得る)
-        Dim m As New Mutex(False, "frmFileInport")
+        m = New Mutex(False, "frmFileInport")
 
         ' ミューテックスを既に取得しているか調べる(単にWaitOneすれば良い)
-        If m.WaitOne(0, False) = False Then
+        mOwned = m.WaitOne(0, False)
+        If mOwned = False Then
             ' 取得する事が出来なかった =>
             ' 別のスレッド/プロセスがミューテックスを所有
             ' 既に起動している
@@ -94,6 +97,8 @@ Public Class frmFileInport
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
         ' 登録されていないなら
@@ -112,6 +117,14 @@ Public Class frmFileInport
     End Sub
 
     Private Sub frmFileInport_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        If Not m Is Nothing Then
+            If mOwned Then
+                m.ReleaseMutex()
+                mOwned = False
+            End If
+            m.Close()
+            m = Nothing
+        End If
         DsFileName1 = Nothing
         Me.Dispose()
     End Sub
