@@ -8,13 +8,17 @@ Partial Public Class frmSetting1
 
     End Sub
 
+    Private mutex As System.Threading.Mutex
+
     Private Sub frmSetting1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A zero timeout tests the named mutex without waiting; if another thread or process
         ' already holds "frmMitsumori", the form closes.
-        Dim mutex As New System.Threading.Mutex(False, "frmMitsumori")
+        mutex = New System.Threading.Mutex(False, "frmMitsumori")
         If Not mutex.WaitOne(0, False) Then
+            mutex = Nothing
             Me.Close()
+            Exit Sub
         End If
 
         Me.Cursor = Cursors.WaitCursor
@@ -231,6 +235,10 @@ Partial Public Class frmSetting1
     End Sub
 
     Private Sub frmSetting1_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        If Not mutex Is Nothing Then
+            mutex.ReleaseMutex()
+            mutex.Close()
+        End If
         Me.Dispose()
     End Sub
 

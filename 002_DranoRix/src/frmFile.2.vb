@@ -32,16 +32,20 @@ Partial Public Class frmFile
     ''' g_flgFile selects the mode: False shows the open panel, True shows the save panel.
     ''' DsFileName1 is filled in both modes before the split.
     ''' </summary>
+    Private mtx As System.Threading.Mutex
+
     Private Sub frmFile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim blnFlag As Boolean = True
         Dim cnt As Integer
         ' The mutex name is visible machine-wide. A zero timeout tests ownership without waiting,
         ' so a second holder closes this dialog at once.
-        Dim mtx As New System.Threading.Mutex(False, "frmMitsumori")
+        mtx = New System.Threading.Mutex(False, "frmMitsumori")
         cnt = 0
         If mtx.WaitOne(0, False) = False Then
             ' 既に起動していると判断する
+            mtx = Nothing
             Me.Close()
+            Exit Sub
         End If
 
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
@@ -395,6 +399,10 @@ Partial Public Class frmFile
     End Sub
 
     Private Sub frmFile_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not mtx Is Nothing Then
+            mtx.ReleaseMutex()
+            mtx.Close()
+        End If
         'データセットの破棄
         DsDP1.Dispose()
         DsKJ1.Dispose()

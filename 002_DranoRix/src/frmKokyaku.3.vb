@@ -46,6 +46,8 @@ Partial Public Class frmKokyaku
         End Set
     End Property
 
+    Private MMs As Mutex
+
 #Region "フォームロード"
     Private Sub frmKokyaku_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -53,11 +55,13 @@ Partial Public Class frmKokyaku
         Dim blnFlg As Boolean = True
         ' The named mutex is shared across processes. WaitOne(0) returns at once instead of
         ' waiting, so the form closes when another holder owns it.
-        Dim MMs As New Mutex(False, "frmMitsumori")
+        MMs = New Mutex(False, "frmMitsumori")
         Dim blnOwned As Boolean
         blnOwned = MMs.WaitOne(0, False)
         If blnOwned = False Then
+            MMs = Nothing
             Me.Close()
+            Exit Sub
         End If
 
         Dim Ers As Exception
@@ -289,6 +293,10 @@ Partial Public Class frmKokyaku
     ''' Datasets are emptied and released when the form closes, because each open refills them.
     ''' </summary>
     Private Sub frmKokyaku_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Closed
+        If Not MMs Is Nothing Then
+            MMs.ReleaseMutex()
+            MMs.Close()
+        End If
         DsKokyaku1.Clear()
         DsSyaryou1.Clear()
         DsTouroku1.Clear()
