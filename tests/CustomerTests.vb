@@ -15,7 +15,7 @@ Public Class CustomerTests
         TestData.Folder002()
         g_Kokyaku = Nothing
         Db("INSERT INTO Kokyaku_Jyouhou (KNo, Namae, Post, TEL, KKubun) VALUES (1, '山田太郎', '102-0072', '03-1111-2222', 0);" &
-           "INSERT INTO Kokyaku_Jyouhou (KNo, KaisyaN, KKubun) VALUES (2, '鈴木商事', -1);" &
+           "INSERT INTO Kokyaku_Jyouhou (KNo, KaisyaN, KaisyaFAX, KaisyaCell, KKubun) VALUES (2, '鈴木商事', '03-3333-4444', '090-5555-6666', -1);" &
            "INSERT INTO Kokyaku_Syaryou (SNo, KNo, Touroku, Syamei, Meka, IroSyurui, dat_Maka, dat_Syasyu, Syonendo) VALUES " &
            "(1, 1, '品川300あ1234', 'ノート', '日産', 'ソリッド', 'Nissan', 'M_TS', NULL), (2, 1, '練馬500い5678', 'デミオ', 'マツダ', 'メタリック', 'Toyota', 'M_TT', '平成20年04月'), (3, 2, '足立400う1', 'ハイエース', 'トヨタ', 'ソリッド', 'Toyota', 'M_TK', NULL);")
     End Sub
@@ -58,7 +58,7 @@ Public Class CustomerTests
                    Assert.Equal({"デミオ", "2", "トラック・バン"}, {k.Label93.Text, k.lblSNo.Text, k.lblDatSyasyu.Text})
                    k.rdoKaisyaN.Checked = True
                    Assert.Equal({"鈴木商事"}, k.lstKokyakuN.Items.Cast(Of String)())
-                   Assert.Equal({"2", "会社", "ハイエース", "軽自動車"}, {k.lblKNo.Text, k.lblKubun.Text, k.Label93.Text, k.lblDatSyasyu.Text})
+                   Assert.Equal({"2", "会社", "ハイエース", "軽自動車", "090-5555-6666"}, {k.lblKNo.Text, k.lblKubun.Text, k.Label93.Text, k.lblDatSyasyu.Text, k.lblKCell.Text})
                End Sub)
     End Sub
 

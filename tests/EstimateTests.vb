@@ -70,6 +70,18 @@ Public Class EstimateTests
         Ui.Run(Sub() m.Dispose())
     End Sub
 
+    ' 端数処理は積そのものに掛ける: 1.25 × 4,350 = 5,437.5 の切り捨て、1.1 × 8,000 と 110 円の 10% の切り上げ
+    <Fact>
+    Public Sub RoundingWorksOnTheExactProduct()
+        Dim kei As New classCalculation.GoukeiKeisan
+        Assert.Equal(5437, kei.koutin(1.25, 4350, 0, 2))
+        Assert.Equal(8800, kei.koutin(1.1, 8000, 0, 1))
+        kei.Syoukei = 110
+        kei.SyouhiZeiritu = 10 / 100
+        Assert.Equal(110, kei.Nebikigo)
+        Assert.Equal(11, kei.Syouhizei(0, 1))
+    End Sub
+
     <Fact>
     Public Sub TotalsFollowWhenAWorkScreenCloses()
         Dim mi As frmMitsumori = NewEstimate()
@@ -193,6 +205,7 @@ Public Class EstimateTests
                    Ui.WhenShown(Of frmFileDel)(Sub(f)
                                                    f.lstFileName.SelectedIndex = 0
                                                    f.Button1.PerformClick()
+                                                   Assert.Equal(0, f.lstFileName.Items.Count)
                                                    f.Close()
                                                End Sub)
                    m.mnuFileDel.PerformClick()

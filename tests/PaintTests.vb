@@ -127,6 +127,8 @@ Public Class PaintTests
     Public Sub BumperWithSeparateToningIsSavedWithItsColour()
         Ui.Run(Sub()
                    Ui.WhenShown(Of DranoRix.dlgBampa)(Sub(d)
+                                                          ' 打ち始めの符号や文字は 0 として扱う
+                                                          d.txtFrSisu.Text = "-" : d.txtRrKoutin.Text = "-" : d.txtBSisu.Text = "a"
                                                           ' 新品・普通・メタリック・一色 3.20 + 標準 0.50 + 絞 0.30
                                                           d.lstFrBampa.SelectedIndex = 1
                                                           d.rdoFrHyoujyun.Checked = True

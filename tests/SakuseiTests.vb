@@ -70,6 +70,10 @@ Public Class SakuseiTests
                                               End Sub)
                    f.mnuBankinsisu.PerformClick()
                    Assert.Equal({"8 d㎡　( B )", "1.69", "13,520"}, {f.TextBox2.Text, f.TextBox5.Text, f.TextBox6.Text})
+                   ' 手で打った工賃は残り、指数が消える
+                   f.TextBox6.Focus() : f.TextBox6.Text = "9000"
+                   f.TextBox3.Focus()
+                   Assert.Equal({"", "9,000"}, {f.TextBox5.Text, f.TextBox6.Text})
                End Sub)
     End Sub
 
