@@ -22,7 +22,7 @@ Partial Public Class frmMain
 		Dim hMenu As IntPtr = GetSystemMenu(Me.Handle, 0)
 		' Removing SC_CLOSE disables the title-bar close button, so mnuExit is meant to be the
 		' only way out of the window.
-		RemoveMenu(hMenu, SC_CLOSE, 0)
+		RemoveMenu(hMenu, SC_CLOSE, MF_BYCOMMAND)
 
 		Dim w_file, w_file2, w_file3, w_file4, w_file5 As String
 
