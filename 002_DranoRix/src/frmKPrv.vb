@@ -42,4 +42,8 @@ Public Class frmKPrv
         End Try
 
     End Sub
+
+    Private Sub frmKPrv_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+        If TypeOf crKJVew.ReportSource Is rptKokyakuJ Then CType(crKJVew.ReportSource, rptKokyakuJ).Dispose()
+    End Sub
 End Class
