@@ -9,17 +9,15 @@ Public Class frmPrvw1
     ''' </summary>
     Private frmM As frmMain = CType(Form.ActiveForm, frmMain)
     Private m_Mutex As Threading.Mutex = Nothing
-    Private m_MutexOwned As Boolean = False
     Private Sub frmPrvw1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' WaitOne(0) returns at once. If another holder owns this named mutex, the form closes.
-        Dim MutexProcess As Threading.Mutex = New Threading.Mutex(False, "frmMitsumori")  '一つだけ起動
-        m_Mutex = MutexProcess
+        m_Mutex = New Threading.Mutex(False, "frmMitsumori")  '一つだけ起動
 
-        If MutexProcess.WaitOne(0, False) = False Then
+        If m_Mutex.WaitOne(0, False) = False Then
+            m_Mutex = Nothing
             Me.Close()
             Exit Sub
         End If
-        m_MutexOwned = True
 
         Me.Cursor = Cursors.WaitCursor
         Me.ControlBox = Not ControlBox
@@ -241,10 +239,8 @@ Public Class frmPrvw1
 
     Private Sub frmPrvw1_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If Not m_Mutex Is Nothing Then
-            If m_MutexOwned Then m_Mutex.ReleaseMutex()
-            m_MutexOwned = False
+            m_Mutex.ReleaseMutex()
             m_Mutex.Close()
-            m_Mutex = Nothing
         End If
         If TypeOf crPrv.ReportSource Is ReportDocument Then CType(crPrv.ReportSource, ReportDocument).Dispose()
         DsJisya1 = Nothing

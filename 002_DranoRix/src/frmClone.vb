@@ -23,7 +23,6 @@ Public Class frmClone
     Dim cloneNewFile As String = Nothing '複製先＆ファイル名
 
     Dim clsMutex As System.Threading.Mutex = Nothing
-    Dim mutexOwned As Boolean = False
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Close()
@@ -32,10 +31,8 @@ Public Class frmClone
 
     Private Sub frmClone_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         If clsMutex IsNot Nothing Then
-            If mutexOwned Then clsMutex.ReleaseMutex()
-            mutexOwned = False
+            clsMutex.ReleaseMutex()
             clsMutex.Close()
-            clsMutex = Nothing
         End If
     End Sub
 
@@ -46,9 +43,9 @@ Public Class frmClone
         Dim B As Integer = 0
 
         'MUTEXを取得できなかった場合
-        mutexOwned = clsMutex.WaitOne(0, False)
-        If mutexOwned = False Then
+        If clsMutex.WaitOne(0, False) = False Then
             '二重起動を許さないのならば、ここでAppplcation.Exit する
+            clsMutex = Nothing
             Me.Close()
             Exit Sub
         End If

@@ -41,13 +41,12 @@ Public Class frmZip
    Private frmK As New frmKokyaku
    Private m_tbIndex As Short = 0
    Private mutex As System.Threading.Mutex
-   Private m_mutexOwned As Boolean = False
 
    Private Sub frmZip_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
       ' WaitOne(0) does not block. If another holder owns the named mutex, the form closes.
       mutex = New System.Threading.Mutex(False, "frmMitsumori")
-      m_mutexOwned = mutex.WaitOne(0, False)
-      If Not m_mutexOwned Then
+      If Not mutex.WaitOne(0, False) Then
+         mutex = Nothing
          Me.Close()
          Exit Sub
       End If
@@ -226,12 +225,8 @@ Public Class frmZip
 
    Private Sub frmZip_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
       If mutex IsNot Nothing Then
-         If m_mutexOwned Then
-            mutex.ReleaseMutex()
-            m_mutexOwned = False
-         End If
+         mutex.ReleaseMutex()
          mutex.Close()
-         mutex = Nothing
       End If
       cn.Dispose()
       Me.Dispose()

@@ -8,7 +8,6 @@ Imports System.Threading
 Public Class frmFileInport
     Dim dr As String = Application.StartupPath
     Dim m As Mutex = Nothing
-    Dim mOwned As Boolean = False
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
 
     End Sub
@@ -59,11 +58,11 @@ Public Class frmFileInport
         m = New Mutex(False, "frmFileInport")
 
         ' ミューテックスを既に取得しているか調べる(単にWaitOneすれば良い)
-        mOwned = m.WaitOne(0, False)
-        If mOwned = False Then
+        If m.WaitOne(0, False) = False Then
             ' 取得する事が出来なかった =>
             ' 別のスレッド/プロセスがミューテックスを所有
             ' 既に起動している
+            m = Nothing
             Me.Close()
         End If
         dr = Application.StartupPath
@@ -118,12 +117,8 @@ Public Class frmFileInport
 
     Private Sub frmFileInport_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         If Not m Is Nothing Then
-            If mOwned Then
-                m.ReleaseMutex()
-                mOwned = False
-            End If
+            m.ReleaseMutex()
             m.Close()
-            m = Nothing
         End If
         DsFileName1 = Nothing
         Me.Dispose()
