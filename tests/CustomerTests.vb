@@ -42,20 +42,35 @@ Public Class CustomerTests
         GetType(Control).GetMethod("On" & name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
     End Sub
 
-    ' OK を押して、確認に「はい」と答える
-    Private Sub Save()
-        Ui.AnswerMessage(messages, DialogResult.Yes)
+    ' OK を押して、確認に「はい」と答える (answerNext のときは続くメッセージにも答える)
+    Private Sub Save(Optional ByVal answerNext As Boolean = False)
+        If answerNext Then
+            Ui.WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
+                         Sub(f)
+                             messages.Add(Ui.MessageText(f))
+                             f.DialogResult = DialogResult.Yes
+                             Ui.AnswerMessage(messages)
+                         End Sub)
+        Else
+            Ui.AnswerMessage(messages, DialogResult.Yes)
+        End If
         k.Button1.PerformClick()
     End Sub
 
     <Fact>
     Public Sub ListsPersonsOrCompaniesAndShowsTheChosenVehicle()
+        ' 同名のお客様 (登録番号のない車両が先)
+        Db("INSERT INTO Kokyaku_Jyouhou (KNo, Namae, KKubun) VALUES (3, '山田太郎', 0);" &
+           "INSERT INTO Kokyaku_Syaryou (SNo, KNo, Touroku, Syamei) VALUES (4, 3, NULL, 'フィット'), (5, 3, '所沢300え9', 'ヴィッツ');")
         Ui.Run(Sub()
                    Open()
-                   Assert.Equal({"山田太郎"}, k.lstKokyakuN.Items.Cast(Of String)())
+                   Assert.Equal({"山田太郎", "山田太郎"}, k.lstKokyakuN.Items.Cast(Of String)())
                    Assert.Equal({"品川300あ1234", "練馬500い5678"}, k.lstSaryoNo.Items.Cast(Of String)())
                    k.lstSaryoNo.SelectedIndex = 1
                    Assert.Equal({"デミオ", "2", "トラック・バン"}, {k.Label93.Text, k.lblSNo.Text, k.lblDatSyasyu.Text})
+                   k.lstKokyakuN.SelectedIndex = 1
+                   Assert.Equal("3", k.lblKNo.Text)
+                   Assert.Equal({"記入なし", "所沢300え9"}, k.lstSaryoNo.Items.Cast(Of String)())
                    k.rdoKaisyaN.Checked = True
                    Assert.Equal({"鈴木商事"}, k.lstKokyakuN.Items.Cast(Of String)())
                    Assert.Equal({"2", "会社", "ハイエース", "軽自動車", "090-5555-6666"}, {k.lblKNo.Text, k.lblKubun.Text, k.Label93.Text, k.lblDatSyasyu.Text, k.lblKCell.Text})
@@ -84,12 +99,14 @@ Public Class CustomerTests
                                                 d.Button2.PerformClick()
                                             End Sub)
                    Raise(k.txtYuko, "DoubleClick") : Raise(k.txtYuko, "GotFocus")
+                   Ui.AnswerMessage(messages)
+                   k.txtSyonen.Text = "ab" : Raise(k.txtSyonen, "Leave")
                    k.txtSyonen.Text = "20" : k.TextBox1.Text = "04" : Raise(k.txtSyonen, "Validated")
                    k.cboKokino.SelectedIndex = 2 : k.cboKokino.SelectionLength = 0 ' 選んだ後、欄の文字は選択されていない
                    Save()
                    Assert.Equal("佐藤花子", k.lstKokyakuN.SelectedItem)
                End Sub)
-        Assert.Equal({"顧客データを追加しますか？"}, messages)
+        Assert.Equal({"入力値が違います。", "顧客データを追加しますか？"}, messages)
         Assert.Equal("3|佐藤花子|0", Db("SELECT CAST(KNo AS INT), Namae, KKubun FROM Kokyaku_Jyouhou WHERE KNo = 3;"))
         Assert.Equal("4|3|横浜300さ12|ホンダ|Honda|M_TS|S01|平成20年04月|2027-03-15 00:00:00|撥水クリア",
                      Db("SELECT CAST(SNo AS INT), CAST(KNo AS INT), Touroku, Meka, dat_Maka, dat_Syasyu, sD_SyaryouID, Syonendo, Yuko, Koukinou FROM Kokyaku_Syaryou WHERE SNo = 4;"))
@@ -107,6 +124,12 @@ Public Class CustomerTests
                    Assert.Equal("佐藤花子", k.txtName.Text)
                    k.txtTEL.Text = "045-000-1111"
                    Save()
+                   ' 保存に失敗したら知らせる
+                   k.MenuItem4.PerformClick()
+                   Db("ALTER TABLE Kokyaku_Jyouhou RENAME TO kj;")
+                   Save(answerNext:=True)
+                   Db("ALTER TABLE kj RENAME TO Kokyaku_Jyouhou;")
+                   Assert.Equal(4, messages.Count)
                    k.MenuItem8.PerformClick()
                    Assert.Equal("品川1", k.txtTouroku.Text)
                    k.txtKataSitei.Text = "12345"
@@ -214,18 +237,28 @@ Public Class CustomerTests
             "INSERT INTO Kokyaku_Jyouhou (KNo, Namae, KKubun) VALUES (7, '佐藤一郎', 0);" &
             "INSERT INTO Kokyaku_Syaryou (SNo, KNo, Syonendo, Meka, Touroku, KataSitei, Ruibetu, Yuko) VALUES " &
             "(5, 7, '2003/04/15 0:00:00', '日産', '横浜500あ1', '123', '45', '2027-05-01 00:00:00'), (6, 7, '2010/07/01', 'マツダ', NULL, NULL, NULL, NULL);")
+        ' 車両の表がないファイル: 取り込めたお客様は残し、失敗を知らせて閉じる
+        Dim noCars As String = Path.Combine(Directory.GetCurrentDirectory(), "Pro", "KokyakuDB.mdb")
+        Directory.CreateDirectory(Path.GetDirectoryName(noCars))
+        TestData.Sqlite(noCars, File.ReadAllText(Path.Combine(TestData.Root, "002_DranoRix/src/DataDN/KokyakuDB.sql")) &
+            "DROP TABLE Kokyaku_Syaryou; INSERT INTO Kokyaku_Jyouhou (KNo, Namae, KKubun) VALUES (8, '高橋次郎', 0);")
         Ui.Run(Sub()
                    m = New frmMain
                    m.Show()
                    Ui.Activate(m)
                    Assert.True(m.mnuKDInp.Enabled)
-                   Ui.WhenShown(Of dlgKDInp)(Sub(d)
-                                                 d.txt1.Text = old
-                                                 d.btnExc.PerformClick()
-                                             End Sub)
-                   m.mnuKDInp.PerformClick()
+                   Ui.AnswerMessage(messages)
+                   For Each f As String In {old, noCars}
+                       Ui.WhenShown(Of dlgKDInp)(Sub(d)
+                                                     d.txt1.Text = f
+                                                     d.btnExc.PerformClick()
+                                                 End Sub)
+                       Ui.Activate(m)
+                       m.mnuKDInp.PerformClick()
+                   Next
                End Sub)
-        Assert.Equal("7|佐藤一郎", Db("SELECT CAST(KNo AS INT), Namae FROM Kokyaku_Jyouhou;"))
+        Assert.Single(messages)
+        Assert.Equal("7|佐藤一郎" & vbLf & "8|高橋次郎", Db("SELECT CAST(KNo AS INT), Namae FROM Kokyaku_Jyouhou ORDER BY KNo;"))
         Assert.Equal("5|7|2003/04|横浜500あ1|00123|0045|Nissan|M_TS|2027-05-01 00:00:00" & vbLf & "6|7|2010/07|6|||Toyota|M_TS|",
                      Db("SELECT CAST(SNo AS INT), CAST(KNo AS INT), Syonendo, Touroku, KataSitei, Ruibetu, dat_Maka, dat_Syasyu, CASE WHEN SNo = 5 THEN Yuko END FROM Kokyaku_Syaryou ORDER BY SNo;"))
         Assert.Empty(Directory.GetFiles("Tmp"))
@@ -237,13 +270,7 @@ Public Class CustomerTests
                    Open()
                    k.MenuItem3.PerformClick()
                    k.txtTouroku.Text = "品川1"
-                   Ui.WhenShown(Function(f) f.GetType().Name = "MessageBoxForm",
-                                Sub(f)
-                                    messages.Add(Ui.MessageText(f))
-                                    f.DialogResult = DialogResult.Yes
-                                    Ui.AnswerMessage(messages)
-                                End Sub)
-                   k.Button1.PerformClick()
+                   Save(answerNext:=True)
                End Sub)
         Assert.Equal({"顧客データを追加しますか？", "個人名と会社名が入力されておりません。"}, messages)
         Assert.Equal("2|3", Db("SELECT count(*) FROM Kokyaku_Jyouhou; SELECT count(*) FROM Kokyaku_Syaryou;").Replace(vbLf, "|"))

@@ -106,9 +106,11 @@ Public Class EstimateTests
     Public Sub SaveWritesTheFileAndItsRow()
         Dim mi As frmMitsumori = NewEstimate()
         Dim messages As New List(Of String)
+        ' 同じお客様・同じ見積番号のファイルは上書きする
+        Dim saved As String = Path.Combine(m_dir, "MitsumoriDN", "山田太郎_" & g_Denpyo.DNo & ".mdb")
+        File.WriteAllText(saved, "")
         Save(mi, messages:=messages)
         Assert.Equal({"新規作成ファイルを保存しますか？"}, messages)
-        Dim saved As String = Path.Combine(m_dir, "MitsumoriDN", "山田太郎_" & g_Denpyo.DNo & ".mdb")
         Assert.True(File.Exists(saved))
         Assert.Equal("山田太郎_" & g_Denpyo.DNo & ".mdb|16,500", Files())
         Assert.Equal("16500|山田太郎", TestData.Sqlite(saved, "SELECT Gsum FROM DP; SELECT Namae FROM tbl_KJ;").Replace(vbLf, "|"))

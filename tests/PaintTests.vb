@@ -75,6 +75,10 @@ Public Class PaintTests
 
                    Dim messages As New List(Of String)
                    Ui.AnswerMessage(messages, DialogResult.Yes)
+                   ' 行を選ばずに削除しても何も消さない
+                   p.btnDel.PerformClick()
+                   Assert.Empty(messages)
+                   Assert.Equal(2, p.DsPaint1.tbl_PaintSS.Count)
                    p.DG2.Select(0)
                    p.btnDel.PerformClick()
                    Assert.Single(messages)

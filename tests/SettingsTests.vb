@@ -91,6 +91,34 @@ Public Class SettingsTests
         Assert.Equal("5|2750", Sql("DataDN/BasicData.mdb", "SELECT HZNo, kingaku FROM HikazeiDB WHERE Koumoku = '車庫証明';"))
     End Sub
 
+    ' 行を選ばずに押した編集・削除と、読めない係数は何も変えない
+    <Fact>
+    Public Sub NothingChosenOrAnUnreadableCoefficientChangesNothing()
+        Dim messages As New List(Of String)
+        Dim titles As Integer
+        Dim waiting As Boolean
+        Dim keisu As String = Sql("DataDN/PartDB.mdb", "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;")
+        WithMain(Sub(m) Setting(m, Sub(f)
+                                       f.TabControl1.SelectedTab = f.TabPage2
+                                       f.Button7.PerformClick()
+                                       titles = f.ListBox2.Items.Count
+                                       waiting = f.Cursor Is Cursors.WaitCursor
+                                       f.TabControl1.SelectedTab = f.TabPage5
+                                       Ui.AnswerMessage(messages, DialogResult.Yes)
+                                       f.Button13.PerformClick()
+                                       f.ListBox5.SelectedIndex = 0
+                                       f.Button13.PerformClick()
+                                       f.TabControl1.SelectedTab = f.TabPage10
+                                       f.txtM.Text = "1..2"
+                                       f.Button26.PerformClick()
+                                   End Sub))
+        Assert.Equal(CInt(Sql("DataDN/BasicData.mdb", "SELECT COUNT(*) FROM M_TTitle;")), titles)
+        Assert.False(waiting)
+        Assert.Equal({"削除してよろしいですか？"}, messages)
+        Assert.Equal("7", Sql("DataDN/BasicData.mdb", "SELECT COUNT(*) FROM M_Sagyo;"))
+        Assert.Equal(keisu, Sql("DataDN/PartDB.mdb", "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;"))
+    End Sub
+
     <Fact>
     Public Sub CompanyDetailsAreSavedAndNeedAName()
         Dim messages As New List(Of String)

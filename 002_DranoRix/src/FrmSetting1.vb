@@ -275,7 +275,7 @@ Partial Public Class frmSetting1
         End Try
 
         ' The list is unbound while the row changes and rebound with the same display and value
-        ' members afterwards.
+        ' members afterwards, also when there is no selection or the update fails.
         ListBox2.DataSource = Nothing
 
         Try
@@ -284,7 +284,6 @@ Partial Public Class frmSetting1
             DsTitle1.M_TTitle.Rows(li).EndEdit()
             frmM.olDATitle.Update(DsTitle1)
         Catch ex As Exception
-            Exit Sub
         End Try
         ListBox2.DataSource = DsTitle1.Tables("M_TTitle")
         ListBox2.DisplayMember = "表題"

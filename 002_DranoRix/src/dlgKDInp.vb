@@ -59,6 +59,7 @@ Public Class dlgKDInp
 
         c.ConnectionString = "Provider=Microsoft.jet.OLEDB.4.0;Data Source=" & fn
         c.Open()    'アクセスファイルを開く
+        Try
 
         '**住所**
         aDpt = New OleDbDataAdapter("SELECT * FROM Kokyaku_Jyouhou ORDER BY KNo", c)
@@ -169,8 +170,8 @@ Public Class dlgKDInp
             adr = Nothing
         Next
 
-        ' All customer rows are written in one Update. This call has no Try, so a failure here
-        ' ends the import before the vehicle stage.
+        ' All customer rows are written in one Update. A failure here is shown and ends the import
+        ' before the vehicle stage.
         frmM.oleDaKokyaku.Update(DsKokyaku1)
         aDSet.Clear()
         aDpt = Nothing
@@ -397,14 +398,18 @@ Public Class dlgKDInp
         eDSet.Clear()
         eDpt = Nothing
         eDSet = Nothing
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
         Try
-            ' The connection is closed before the dialog closes, so the temporary copy is no
-            ' longer locked when Closed deletes it.
+            ' The connection is closed before the dialog closes, also after a failure, so the
+            ' temporary copy is no longer locked when Closed deletes it.
             c.Close()
             c = Nothing
 
         Catch ex As Exception
 
+        End Try
         End Try
 
     End Sub

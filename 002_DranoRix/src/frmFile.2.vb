@@ -442,7 +442,7 @@ Partial Public Class frmFile
         ficp = mitsuFN & FName
 
         ' New file: savDataFile runs before the copy so that the copied database includes the data
-        ' just written. File.Copy without overwrite throws if ficp already exists.
+        ' just written. The copy overwrites a file of the same name, as the overwrite branch does.
         If m_blnNew = True Then
             '新規作成したファイルを保存する場合
             s = MessageBox.Show("新規作成ファイルを保存しますか？", "ファイルの新規保存", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
@@ -453,7 +453,7 @@ Partial Public Class frmFile
                     '見積書ファイル作成
                     If System.IO.File.Exists(fn) = True Then
                         '上書きコピー
-                        System.IO.File.Copy(fn, ficp)
+                        System.IO.File.Copy(fn, ficp, True)
                     Else
                         MsgBox("ファイルが有りません")
                     End If

@@ -385,9 +385,9 @@ Partial Public Class frmKokyaku
     End Sub
 
     ''' <summary>
-    ''' Returns the row index of the first customer whose name in the active list mode equals nm.
-    ''' Duplicate names always resolve to the first row. With no match the result is 0, which is the
-    ''' first row.
+    ''' Returns the row index of the selected list entry, whose name in the active list mode equals
+    ''' nm. Rows with a blank name are counted out as in stKlst, so duplicate names resolve to their
+    ''' own rows. With no match the result is 0, which is the first row.
     ''' </summary>
     Private Function surcKNam(ByVal nm As String) As Integer
 
@@ -395,6 +395,7 @@ Partial Public Class frmKokyaku
         Dim srcKokyaku As String = Nothing
 
         Dim i As Integer
+        Dim n As Integer = -1
         Dim Ers As Exception
 
         srcmCnt = DsKokyaku1.Kokyaku_Jyouhou.Count - 1
@@ -407,15 +408,17 @@ Partial Public Class frmKokyaku
                     If CStr(DsKokyaku1.Kokyaku_Jyouhou.Rows(i).Item(14)) = Nothing Then
                     Else
                         srcKokyaku = DsKokyaku1.Kokyaku_Jyouhou.Rows(i).Item(14)
+                        n += 1
                     End If
                 ElseIf rdoKaisyaN.Checked = True Then
                     If CStr(DsKokyaku1.Kokyaku_Jyouhou.Rows(i).Item(8)) = Nothing Then
                     Else
                         srcKokyaku = DsKokyaku1.Kokyaku_Jyouhou.Rows(i).Item(8)
+                        n += 1
                     End If
                 End If
 
-                If srcKokyaku = nm Then
+                If srcKokyaku = nm And n = lstKokyakuN.SelectedIndex Then
                     surcKNam = i
                     Exit For
                 End If
@@ -460,7 +463,6 @@ Partial Public Class frmKokyaku
                         Catch Ers As Exception
                             srcCar = "記入なし"
                             srcFlg = True
-                            Exit For
                         End Try
                         lstSaryoNo.Items.Add(srcCar)
                     End If

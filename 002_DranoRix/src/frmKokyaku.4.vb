@@ -125,8 +125,8 @@ Partial Public Class frmKokyaku
     ''' </summary>
     Private Sub editKokyaku()
 
-        ' The Catch is empty, so on any exception the remaining steps, including the save and the
-        ' screen reset, are skipped without a message.
+        ' On any exception the remaining steps, including the save and the screen reset, are
+        ' skipped and the error is shown, as in newCarData and editCarData.
         Try
 
             '#######################################################
@@ -229,7 +229,7 @@ Partial Public Class frmKokyaku
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -708,9 +708,8 @@ Partial Public Class frmKokyaku
         Dim tNengo As Integer 'txtSyonenの変換値
         Dim tNengoTo As Integer
         Dim tNengoFrom As Integer
-        ' Under Option Strict Off the text is converted implicitly, so non-numeric input throws
-        ' here.
-        tNengo = txtSyonen.Text
+        ' Non-numeric input, e.g. pasted text, leaves 0, which is below every era's start.
+        If IsNumeric(txtSyonen.Text) Then tNengo = txtSyonen.Text
         ' An empty end value means the era has no upper limit, so any value above the start
         ' passes.
         If IsDBNull(DsNengo1.T_Nengo.Rows(i).Item(3)) Then

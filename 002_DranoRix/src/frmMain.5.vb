@@ -8,12 +8,16 @@ Partial Public Class frmMain
 
 
 #End Region
+	Private dp As System.Threading.Mutex
+
 	Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		' A second running copy finds this mutex already held, because its name is this form's
-		' full type name, and calls Application.Exit.
-		Dim dp As New System.Threading.Mutex(False, Me.GetType.FullName)
+		' full type name, and calls Application.Exit. The form keeps the mutex while it runs.
+		dp = New System.Threading.Mutex(False, Me.GetType.FullName)
 		If dp.WaitOne(0, False) = False Then
+			infEndflg = True
 			Application.Exit()
+			Exit Sub
 		End If				'***ＧＯ***
 
 		Dim lngCnt As Long = 0

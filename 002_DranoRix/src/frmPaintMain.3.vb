@@ -503,7 +503,8 @@ Partial Public Class frmPaintMain
         GCnt = DsPaint1.tbl_PaintSS.DefaultView.Count
         Dim flgS As Boolean = False
         Dim IdxS As Integer = -1
-        Dim intPno As Integer = 0
+        ' Pno numbering starts at 0, so -1 matches no row when no grid row is selected.
+        Dim intPno As Integer = -1
         Dim intrnum As Integer
         intrnum = -1
 

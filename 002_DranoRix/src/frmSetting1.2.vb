@@ -160,6 +160,10 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         result = MessageBox.Show("削除してよろしいですか？", "削除", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         Select Case result
             Case DialogResult.Yes
@@ -254,6 +258,10 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         result = MessageBox.Show("削除してよろしいですか？", "削除", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         Select Case result
             Case DialogResult.Yes
@@ -345,6 +353,10 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         result = MessageBox.Show("削除してよろしいですか？", "削除", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         Select Case result
             Case DialogResult.Yes

@@ -112,9 +112,10 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txtS.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(1).Item("Keisu")
         Finally
-            ' A failed CDbl leaves tmp at 0, so empty or unparsable text saves 0 rather than
-            ' skipping the row. Rows 1 to 6 are fixed positions; row 0 is never written.
+            ' A failed CDbl takes the stored coefficient back, so empty or unparsable text leaves
+            ' the row as it was. Rows 1 to 6 are fixed positions; row 0 is never written.
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(1).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(1).EndEdit()
             ' Resetting tmp keeps a failed parse in the next block from saving this box's value.
@@ -124,6 +125,7 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txtM.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(2).Item("Keisu")
         Finally
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(2).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(2).EndEdit()
@@ -133,6 +135,7 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txt2P.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(3).Item("Keisu")
         Finally
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(3).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(3).EndEdit()
@@ -142,6 +145,7 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txt3P.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(4).Item("Keisu")
         Finally
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(4).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(4).EndEdit()
@@ -151,6 +155,7 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txt2.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(5).Item("Keisu")
         Finally
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(5).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(5).EndEdit()
@@ -160,6 +165,7 @@ Partial Public Class frmSetting1
         Try
             tmp = CDbl(txt3.Text)
         Catch ex As Exception
+            tmp = DsZairyoWarimasi1.Zairyo_warimasi.Rows(6).Item("Keisu")
         Finally
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(6).Item("Keisu") = tmp
             DsZairyoWarimasi1.Zairyo_warimasi.Rows(6).EndEdit()
