@@ -97,7 +97,9 @@ Public Class SettingsTests
         Dim messages As New List(Of String)
         Dim titles As Integer
         Dim waiting As Boolean
-        Dim keisu As String = Sql("DataDN/PartDB.mdb", "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;")
+        ' メタリックの割増係数 (txtM)
+        Const metallic As String = "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;"
+        Dim keisu As String = Sql("DataDN/PartDB.mdb", metallic)
         WithMain(Sub(m) Setting(m, Sub(f)
                                        f.TabControl1.SelectedTab = f.TabPage2
                                        f.Button7.PerformClick()
@@ -116,7 +118,7 @@ Public Class SettingsTests
         Assert.False(waiting)
         Assert.Equal({"削除してよろしいですか？"}, messages)
         Assert.Equal("7", Sql("DataDN/BasicData.mdb", "SELECT COUNT(*) FROM M_Sagyo;"))
-        Assert.Equal(keisu, Sql("DataDN/PartDB.mdb", "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;"))
+        Assert.Equal(keisu, Sql("DataDN/PartDB.mdb", metallic))
     End Sub
 
     <Fact>
