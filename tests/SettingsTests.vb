@@ -91,11 +91,12 @@ Public Class SettingsTests
         Assert.Equal("5|2750", Sql("DataDN/BasicData.mdb", "SELECT HZNo, kingaku FROM HikazeiDB WHERE Koumoku = '車庫証明';"))
     End Sub
 
-    ' 行を選ばずに押した編集・削除と、読めない係数は何も変えない
+    ' 行を選ばずに押した編集・削除、保存できなかった編集と、読めない係数は何も変えない
     <Fact>
-    Public Sub NothingChosenOrAnUnreadableCoefficientChangesNothing()
+    Public Sub NothingChosenAFailedSaveOrAnUnreadableCoefficientChangesNothing()
         Dim messages As New List(Of String)
         Dim titles As Integer
+        Dim maker, work As String
         Dim waiting As Boolean
         ' メタリックの割増係数 (txtM)
         Const metallic As String = "SELECT ROUND(Keisu, 4) FROM Zairyo_warimasi ORDER BY WzrimasiNo LIMIT 1 OFFSET 2;"
@@ -110,13 +111,27 @@ Public Class SettingsTests
                                        f.Button13.PerformClick()
                                        f.ListBox5.SelectedIndex = 0
                                        f.Button13.PerformClick()
+                                       Sql("DataDN/BasicData.mdb", "ALTER TABLE M_Sagyo RENAME TO sg;")
+                                       f.ListBox5.SelectedIndex = 0
+                                       f.TextBox7.Text = "分解"
+                                       Ui.AnswerMessage(messages)
+                                       f.Button15.PerformClick()
+                                       Sql("DataDN/BasicData.mdb", "ALTER TABLE sg RENAME TO M_Sagyo;")
+                                       work = f.ListBox5.GetItemText(f.ListBox5.Items(0))
+                                       f.TabControl1.SelectedTab = f.TabPage4
+                                       f.ListBox4.SelectedIndex = -1
+                                       f.TextBox6.Text = "レクサス"
+                                       f.Button12.PerformClick()
+                                       maker = f.TextBox6.Text
                                        f.TabControl1.SelectedTab = f.TabPage10
                                        f.txtM.Text = "1..2"
                                        f.Button26.PerformClick()
                                    End Sub))
         Assert.Equal(CInt(Sql("DataDN/BasicData.mdb", "SELECT COUNT(*) FROM M_TTitle;")), titles)
         Assert.False(waiting)
-        Assert.Equal({"削除してよろしいですか？"}, messages)
+        Assert.Equal({"削除してよろしいですか？", "SQLite error" & vbCrLf & "no such table: M_Sagyo"}, messages)
+        Assert.Equal("脱着", work)
+        Assert.Equal("レクサス", maker)
         Assert.Equal("7", Sql("DataDN/BasicData.mdb", "SELECT COUNT(*) FROM M_Sagyo;"))
         Assert.Equal(keisu, Sql("DataDN/PartDB.mdb", metallic))
     End Sub

@@ -117,9 +117,13 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
+        If li < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
-        ' Rows(li) relies on list position matching row position in M_TKesyo; with no selection li
-        ' is -1, the lookup throws and nothing is saved.
+        ' Rows(li) relies on list position matching row position in M_TKesyo; with no selection
+        ' nothing is saved. A failed Update is shown and the row takes back its stored value.
         Try
             Dskeisyou1.M_TKesyo.Rows(li).Item("Kesyo") = TextBox1.Text.Trim()
             ' EndEdit commits the pending change so the adapter sees the row as modified when
@@ -127,7 +131,8 @@ Partial Public Class frmSetting1
             Dskeisyou1.M_TKesyo.Rows(li).EndEdit()
             frmM.olDAKeisyo.Update(Dskeisyou1)
         Catch ex As Exception
-
+            Dskeisyou1.M_TKesyo.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
         Try
@@ -273,9 +278,14 @@ Partial Public Class frmSetting1
         Catch ex As Exception
             Exit Sub
         End Try
+        If li < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
 
         ' The list is unbound while the row changes and rebound with the same display and value
-        ' members afterwards, also when there is no selection or the update fails.
+        ' members afterwards, also when the update fails: then the error is shown and the row
+        ' takes back its stored values.
         ListBox2.DataSource = Nothing
 
         Try
@@ -284,6 +294,8 @@ Partial Public Class frmSetting1
             DsTitle1.M_TTitle.Rows(li).EndEdit()
             frmM.olDATitle.Update(DsTitle1)
         Catch ex As Exception
+            DsTitle1.M_TTitle.RejectChanges()
+            MsgBox(ex.Message)
         End Try
         ListBox2.DataSource = DsTitle1.Tables("M_TTitle")
         ListBox2.DisplayMember = "表題"

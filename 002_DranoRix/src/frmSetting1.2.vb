@@ -10,18 +10,24 @@ Partial Public Class frmSetting1
         ' Every failure below is caught, so the cursor is always restored at the end.
         Me.Cursor = Cursors.WaitCursor
         Try
-            ' SelectedIndex is -1 with no selection. Rows(-1) then throws in the next Try, so
-            ' nothing is written or saved and no message is shown.
+            ' SelectedIndex is -1 with no selection. Then nothing is written or saved and the
+            ' typed name stays in the box.
             selectIndex = Me.ListBox4.SelectedIndex
         Catch ex As Exception
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         Try
             ' The list index is used directly as the row index, so ListBox4 must show M_TMaker
-            ' rows in table order. The Catch also swallows a failed Update.
+            ' rows in table order. A failed Update is shown and the row takes back its stored name.
             DsMaker1.M_TMaker.Rows(selectIndex).Item("メーカー") = Me.TextBox6.Text.Trim          'Dataset反映
             'oleDB部
             Dim X As Integer = frmM.oleDaMaker.Update(Me.DsMaker1)
         Catch ex As Exception
+            DsMaker1.M_TMaker.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
         Me.ListBox4.Refresh()
@@ -93,11 +99,17 @@ Partial Public Class frmSetting1
             selectIndex = Me.ListBox5.SelectedIndex
         Catch ex As Exception
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         Try
             DsSgy1.M_Sagyo.Rows(selectIndex).Item("Sagyo") = Me.TextBox7.Text.Trim          'Dataset反映
             'oleDB部
             Dim X As Integer = frmM.oleDaSgy.Update(Me.DsSgy1)
         Catch ex As Exception
+            DsSgy1.M_Sagyo.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
         Me.ListBox5.Refresh()
@@ -194,11 +206,17 @@ Partial Public Class frmSetting1
             selectIndex = Me.ListBox6.SelectedIndex
         Catch ex As Exception
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         Try
             DsTouroku1.M_TRegistPlace_.Rows(selectIndex).Item("Touroku") = Me.TextBox8.Text.Trim          'Dataset反映
             'oleDB部
             Dim X As Integer = frmM.oleDaTouroku.Update(Me.DsTouroku1)
         Catch ex As Exception
+            DsTouroku1.M_TRegistPlace_.RejectChanges()
+            MsgBox(ex.Message)
         End Try
 
         Me.ListBox6.Refresh()
@@ -291,11 +309,17 @@ Partial Public Class frmSetting1
             selectIndex = Me.ListBox7.SelectedIndex
         Catch ex As Exception
         End Try
+        If selectIndex < 0 Then
+            Me.Cursor = Cursors.Default
+            Exit Sub
+        End If
         Try
             DsBI1.M_BI.Rows(selectIndex).Item("bui") = Me.TextBox9.Text.Trim          'Dataset反映
             'oleDB部
             Dim X As Integer = frmM.oleDaBI.Update(Me.DsBI1)
         Catch ex As Exception
+            DsBI1.M_BI.RejectChanges()
+            MsgBox(ex.Message)
         End Try
         Me.TextBox9.Text = Nothing
         Me.ListBox7.Refresh()
